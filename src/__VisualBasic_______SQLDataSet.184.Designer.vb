@@ -1,0 +1,558 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class __VisualBasic人事システム_SQLDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class Q社員マスターメイン８Row
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 自宅住所２() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.自宅住所２Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '自宅住所２' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.自宅住所２Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 電話番号() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.電話番号Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '電話番号' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.電話番号Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 最終学歴() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.最終学歴Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '最終学歴' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.最終学歴Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 学校名() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.学校名Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '学校名' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.学校名Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 履修専攻() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.履修専攻Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '履修専攻' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.履修専攻Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 卒業年月日() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.卒業年月日Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '卒業年月日' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.卒業年月日Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 写真() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.写真Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '写真' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.写真Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 卒業中退() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.卒業中退Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '卒業中退' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.卒業中退Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 異動年月日() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.異動年月日Column),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '異動年月日' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.異動年月日Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 部署コード() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.部署コードColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '部署コード' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.部署コードColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 部署名() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.部署名Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '部署名' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.部署名Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 役職コード() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.役職コードColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '役職コード' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.役職コードColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 役職名() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.役職名Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '役職名' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.役職名Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 等級コード() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.等級コードColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '等級コード' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.等級コードColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 等級名() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.等級名Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '等級名' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.等級名Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property txtImageNote() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.txtImageNoteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 'txtImageNote' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.txtImageNoteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 備考() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.備考Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '備考' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.備考Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 携帯電話() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.携帯電話Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '携帯電話' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.携帯電話Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Ｅメール() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.ＥメールColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 'Ｅメール' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.ＥメールColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 赴任先郵便番号() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.赴任先郵便番号Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '赴任先郵便番号' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.赴任先郵便番号Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 赴任先住所１() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.赴任先住所１Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '赴任先住所１' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.赴任先住所１Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 赴任先住所２() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.赴任先住所２Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '赴任先住所２' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.赴任先住所２Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 赴任先電話番号() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.赴任先電話番号Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '赴任先電話番号' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.赴任先電話番号Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 本籍() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.本籍Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '本籍' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.本籍Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 繰越日数() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.繰越日数Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '繰越日数' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.繰越日数Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 新規取得日数() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableQ社員マスターメイン８.新規取得日数Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q社員マスターメイン８' にある列 '新規取得日数' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQ社員マスターメイン８.新規取得日数Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is氏名Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.氏名Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set氏名Null()
+            Me(Me.tableQ社員マスターメイン８.氏名Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsフリガナNull() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.フリガナColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetフリガナNull()
+            Me(Me.tableQ社員マスターメイン８.フリガナColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is性別Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.性別Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set性別Null()
+            Me(Me.tableQ社員マスターメイン８.性別Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is生年月日Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.生年月日Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set生年月日Null()
+            Me(Me.tableQ社員マスターメイン８.生年月日Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is年齢Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.年齢Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set年齢Null()
+            Me(Me.tableQ社員マスターメイン８.年齢Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is入社年月日Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.入社年月日Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set入社年月日Null()
+            Me(Me.tableQ社員マスターメイン８.入社年月日Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is勤続１Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.勤続１Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set勤続１Null()
+            Me(Me.tableQ社員マスターメイン８.勤続１Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is退職年月日Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.退職年月日Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set退職年月日Null()
+            Me(Me.tableQ社員マスターメイン８.退職年月日Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is勤続２Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.勤続２Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set勤続２Null()
+            Me(Me.tableQ社員マスターメイン８.勤続２Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is自宅郵便番号Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.自宅郵便番号Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set自宅郵便番号Null()
+            Me(Me.tableQ社員マスターメイン８.自宅郵便番号Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is自宅住所１Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.自宅住所１Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set自宅住所１Null()
+            Me(Me.tableQ社員マスターメイン８.自宅住所１Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is自宅住所２Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.自宅住所２Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set自宅住所２Null()
+            Me(Me.tableQ社員マスターメイン８.自宅住所２Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is電話番号Null() As Boolean
+            Return Me.IsNull(Me.tableQ社員マスターメイン８.電話番号Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set電話番号Null()
+            Me(Me.tableQ社員マスターメイン８.電話番号Column) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+End Class

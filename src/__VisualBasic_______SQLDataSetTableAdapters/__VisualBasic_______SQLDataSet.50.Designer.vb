@@ -1,0 +1,530 @@
+Option Strict Off
+Option Explicit On
+
+Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
+    
+    '''<summary>
+    '''Q社員給与情報マスタークエリ のためのTableAdapter
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class Q社員給与情報マスタークエリTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
+            Get
+                Return Me._transaction
+            End Get
+            Set
+                Me._transaction = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    Me.CommandCollection(i).Transaction = Me._transaction
+                    i = (i + 1)
+                Loop
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                    Me.Adapter.InsertCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "Q社員給与情報マスタークエリ"
+            tableMapping.ColumnMappings.Add("社員番号", "社員番号")
+            tableMapping.ColumnMappings.Add("氏名", "氏名")
+            tableMapping.ColumnMappings.Add("フリガナ", "フリガナ")
+            tableMapping.ColumnMappings.Add("部署名", "部署名")
+            tableMapping.ColumnMappings.Add("役職名", "役職名")
+            tableMapping.ColumnMappings.Add("等級名", "等級名")
+            tableMapping.ColumnMappings.Add("基本給", "基本給")
+            tableMapping.ColumnMappings.Add("基本給金額", "基本給金額")
+            tableMapping.ColumnMappings.Add("手当１", "手当１")
+            tableMapping.ColumnMappings.Add("手当１金額", "手当１金額")
+            tableMapping.ColumnMappings.Add("手当２", "手当２")
+            tableMapping.ColumnMappings.Add("手当２金額", "手当２金額")
+            tableMapping.ColumnMappings.Add("手当３", "手当３")
+            tableMapping.ColumnMappings.Add("手当３金額", "手当３金額")
+            tableMapping.ColumnMappings.Add("手当４", "手当４")
+            tableMapping.ColumnMappings.Add("手当４金額", "手当４金額")
+            tableMapping.ColumnMappings.Add("手当５", "手当５")
+            tableMapping.ColumnMappings.Add("手当５金額", "手当５金額")
+            tableMapping.ColumnMappings.Add("手当６", "手当６")
+            tableMapping.ColumnMappings.Add("手当６金額", "手当６金額")
+            tableMapping.ColumnMappings.Add("手当７", "手当７")
+            tableMapping.ColumnMappings.Add("手当７金額", "手当７金額")
+            tableMapping.ColumnMappings.Add("手当８", "手当８")
+            tableMapping.ColumnMappings.Add("手当８金額", "手当８金額")
+            tableMapping.ColumnMappings.Add("手当９", "手当９")
+            tableMapping.ColumnMappings.Add("手当９金額", "手当９金額")
+            tableMapping.ColumnMappings.Add("手当１０", "手当１０")
+            tableMapping.ColumnMappings.Add("手当１０金額", "手当１０金額")
+            tableMapping.ColumnMappings.Add("手当１１", "手当１１")
+            tableMapping.ColumnMappings.Add("手当１１金額", "手当１１金額")
+            tableMapping.ColumnMappings.Add("手当１２", "手当１２")
+            tableMapping.ColumnMappings.Add("手当１２金額", "手当１２金額")
+            tableMapping.ColumnMappings.Add("手当１３", "手当１３")
+            tableMapping.ColumnMappings.Add("手当１３金額", "手当１３金額")
+            tableMapping.ColumnMappings.Add("手当１４", "手当１４")
+            tableMapping.ColumnMappings.Add("手当１４金額", "手当１４金額")
+            tableMapping.ColumnMappings.Add("手当１５", "手当１５")
+            tableMapping.ColumnMappings.Add("手当１５金額", "手当１５金額")
+            tableMapping.ColumnMappings.Add("手当１６", "手当１６")
+            tableMapping.ColumnMappings.Add("手当１６金額", "手当１６金額")
+            tableMapping.ColumnMappings.Add("手当１７", "手当１７")
+            tableMapping.ColumnMappings.Add("手当１７金額", "手当１７金額")
+            tableMapping.ColumnMappings.Add("手当１８", "手当１８")
+            tableMapping.ColumnMappings.Add("手当１８金額", "手当１８金額")
+            tableMapping.ColumnMappings.Add("手当１９", "手当１９")
+            tableMapping.ColumnMappings.Add("手当１９金額", "手当１９金額")
+            tableMapping.ColumnMappings.Add("手当２０", "手当２０")
+            tableMapping.ColumnMappings.Add("手当２０金額", "手当２０金額")
+            tableMapping.ColumnMappings.Add("控除１", "控除１")
+            tableMapping.ColumnMappings.Add("控除１金額", "控除１金額")
+            tableMapping.ColumnMappings.Add("控除２", "控除２")
+            tableMapping.ColumnMappings.Add("控除２金額", "控除２金額")
+            tableMapping.ColumnMappings.Add("控除３", "控除３")
+            tableMapping.ColumnMappings.Add("控除３金額", "控除３金額")
+            tableMapping.ColumnMappings.Add("控除４", "控除４")
+            tableMapping.ColumnMappings.Add("控除４金額", "控除４金額")
+            tableMapping.ColumnMappings.Add("控除５", "控除５")
+            tableMapping.ColumnMappings.Add("控除５金額", "控除５金額")
+            tableMapping.ColumnMappings.Add("控除６", "控除６")
+            tableMapping.ColumnMappings.Add("控除６金額", "控除６金額")
+            tableMapping.ColumnMappings.Add("控除７", "控除７")
+            tableMapping.ColumnMappings.Add("控除７金額", "控除７金額")
+            tableMapping.ColumnMappings.Add("控除８", "控除８")
+            tableMapping.ColumnMappings.Add("控除８金額", "控除８金額")
+            tableMapping.ColumnMappings.Add("控除９", "控除９")
+            tableMapping.ColumnMappings.Add("控除９金額", "控除９金額")
+            tableMapping.ColumnMappings.Add("控除１０", "控除１０")
+            tableMapping.ColumnMappings.Add("控除１０金額", "控除１０金額")
+            tableMapping.ColumnMappings.Add("控除１１", "控除１１")
+            tableMapping.ColumnMappings.Add("控除１１金額", "控除１１金額")
+            tableMapping.ColumnMappings.Add("控除１２", "控除１２")
+            tableMapping.ColumnMappings.Add("控除１２金額", "控除１２金額")
+            tableMapping.ColumnMappings.Add("控除１３", "控除１３")
+            tableMapping.ColumnMappings.Add("控除１３金額", "控除１３金額")
+            tableMapping.ColumnMappings.Add("控除１４", "控除１４")
+            tableMapping.ColumnMappings.Add("控除１４金額", "控除１４金額")
+            tableMapping.ColumnMappings.Add("控除１５", "控除１５")
+            tableMapping.ColumnMappings.Add("控除１５金額", "控除１５金額")
+            tableMapping.ColumnMappings.Add("控除１６", "控除１６")
+            tableMapping.ColumnMappings.Add("控除１６金額", "控除１６金額")
+            tableMapping.ColumnMappings.Add("控除１７", "控除１７")
+            tableMapping.ColumnMappings.Add("控除１７金額", "控除１７金額")
+            tableMapping.ColumnMappings.Add("控除１８", "控除１８")
+            tableMapping.ColumnMappings.Add("控除１８金額", "控除１８金額")
+            tableMapping.ColumnMappings.Add("控除１９", "控除１９")
+            tableMapping.ColumnMappings.Add("控除１９金額", "控除１９金額")
+            tableMapping.ColumnMappings.Add("控除２０", "控除２０")
+            tableMapping.ColumnMappings.Add("控除２０金額", "控除２０金額")
+            tableMapping.ColumnMappings.Add("銀行コード", "銀行コード")
+            tableMapping.ColumnMappings.Add("銀行名", "銀行名")
+            tableMapping.ColumnMappings.Add("銀行名カナ", "銀行名カナ")
+            tableMapping.ColumnMappings.Add("支店コード", "支店コード")
+            tableMapping.ColumnMappings.Add("支店名", "支店名")
+            tableMapping.ColumnMappings.Add("支店名カナ", "支店名カナ")
+            tableMapping.ColumnMappings.Add("種", "種")
+            tableMapping.ColumnMappings.Add("口座番号", "口座番号")
+            tableMapping.ColumnMappings.Add("電話番号", "電話番号")
+            tableMapping.ColumnMappings.Add("月分", "月分")
+            tableMapping.ColumnMappings.Add("口座名義", "口座名義")
+            tableMapping.ColumnMappings.Add("年度", "年度")
+            tableMapping.ColumnMappings.Add("生年月日", "生年月日")
+            tableMapping.ColumnMappings.Add("年齢", "年齢")
+            tableMapping.ColumnMappings.Add("入社年月日", "入社年月日")
+            tableMapping.ColumnMappings.Add("勤続１", "勤続１")
+            tableMapping.ColumnMappings.Add("退職年月日", "退職年月日")
+            tableMapping.ColumnMappings.Add("勤続２", "勤続２")
+            tableMapping.ColumnMappings.Add("銀行支店コード代入用", "銀行支店コード代入用")
+            tableMapping.ColumnMappings.Add("支店名代入用", "支店名代入用")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = My.MySettings.Default._VisualBasic人事システム_SQLConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT 社員番号, 氏名, フリガナ, 部署名, 役職名, 等級名, 基本給, 基本給金額, 手当１, 手当１金額, 手当２, 手当２"& _ 
+                "金額, 手当３, 手当３金額, 手当４, 手当４金額, 手当５, 手当５金額, 手当６, 手当６金額, 手当７, 手当７金額, 手当８, 手当８金額,"& _ 
+                " 手当９, 手当９金額, 手当１０, 手当１０金額, 手当１１, 手当１１金額, 手当１２, 手当１２金額, 手当１３, 手当１３金額, 手当１４, 手当１"& _ 
+                "４金額, 手当１５, 手当１５金額, 手当１６, 手当１６金額, 手当１７, 手当１７金額, 手当１８, 手当１８金額, 手当１９, 手当１９金額,"& _ 
+                " 手当２０, 手当２０金額, 控除１, 控除１金額, 控除２, 控除２金額, 控除３, 控除３金額, 控除４, 控除４金額, 控除５, 控除５金額, "& _ 
+                "控除６, 控除６金額, 控除７, 控除７金額, 控除８, 控除８金額, 控除９, 控除９金額, 控除１０, 控除１０金額, 控除１１, 控除１１金額,"& _ 
+                " 控除１２, 控除１２金額, 控除１３, 控除１３金額, 控除１４, 控除１４金額, 控除１５, 控除１５金額, 控除１６, 控除１６金額, 控除１"& _ 
+                "７, 控除１７金額, 控除１８, 控除１８金額, 控除１９, 控除１９金額, 控除２０, 控除２０金額, 銀行コード, 銀行名, 銀行名カナ, 支店コ"& _ 
+                "ード, 支店名, 支店名カナ, 種, 口座番号, 電話番号, 月分, 口座名義, 年度, 生年月日, 年齢, 入社年月日, 勤続１, 退職年月日, 勤続２, "& _ 
+                "銀行支店コード代入用, 支店名代入用 FROM dbo.Q社員給与情報マスタークエリ"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As VisualBasic人事システム.__VisualBasic人事システム_SQLDataSet.Q社員給与情報マスタークエリDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As VisualBasic人事システム.__VisualBasic人事システム_SQLDataSet.Q社員給与情報マスタークエリDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As VisualBasic人事システム.__VisualBasic人事システム_SQLDataSet.Q社員給与情報マスタークエリDataTable = New VisualBasic人事システム.__VisualBasic人事システム_SQLDataSet.Q社員給与情報マスタークエリDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Q社員給与情報マスター合計抽出 のためのTableAdapter
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class Q社員給与情報マスター合計抽出TableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
+            Get
+                Return Me._transaction
+            End Get
+            Set
+                Me._transaction = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    Me.CommandCollection(i).Transaction = Me._transaction
+                    i = (i + 1)
+                Loop
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                    Me.Adapter.InsertCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "Q社員給与情報マスター合計抽出"
+            tableMapping.ColumnMappings.Add("社員番号", "社員番号")
+            tableMapping.ColumnMappings.Add("基本給金額", "基本給金額")
+            tableMapping.ColumnMappings.Add("手当１金額", "手当１金額")
+            tableMapping.ColumnMappings.Add("手当２金額", "手当２金額")
+            tableMapping.ColumnMappings.Add("手当３金額", "手当３金額")
+            tableMapping.ColumnMappings.Add("手当４金額", "手当４金額")
+            tableMapping.ColumnMappings.Add("手当５金額", "手当５金額")
+            tableMapping.ColumnMappings.Add("手当６金額", "手当６金額")
+            tableMapping.ColumnMappings.Add("手当７金額", "手当７金額")
+            tableMapping.ColumnMappings.Add("手当８金額", "手当８金額")
+            tableMapping.ColumnMappings.Add("手当９金額", "手当９金額")
+            tableMapping.ColumnMappings.Add("手当１０金額", "手当１０金額")
+            tableMapping.ColumnMappings.Add("手当１１金額", "手当１１金額")
+            tableMapping.ColumnMappings.Add("手当１２金額", "手当１２金額")
+            tableMapping.ColumnMappings.Add("手当１３金額", "手当１３金額")
+            tableMapping.ColumnMappings.Add("手当１４金額", "手当１４金額")
+            tableMapping.ColumnMappings.Add("手当１５金額", "手当１５金額")
+            tableMapping.ColumnMappings.Add("手当１６金額", "手当１６金額")
+            tableMapping.ColumnMappings.Add("手当１７金額", "手当１７金額")
+            tableMapping.ColumnMappings.Add("手当１８金額", "手当１８金額")
+            tableMapping.ColumnMappings.Add("手当１９金額", "手当１９金額")
+            tableMapping.ColumnMappings.Add("手当２０金額", "手当２０金額")
+            tableMapping.ColumnMappings.Add("総支給額", "総支給額")
+            tableMapping.ColumnMappings.Add("内課税対象額", "内課税対象額")
+            tableMapping.ColumnMappings.Add("内非課税対象額", "内非課税対象額")
+            tableMapping.ColumnMappings.Add("控除１金額", "控除１金額")
+            tableMapping.ColumnMappings.Add("控除２金額", "控除２金額")
+            tableMapping.ColumnMappings.Add("控除３金額", "控除３金額")
+            tableMapping.ColumnMappings.Add("控除４金額", "控除４金額")
+            tableMapping.ColumnMappings.Add("控除５金額", "控除５金額")
+            tableMapping.ColumnMappings.Add("社保控除計", "社保控除計")
+            tableMapping.ColumnMappings.Add("社保控除後給与", "社保控除後給与")
+            tableMapping.ColumnMappings.Add("内課税対象額２", "内課税対象額２")
+            tableMapping.ColumnMappings.Add("控除６金額", "控除６金額")
+            tableMapping.ColumnMappings.Add("控除７金額", "控除７金額")
+            tableMapping.ColumnMappings.Add("控除８金額", "控除８金額")
+            tableMapping.ColumnMappings.Add("控除９金額", "控除９金額")
+            tableMapping.ColumnMappings.Add("控除１０金額", "控除１０金額")
+            tableMapping.ColumnMappings.Add("控除１１金額", "控除１１金額")
+            tableMapping.ColumnMappings.Add("控除１２金額", "控除１２金額")
+            tableMapping.ColumnMappings.Add("控除１３金額", "控除１３金額")
+            tableMapping.ColumnMappings.Add("控除１４金額", "控除１４金額")
+            tableMapping.ColumnMappings.Add("控除１５金額", "控除１５金額")
+            tableMapping.ColumnMappings.Add("控除１６金額", "控除１６金額")
+            tableMapping.ColumnMappings.Add("控除１７金額", "控除１７金額")
+            tableMapping.ColumnMappings.Add("控除１８金額", "控除１８金額")
+            tableMapping.ColumnMappings.Add("控除１９金額", "控除１９金額")
+            tableMapping.ColumnMappings.Add("控除２０金額", "控除２０金額")
+            tableMapping.ColumnMappings.Add("その他控除計", "その他控除計")
+            tableMapping.ColumnMappings.Add("控除計", "控除計")
+            tableMapping.ColumnMappings.Add("振込額", "振込額")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = My.MySettings.Default._VisualBasic人事システム_SQLConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "dbo.Q社員給与情報マスター合計抽出"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.StoredProcedure
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@RETURN_VALUE", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.ReturnValue, 10, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@社員番号", Global.System.Data.SqlDbType.NVarChar, 6, Global.System.Data.ParameterDirection.Input, 0, 0, Nothing, Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As VisualBasic人事システム.__VisualBasic人事システム_SQLDataSet.Q社員給与情報マスター合計抽出DataTable, ByVal 社員番号 As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (社員番号 Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(社員番号,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData(ByVal 社員番号 As String) As VisualBasic人事システム.__VisualBasic人事システム_SQLDataSet.Q社員給与情報マスター合計抽出DataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (社員番号 Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(社員番号,String)
+            End If
+            Dim dataTable As VisualBasic人事システム.__VisualBasic人事システム_SQLDataSet.Q社員給与情報マスター合計抽出DataTable = New VisualBasic人事システム.__VisualBasic人事システム_SQLDataSet.Q社員給与情報マスター合計抽出DataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+    End Class
+    
+End Namespace

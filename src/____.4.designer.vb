@@ -1,0 +1,4 @@
+Partial Class 社内履歴
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class 給与台帳
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,3 @@
+Public Class 履歴書画像
+
+End Class

@@ -1,0 +1,61 @@
+Partial Class 社員給与情報マスター
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 手当５金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当６TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当６金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当７TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当７金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当８TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当８金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当９TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当９金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１０TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１０金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１１TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１１金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１２TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１２金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１３TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１３金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１４TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１４金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１５TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１５金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１６TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１６金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１７TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１７金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１８TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１８金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１９TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当１９金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当２０TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 手当２０金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除１TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除１金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除２TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除２金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除３TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除３金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除４TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除４金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除５TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除５金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除６TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除６金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除７TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除７金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除８TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除８金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除９TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除９金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除１０TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除１０金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除１１TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除１１金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除１２TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除１２金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 控除１３TextBox As System.Windows.Forms.TextBox
+
+End Class
