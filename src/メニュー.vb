@@ -1,0 +1,3 @@
+Public Class メニュー
+
+End Class
