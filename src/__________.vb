@@ -17,6 +17,14 @@ Partial Public Class 社員給与情報マスター
         '次へボタンのクリックイベントの実行.
         Me.BindingNavigatorMoveNextItem.PerformClick()
 
+        社員データ読込()
+    End Sub
+
+    ''' <summary>
+    ''' Reloads every record kept per employee for the record the navigator now stands on; 次へ,
+    ''' 最初へ, 前へ, 最後へ, 検索, 新規登録, 削除 and Load all end here.
+    ''' </summary>
+    Private Sub 社員データ読込()
         '社員番号が「    -    」の場合.
         If 社員番号ComboBox.Text = "-     " Or 社員番号ComboBox.Text = "" Then
             ' A blank or placeholder employee number hides the detail grids and both total boxes.
@@ -180,5 +188,326 @@ Partial Public Class 社員給与情報マスター
         その他控除計TextBox.Text = String.Format("{0:##,###,###}", CLng(その他控除計TextBox.Text))
         控除計TextBox.Text = String.Format("{0:##,###,###}", CLng(控除計TextBox.Text))
         振込額TextBox.Text = String.Format("{0:##,###,###}", CLng(振込額TextBox.Text))
+    End Sub
+
+    Private Sub 社員給与情報マスター_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Cursor = Cursors.WaitCursor
+
+        Me.T社員給与情報マスターTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T社員給与情報マスター)
+        ' T社員給与マスター holds the item names that クリア puts into a new record.
+        Me.T社員給与マスターTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T社員給与マスター)
+        Me.Q社員マスターコンボTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q社員マスターコンボ)
+        Me.GINKOUクエリTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.GINKOUクエリ)
+        Me.Q給与情報最終TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q給与情報最終)
+
+        会社情報.Show()
+        ' 会社情報 is opened only to read its full-screen setting, then closed again.
+        If 会社情報.全面表示CheckBox.Checked = True Then
+            Me.WindowState = FormWindowState.Maximized
+        End If
+        会社情報.Close()
+
+        HelpProvider1.SetShowHelp(Me, True)
+        HelpProvider1.HelpNamespace = "http://manual.example/manual/visualbasic_jinjisys_manual/index.html"
+
+        ' The first record's data. With no record, or an amount left empty, the formatting fails
+        ' and the screen opens with what was loaded up to there.
+        Try
+            社員データ読込()
+        Catch ex As Exception
+        End Try
+
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' Runs after 次へ has loaded the current bank's branches: selects the record's branch in the
+    ''' branch list and shows its name.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        For Each 行 As DataGridViewRow In 支店抽出DataGridView.Rows
+            If Convert.ToString(行.Cells("支店コードDataGridViewTextBoxColumn").Value) = 支店コードComboBox.Text Then
+                支店抽出DataGridView.CurrentCell = 行.Cells(0)
+                支店名TextBox.Text = Convert.ToString(行.Cells("支店名DataGridViewTextBoxColumn").Value)
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Private Sub 最初へButton_Click(sender As Object, e As EventArgs) Handles 最初へButton.Click
+        キャプションLabel.Text = "新規登録の際はクリアボタンを押して下さい。"
+        Me.Cursor = Cursors.WaitCursor
+
+        Me.BindingNavigatorMoveFirstItem.PerformClick()
+
+        社員データ読込()
+    End Sub
+
+    Private Sub 前へButton_Click(sender As Object, e As EventArgs) Handles 前へButton.Click
+        キャプションLabel.Text = "新規登録の際はクリアボタンを押して下さい。"
+        Me.Cursor = Cursors.WaitCursor
+
+        Me.BindingNavigatorMovePreviousItem.PerformClick()
+
+        社員データ読込()
+    End Sub
+
+    Private Sub 最後へButton_Click(sender As Object, e As EventArgs) Handles 最後へButton.Click
+        キャプションLabel.Text = "新規登録の際はクリアボタンを押して下さい。"
+        Me.Cursor = Cursors.WaitCursor
+
+        Me.BindingNavigatorMoveLastItem.PerformClick()
+
+        社員データ読込()
+    End Sub
+
+    ''' <summary>
+    ''' Starts a new record: amounts at 0 and the item names from 社員給与マスター.
+    ''' </summary>
+    Private Sub クリアButton_Click(sender As Object, e As EventArgs) Handles クリアButton.Click
+        Me.Cursor = Cursors.WaitCursor
+
+        T社員給与情報マスターBindingSource.AddNew()
+
+        For Each 欄 As Control In 給与情報TabPage.Controls
+            If 欄.Name.EndsWith("金額TextBox") OrElse 欄 Is 基本給TextBox Then
+                欄.Text = "0"
+            ElseIf 欄.Name.EndsWith("TextBox2") AndAlso (欄.Name.StartsWith("手当") OrElse 欄.Name.StartsWith("控除")) Then
+                給与情報TabPage.Controls(欄.Name.Replace("TextBox2", "TextBox")).Text = 欄.Text
+            End If
+        Next
+        入力日TextBox.Text = Now
+
+        変更Button.Enabled = False
+        社員番号ComboBox.Select()
+        キャプションLabel.Text = "新規登録が出来ます。"
+        新規登録Button.Enabled = True
+        氏名TextBox.Text = ""
+        検索Button.Enabled = False
+        削除Button.Enabled = False
+        クリアButton.Enabled = False
+
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub 新規登録Button_Click(sender As Object, e As EventArgs) Handles 新規登録Button.Click
+        If MsgBox("    　　このデータを追加しますか？", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
+            キャプションLabel.Text = "新規登録はキャンセルされました。"
+            Exit Sub
+        End If
+
+        If 社員番号ComboBox.Text = "" Then
+            MsgBox("  社員番号を入力して下さい。  ", MsgBoxStyle.Critical)
+            社員番号ComboBox.Select()
+            Exit Sub
+        End If
+
+        Me.Cursor = Cursors.WaitCursor
+        キャプションLabel.Text = "登録中です。"
+
+        Me.Validate()
+        T社員給与情報マスターBindingSource.EndEdit()
+        Me.T社員給与情報マスターTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T社員給与情報マスター)
+        Me.Q給与情報最終TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q給与情報最終)
+
+        変更Button.Enabled = True
+        検索Button.Enabled = True
+        削除Button.Enabled = True
+        クリアButton.Enabled = True
+
+        Me.BindingNavigatorMoveLastItem.PerformClick()
+        社員データ読込()
+
+        キャプションLabel.Text = "追加しました。"
+        MsgBox("  追加しました。  ", MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub 変更Button_Click(sender As Object, e As EventArgs) Handles 変更Button.Click
+        If 社員番号ComboBox.Text = "" Then
+            MsgBox("変更するデータを呼び出してから押して下さい。", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        Me.Cursor = Cursors.WaitCursor
+
+        入力日TextBox.Text = Now
+        Me.Validate()
+        T社員給与情報マスターBindingSource.EndEdit()
+        Me.T社員給与情報マスターTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T社員給与情報マスター)
+
+        社員データ読込()
+
+        キャプションLabel.Text = "変更しました。"
+        MsgBox("  変更しました。  ", MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub 削除Button_Click(sender As Object, e As EventArgs) Handles 削除Button.Click
+        If MsgBox("    　　このデータを削除しますか？", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+
+        Me.Cursor = Cursors.WaitCursor
+
+        ' The navigator delete removes the current row from the bound table, and the following
+        ' Update sends that deletion to the database.
+        Me.BindingNavigatorDeleteItem.PerformClick()
+        Me.T社員給与情報マスターTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T社員給与情報マスター)
+        Me.Q給与情報最終TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q給与情報最終)
+
+        ' As at Load, the record now shown may have no amounts to format.
+        Try
+            社員データ読込()
+        Catch ex As Exception
+        End Try
+        Me.Cursor = Cursors.Default
+
+        キャプションLabel.Text = "削除しました。"
+        MsgBox("  削除しました。  ", MsgBoxStyle.Information)
+    End Sub
+
+    ''' <summary>
+    ''' Finds the record of the employee number typed in 社員番号ToolStripTextBox.
+    ''' </summary>
+    Private Sub 検索Button_Click(sender As Object, e As EventArgs) Handles 検索Button.Click
+        キャプションLabel.Text = ""
+        Me.Cursor = Cursors.WaitCursor
+
+        ' Find returns the position of the record, or -1 when no record has this 社員番号.
+        Dim index As Integer = T社員給与情報マスターBindingSource.Find("社員番号", 社員番号ToolStripTextBox.Text)
+
+        If index < 0 Then
+            Me.Cursor = Cursors.Default
+            キャプションLabel.Text = "その検索値は存在しません。"
+            MsgBox("  その検索値は存在しません。  ", MsgBoxStyle.Critical)
+            社員番号ToolStripTextBox.Focus()
+            Exit Sub
+        End If
+
+        T社員給与情報マスターBindingSource.Position = index
+        社員データ読込()
+
+        キャプションLabel.Text = "検索完了です。"
+    End Sub
+
+    ''' <summary>
+    ''' Adds the shown salary record to the payroll ledger (T社員給与情報マスター累積) that 給与台帳
+    ''' lists.
+    ''' </summary>
+    Private Sub 台帳に追加Button_Click(sender As Object, e As EventArgs) Handles 台帳に追加Button.Click
+        If T社員給与情報マスターBindingSource.Current Is Nothing Then
+            MsgBox("台帳に追加するデータを呼び出してから押して下さい。", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        If MsgBox("    　　このデータを台帳に追加しますか？", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+
+        Me.Cursor = Cursors.WaitCursor
+
+        Me.Validate()
+        T社員給与情報マスターBindingSource.EndEdit()
+        Dim 給与 As DataRow = CType(T社員給与情報マスターBindingSource.Current, DataRowView).Row
+        Dim 台帳 As DataTable = Me.__VisualBasic人事システム_SQLDataSet.T社員給与情報マスター累積
+        Dim 行 As DataRow = 台帳.NewRow()
+        For Each 列 As DataColumn In 台帳.Columns
+            If 給与.Table.Columns.Contains(列.ColumnName) Then 行(列.ColumnName) = 給与(列.ColumnName)
+        Next
+        台帳.Rows.Add(行)
+        Dim 台帳Adapter As New __VisualBasic人事システム_SQLDataSetTableAdapters.T社員給与情報マスター累積TableAdapter
+        台帳Adapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T社員給与情報マスター累積)
+
+        Me.Cursor = Cursors.Default
+        キャプションLabel.Text = "台帳に追加しました。"
+        MsgBox("  台帳に追加しました。  ", MsgBoxStyle.Information)
+    End Sub
+
+    ''' <summary>
+    ''' Opens the payroll ledger the records are added to.
+    ''' </summary>
+    Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click
+        給与台帳.Show()
+    End Sub
+
+    Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub 戻るButton2_Click(sender As Object, e As EventArgs) Handles 戻るButton2.Click
+        Me.Close()
+    End Sub
+
+    Private Sub メニューButton_Click(sender As Object, e As EventArgs) Handles メニューButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub 銀行支店一覧LinkLabel_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles 銀行支店一覧LinkLabel.LinkClicked
+        銀行支店一覧.Show()
+    End Sub
+
+    ''' <summary>
+    ''' The branch list holds only the branches of the bank chosen in 銀行コードComboBox.
+    ''' </summary>
+    Private Sub 支店コードComboBox_Enter(sender As Object, e As EventArgs) Handles 支店コードComboBox.Enter
+        Me.Q支店抽出TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q支店抽出, 銀行コードComboBox.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Takes the bank chosen in the bank list into the record and lists its branches.
+    ''' </summary>
+    Private Sub 銀行コードToolStripButton_Click(sender As Object, e As EventArgs) Handles 銀行コードToolStripButton.Click
+        If GINKOUコンボボックスDataGridView.CurrentRow Is Nothing Then Exit Sub
+        Dim 銀行 As DataRowView = CType(GINKOUコンボボックスDataGridView.CurrentRow.DataBoundItem, DataRowView)
+
+        銀行コードComboBox.Text = Convert.ToString(銀行("銀行コード"))
+        銀行TextBox.Text = Convert.ToString(銀行("銀行名"))
+        Me.銀行コードToolStripTextBox.Text = 銀行コードComboBox.Text
+        Me.銀行名ToolStripTextBox.Text = 銀行TextBox.Text
+        Me.銀行コードTextBox.Text = 銀行コードComboBox.Text
+        Me.銀行名TextBox2.Text = 銀行TextBox.Text
+
+        Me.Q支店抽出TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q支店抽出, 銀行コードComboBox.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Takes the branch chosen in the branch list into the record.
+    ''' </summary>
+    Private Sub 支店抽出ToolStripButton_Click(sender As Object, e As EventArgs) Handles 支店抽出ToolStripButton.Click
+        If 支店抽出DataGridView.CurrentRow Is Nothing Then Exit Sub
+        Dim 支店 As DataRowView = CType(支店抽出DataGridView.CurrentRow.DataBoundItem, DataRowView)
+
+        支店コードComboBox.Text = Convert.ToString(支店("支店コード"))
+        支店名代入用TextBox.Text = Convert.ToString(支店("支店名"))
+        銀行支店コード代入用TextBox.Text = Convert.ToString(支店("銀行コード_支店コード"))
+        Me.支店コードToolStripTextBox.Text = 支店コードComboBox.Text
+        Me.支店名ToolStripTextBox.Text = 支店名代入用TextBox.Text
+        Me.銀行支店コード代入用ToolStripTextBox.Text = 銀行支店コード代入用TextBox.Text
+        Me.銀行支店コードTextBox.Text = 支店コードComboBox.Text
+        Me.銀行支店名TextBox2.Text = 支店名代入用TextBox.Text
+        Me.支店名TextBox.Text = 支店名代入用TextBox.Text
+    End Sub
+
+    ''' <summary>
+    ''' Owner draw paints each entry as two columns, number then name, split by a gray line, as
+    ''' 人事考課入力 does.
+    ''' </summary>
+    Private Sub 社員番号ComboBox_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles 社員番号ComboBox.DrawItem
+        二列描画(e, Me.__VisualBasic人事システム_SQLDataSet.Q社員マスターコンボ, "社員番号", "氏名")
+    End Sub
+
+    Private Sub 銀行コードComboBox_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles 銀行コードComboBox.DrawItem
+        二列描画(e, Me.__VisualBasic人事システム_SQLDataSet.GINKOUクエリ, "銀行コード", "銀行名")
+    End Sub
+
+    Private Sub 二列描画(e As DrawItemEventArgs, dt As DataTable, 左 As String, 右 As String)
+        e.DrawBackground()
+        ' Index is -1 when the box paints its text part with nothing chosen.
+        If e.Index < 0 OrElse e.Index >= dt.Rows.Count Then Exit Sub
+
+        Dim brush As Brush = New SolidBrush(e.ForeColor)
+        Dim splitPos As Single = e.Graphics.MeasureString(New String("0"c, dt.Rows(0).Item(左).ToString.Length + 1), e.Font).Width
+
+        e.Graphics.DrawString(Convert.ToString(dt.Rows(e.Index).Item(左)), e.Font, brush, e.Bounds.X, e.Bounds.Y)
+        e.Graphics.DrawLine(Pens.Gray, e.Bounds.X + splitPos, e.Bounds.Top, e.Bounds.X + splitPos, e.Bounds.Bottom)
+        e.Graphics.DrawString(Convert.ToString(dt.Rows(e.Index).Item(右)), e.Font, brush, e.Bounds.X + splitPos, e.Bounds.Y)
+        brush.Dispose()
+
+        If (e.State And DrawItemState.Selected) <> 0 Then
+            ControlPaint.DrawFocusRectangle(e.Graphics, e.Bounds)
+        End If
     End Sub
 End Class
