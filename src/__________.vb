@@ -268,6 +268,8 @@ Partial Public Class 社員給与情報マスター
         Me.Cursor = Cursors.WaitCursor
 
         T社員給与情報マスターBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position where it was; the new record is the last one.
+        T社員給与情報マスターBindingSource.Position = T社員給与情報マスターBindingSource.Count - 1
 
         For Each 欄 As Control In 給与情報TabPage.Controls
             If 欄.Name.EndsWith("金額TextBox") OrElse 欄 Is 基本給TextBox Then
@@ -305,7 +307,7 @@ Partial Public Class 社員給与情報マスター
         Me.Cursor = Cursors.WaitCursor
         キャプションLabel.Text = "登録中です。"
 
-        Me.Validate()
+        入力反映()
         T社員給与情報マスターBindingSource.EndEdit()
         Me.T社員給与情報マスターTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T社員給与情報マスター)
         Me.Q給与情報最終TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q給与情報最終)
@@ -322,6 +324,20 @@ Partial Public Class 社員給与情報マスター
         MsgBox("  追加しました。  ", MsgBoxStyle.Information)
     End Sub
 
+    ''' <summary>
+    ''' Writes what the entry boxes show into the current record. Mono's EndEdit does not pull the
+    ''' bound controls' values as .NET's does, and Validate is a no-op there. A value that does not
+    ''' parse (an amount shown as "1,234" or as an empty box) leaves the record's value as it was.
+    ''' </summary>
+    Private Sub 入力反映()
+        For Each 結合 As Binding In T社員給与情報マスターBindingSource.CurrencyManager.Bindings
+            Try
+                結合.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
+
     Private Sub 変更Button_Click(sender As Object, e As EventArgs) Handles 変更Button.Click
         If 社員番号ComboBox.Text = "" Then
             MsgBox("変更するデータを呼び出してから押して下さい。", MsgBoxStyle.Critical)
@@ -330,7 +346,7 @@ Partial Public Class 社員給与情報マスター
         Me.Cursor = Cursors.WaitCursor
 
         入力日TextBox.Text = Now
-        Me.Validate()
+        入力反映()
         T社員給与情報マスターBindingSource.EndEdit()
         Me.T社員給与情報マスターTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T社員給与情報マスター)
 
@@ -399,7 +415,7 @@ Partial Public Class 社員給与情報マスター
 
         Me.Cursor = Cursors.WaitCursor
 
-        Me.Validate()
+        入力反映()
         T社員給与情報マスターBindingSource.EndEdit()
         Dim 給与 As DataRow = CType(T社員給与情報マスターBindingSource.Current, DataRowView).Row
         Dim 台帳 As DataTable = Me.__VisualBasic人事システム_SQLDataSet.T社員給与情報マスター累積
