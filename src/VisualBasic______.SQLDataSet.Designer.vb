@@ -216,18 +216,6 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Shadows Event RowChanging As EmployeeMasterSubRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Shadows Event RowChanged As EmployeeMasterSubRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Shadows Event RowDeleting As EmployeeMasterSubRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Shadows Event RowDeleted As EmployeeMasterSubRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub AddEmployeeMasterMain12Row(ByVal row As EmployeeMasterSubRow)
@@ -312,12 +300,12 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
             Me.column生年月日 = MyBase.Columns("生年月日")
             Me.column年齢 = MyBase.Columns("年齢")
             Me.column入社年月日 = MyBase.Columns("入社年月日")
-            Me.serviceYears1Column = MyBase.Columns("勤続１")
+            Me.columnServiceYears1 = MyBase.Columns("勤続１")
             Me.column退職年月日 = MyBase.Columns("退職年月日")
-            Me.serviceYears2Column = MyBase.Columns("勤続２")
+            Me.columnServiceYears2 = MyBase.Columns("勤続２")
             Me.column自宅郵便番号 = MyBase.Columns("自宅郵便番号")
-            Me.homeAddress1Column = MyBase.Columns("自宅住所１")
-            Me.homeAddress2Column = MyBase.Columns("自宅住所２")
+            Me.columnHomeAddress1 = MyBase.Columns("自宅住所１")
+            Me.columnHomeAddress2 = MyBase.Columns("自宅住所２")
             Me.column電話番号 = MyBase.Columns("電話番号")
             Me.column最終学歴 = MyBase.Columns("最終学歴")
             Me.column学校名 = MyBase.Columns("学校名")
@@ -362,18 +350,18 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
             MyBase.Columns.Add(Me.column年齢)
             Me.column入社年月日 = New Global.System.Data.DataColumn("入社年月日", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column入社年月日)
-            Me.serviceYears1Column = New Global.System.Data.DataColumn("勤続１", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.serviceYears1Column)
+            Me.columnServiceYears1 = New Global.System.Data.DataColumn("勤続１", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnServiceYears1)
             Me.column退職年月日 = New Global.System.Data.DataColumn("退職年月日", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column退職年月日)
-            Me.serviceYears2Column = New Global.System.Data.DataColumn("勤続２", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.serviceYears2Column)
+            Me.columnServiceYears2 = New Global.System.Data.DataColumn("勤続２", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnServiceYears2)
             Me.column自宅郵便番号 = New Global.System.Data.DataColumn("自宅郵便番号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column自宅郵便番号)
-            Me.homeAddress1Column = New Global.System.Data.DataColumn("自宅住所１", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.homeAddress1Column)
-            Me.homeAddress2Column = New Global.System.Data.DataColumn("自宅住所２", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.homeAddress2Column)
+            Me.columnHomeAddress1 = New Global.System.Data.DataColumn("自宅住所１", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHomeAddress1)
+            Me.columnHomeAddress2 = New Global.System.Data.DataColumn("自宅住所２", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHomeAddress2)
             Me.column電話番号 = New Global.System.Data.DataColumn("電話番号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column電話番号)
             Me.column最終学歴 = New Global.System.Data.DataColumn("最終学歴", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -432,11 +420,11 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
             Me.columnフリガナ.MaxLength = 50
             Me.column性別.MaxLength = 2
             Me.column年齢.ReadOnly = true
-            Me.serviceYears1Column.ReadOnly = true
-            Me.serviceYears2Column.ReadOnly = true
+            Me.columnServiceYears1.ReadOnly = true
+            Me.columnServiceYears2.ReadOnly = true
             Me.column自宅郵便番号.MaxLength = 8
-            Me.homeAddress1Column.MaxLength = 255
-            Me.homeAddress2Column.MaxLength = 255
+            Me.columnHomeAddress1.MaxLength = 255
+            Me.columnHomeAddress2.MaxLength = 255
             Me.column電話番号.MaxLength = 12
             Me.column最終学歴.MaxLength = 10
             Me.column学校名.MaxLength = 255

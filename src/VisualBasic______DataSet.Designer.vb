@@ -7,10 +7,6 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
     Partial Public Class Q年次有給休暇サブDataTable
         Inherits Global.System.Data.TypedTableBase(Of Q年次有給休暇サブRow)
         
-        Private periodStartColumn As Global.System.Data.DataColumn
-        
-        Private periodEndColumn As Global.System.Data.DataColumn
-        
         Private column明細コード As Global.System.Data.DataColumn
         
         Private column社員番号 As Global.System.Data.DataColumn
@@ -97,8 +93,8 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub InitVars()
-            Me.periodStartColumn = MyBase.Columns("自２")
-            Me.periodEndColumn = MyBase.Columns("至２")
+            Me.columnPeriodStart = MyBase.Columns("自２")
+            Me.columnPeriodEnd = MyBase.Columns("至２")
             Me.column明細コード = MyBase.Columns("明細コード")
             Me.column社員番号 = MyBase.Columns("社員番号")
             Me.column氏名 = MyBase.Columns("氏名")
@@ -121,10 +117,10 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Sub InitClass()
-            Me.periodStartColumn = New Global.System.Data.DataColumn("自２", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.periodStartColumn)
-            Me.periodEndColumn = New Global.System.Data.DataColumn("至２", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.periodEndColumn)
+            Me.columnPeriodStart = New Global.System.Data.DataColumn("自２", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPeriodStart)
+            Me.columnPeriodEnd = New Global.System.Data.DataColumn("至２", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPeriodEnd)
             Me.column明細コード = New Global.System.Data.DataColumn("明細コード", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column明細コード)
             Me.column社員番号 = New Global.System.Data.DataColumn("社員番号", GetType(String), Nothing, Global.System.Data.MappingType.Element)

@@ -193,16 +193,14 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class Q社員マスターメイン２Row
+    Partial Public Class EmployeeMasterRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableQ社員マスターメイン２ As Q社員マスターメイン２DataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableQ社員マスターメイン２ = CType(Me.Table,Q社員マスターメイン２DataTable)
+            Me.tableQ社員マスターメイン２ = CType(Me.Table,EmployeeMasterTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

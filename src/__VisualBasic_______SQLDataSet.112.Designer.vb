@@ -29,8 +29,8 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me.rowChangedEvent) Is Nothing) Then
-                RaiseEvent rowChanged(Me, New T人事考課セキュリティ２RowChangeEvent(CType(e.Row,T人事考課セキュリティ２Row), e.Action))
+            If (Not (Me.T人事考課セキュリティ２RowChangedEvent) Is Nothing) Then
+                RaiseEvent T人事考課セキュリティ２RowChanged(Me, New T人事考課セキュリティ２RowChangeEvent(CType(e.Row,T人事考課セキュリティ２Row), e.Action))
             End If
         End Sub
         
@@ -38,8 +38,8 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.rowChangingEvent) Is Nothing) Then
-                RaiseEvent rowChanging(Me, New T人事考課セキュリティ２RowChangeEvent(CType(e.Row,T人事考課セキュリティ２Row), e.Action))
+            If (Not (Me.T人事考課セキュリティ２RowChangingEvent) Is Nothing) Then
+                RaiseEvent T人事考課セキュリティ２RowChanging(Me, New T人事考課セキュリティ２RowChangeEvent(CType(e.Row,T人事考課セキュリティ２Row), e.Action))
             End If
         End Sub
         
@@ -47,8 +47,8 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.rowDeletedEvent) Is Nothing) Then
-                RaiseEvent rowDeleted(Me, New T人事考課セキュリティ２RowChangeEvent(CType(e.Row,T人事考課セキュリティ２Row), e.Action))
+            If (Not (Me.T人事考課セキュリティ２RowDeletedEvent) Is Nothing) Then
+                RaiseEvent T人事考課セキュリティ２RowDeleted(Me, New T人事考課セキュリティ２RowChangeEvent(CType(e.Row,T人事考課セキュリティ２Row), e.Action))
             End If
         End Sub
         
@@ -56,8 +56,8 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.rowDeletingEvent) Is Nothing) Then
-                RaiseEvent rowDeleting(Me, New T人事考課セキュリティ２RowChangeEvent(CType(e.Row,T人事考課セキュリティ２Row), e.Action))
+            If (Not (Me.T人事考課セキュリティ２RowDeletingEvent) Is Nothing) Then
+                RaiseEvent T人事考課セキュリティ２RowDeleting(Me, New T人事考課セキュリティ２RowChangeEvent(CType(e.Row,T人事考課セキュリティ２Row), e.Action))
             End If
         End Sub
         

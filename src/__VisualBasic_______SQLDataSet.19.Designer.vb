@@ -11,28 +11,28 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            RaiseEvent vehicleMasterRowChanged(Me, New VehicleMasterRowChangeEvent(CType(e.Row,VehicleMasterRow), e.Action))
+            RaiseEvent Q車両マスター２RowChanged(Me, New VehicleMasterRowChangeEvent(CType(e.Row,VehicleMasterRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            RaiseEvent vehicleMasterRowChanging(Me, New VehicleMasterRowChangeEvent(CType(e.Row,VehicleMasterRow), e.Action))
+            RaiseEvent Q車両マスター２RowChanging(Me, New VehicleMasterRowChangeEvent(CType(e.Row,VehicleMasterRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            RaiseEvent vehicleMasterRowDeleted(Me, New VehicleMasterRowChangeEvent(CType(e.Row,VehicleMasterRow), e.Action))
+            RaiseEvent Q車両マスター２RowDeleted(Me, New VehicleMasterRowChangeEvent(CType(e.Row,VehicleMasterRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            RaiseEvent vehicleMasterRowDeleting(Me, New VehicleMasterRowChangeEvent(CType(e.Row,VehicleMasterRow), e.Action))
+            RaiseEvent Q車両マスター２RowDeleting(Me, New VehicleMasterRowChangeEvent(CType(e.Row,VehicleMasterRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

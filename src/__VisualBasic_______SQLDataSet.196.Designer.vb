@@ -7,8 +7,6 @@ Partial Public Class [__VisualBasic人事システム_SQLDataSet]
     Partial Public Class T社員マスターRow
         Inherits Global.System.Data.DataRow
         
-        Private tableT社員マスター As T社員マスターDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub Set自宅郵便番号Null()

@@ -399,4 +399,486 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
         Me.Relations.Add(Me.relationFK_T社員給与情報マスター_T社員マスター)
     End Sub
     
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tテーブル名RowChangeEventHandler(ByVal sender As Object, ByVal e As Tテーブル名RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T覚え書き項目RowChangeEventHandler(ByVal sender As Object, ByVal e As T覚え書き項目RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T期日制限RowChangeEventHandler(ByVal sender As Object, ByVal e As T期日制限RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T最終学歴マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T最終学歴マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T手紙文RowChangeEventHandler(ByVal sender As Object, ByVal e As T手紙文RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T人事考課セキュリティRowChangeEventHandler(ByVal sender As Object, ByVal e As T人事考課セキュリティRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T通信文RowChangeEventHandler(ByVal sender As Object, ByVal e As T通信文RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T年月RowChangeEventHandler(ByVal sender As Object, ByVal e As T年月RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Qテーブル名RowChangeEventHandler(ByVal sender As Object, ByVal e As Qテーブル名RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q駅名登録RowChangeEventHandler(ByVal sender As Object, ByVal e As Q駅名登録RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q健康診断直近日RowChangeEventHandler(ByVal sender As Object, ByVal e As Q健康診断直近日RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q最終学歴マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As Q最終学歴マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q氏名RowChangeEventHandler(ByVal sender As Object, ByVal e As Q氏名RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q氏名2RowChangeEventHandler(ByVal sender As Object, ByVal e As Q氏名2RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q氏名3RowChangeEventHandler(ByVal sender As Object, ByVal e As Q氏名3RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員マスターツリーRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターツリーRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員メールRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員メールRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員給与年度クエリRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員給与年度クエリRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員番号RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員番号RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員封筒RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員封筒RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q車両マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As Q車両マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub VehicleMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As VehicleMasterRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q車両履歴RowChangeEventHandler(ByVal sender As Object, ByVal e As Q車両履歴RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q手紙文RowChangeEventHandler(ByVal sender As Object, ByVal e As Q手紙文RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q住所録RowChangeEventHandler(ByVal sender As Object, ByVal e As Q住所録RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q人事考課コンボRowChangeEventHandler(ByVal sender As Object, ByVal e As Q人事考課コンボRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q等級マスター２RowChangeEventHandler(ByVal sender As Object, ByVal e As Q等級マスター２RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年月RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年月RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q名刺RowChangeEventHandler(ByVal sender As Object, ByVal e As Q名刺RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q役職マスター２RowChangeEventHandler(ByVal sender As Object, ByVal e As Q役職マスター２RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員番号件数RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員番号件数RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T役職マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T役職マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T等級マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T等級マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T車両マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T車両マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T通勤経路RowChangeEventHandler(ByVal sender As Object, ByVal e As T通勤経路RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T人事関連書類RowChangeEventHandler(ByVal sender As Object, ByVal e As T人事関連書類RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T家族個人情報マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T家族個人情報マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q家族個人情報マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As Q家族個人情報マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社内履歴一覧表RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社内履歴一覧表RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社内履歴最新データRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社内履歴最新データRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T部署マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T部署マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T研修マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T研修マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T賞罰マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T賞罰マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T資格免許マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T資格免許マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T資格免許明細マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T資格免許明細マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q資格免許明細一覧表RowChangeEventHandler(ByVal sender As Object, ByVal e As Q資格免許明細一覧表RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q資格免許明細一覧表作業途中RowChangeEventHandler(ByVal sender As Object, ByVal e As Q資格免許明細一覧表作業途中RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q研修履歴マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As Q研修履歴マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T社内履歴マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T社内履歴マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T研修履歴マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T研修履歴マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T賞罰履歴マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T賞罰履歴マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T健康診断履歴マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T健康診断履歴マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T覚え書きRowChangeEventHandler(ByVal sender As Object, ByVal e As T覚え書きRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T年次有給休暇RowChangeEventHandler(ByVal sender As Object, ByVal e As T年次有給休暇RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T車両履歴RowChangeEventHandler(ByVal sender As Object, ByVal e As T車両履歴RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q賞罰履歴マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As Q賞罰履歴マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q資格免許マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As Q資格免許マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q通勤経路RowChangeEventHandler(ByVal sender As Object, ByVal e As Q通勤経路RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q部署マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As Q部署マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q部署マスター２RowChangeEventHandler(ByVal sender As Object, ByVal e As Q部署マスター２RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q駅名RowChangeEventHandler(ByVal sender As Object, ByVal e As Q駅名RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q駅名検索RowChangeEventHandler(ByVal sender As Object, ByVal e As Q駅名検索RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q駅名コンボボックスRowChangeEventHandler(ByVal sender As Object, ByVal e As Q駅名コンボボックスRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q鉄道コンボボックスRowChangeEventHandler(ByVal sender As Object, ByVal e As Q鉄道コンボボックスRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q健康診断履歴RowChangeEventHandler(ByVal sender As Object, ByVal e As Q健康診断履歴RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年次有給休暇合計RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年次有給休暇合計RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q残業時間合計RowChangeEventHandler(ByVal sender As Object, ByVal e As Q残業時間合計RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q残業時間合計抽出RowChangeEventHandler(ByVal sender As Object, ByVal e As Q残業時間合計抽出RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q残業集計RowChangeEventHandler(ByVal sender As Object, ByVal e As Q残業集計RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T残業集計マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T残業集計マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q車両履歴２RowChangeEventHandler(ByVal sender As Object, ByVal e As Q車両履歴２RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q人事関連書類RowChangeEventHandler(ByVal sender As Object, ByVal e As Q人事関連書類RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T会社情報RowChangeEventHandler(ByVal sender As Object, ByVal e As T会社情報RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q手紙文件数RowChangeEventHandler(ByVal sender As Object, ByVal e As Q手紙文件数RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q手紙文最終RowChangeEventHandler(ByVal sender As Object, ByVal e As Q手紙文最終RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q給与情報件数RowChangeEventHandler(ByVal sender As Object, ByVal e As Q給与情報件数RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q給与情報最終RowChangeEventHandler(ByVal sender As Object, ByVal e As Q給与情報最終RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q家族個人情報マスター扶養有合計サブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q家族個人情報マスター扶養有合計サブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員給与情報マスター累積RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員給与情報マスター累積RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T社員給与マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T社員給与マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q人事考課年月日RowChangeEventHandler(ByVal sender As Object, ByVal e As Q人事考課年月日RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q人事考課件数RowChangeEventHandler(ByVal sender As Object, ByVal e As Q人事考課件数RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T人事考課RowChangeEventHandler(ByVal sender As Object, ByVal e As T人事考課RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q人事考課RowChangeEventHandler(ByVal sender As Object, ByVal e As Q人事考課RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q健康診断予定日管理表RowChangeEventHandler(ByVal sender As Object, ByVal e As Q健康診断予定日管理表RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q健康診断予定日管理表２RowChangeEventHandler(ByVal sender As Object, ByVal e As Q健康診断予定日管理表２RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q健康診断予定日管理表３RowChangeEventHandler(ByVal sender As Object, ByVal e As Q健康診断予定日管理表３RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q覚え書きRowChangeEventHandler(ByVal sender As Object, ByVal e As Q覚え書きRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q給与台帳月分RowChangeEventHandler(ByVal sender As Object, ByVal e As Q給与台帳月分RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q給与台帳年度RowChangeEventHandler(ByVal sender As Object, ByVal e As Q給与台帳年度RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q振込データRowChangeEventHandler(ByVal sender As Object, ByVal e As Q振込データRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q残業集計年月RowChangeEventHandler(ByVal sender As Object, ByVal e As Q残業集計年月RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員カードRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員カードRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年次有給休暇年月RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年次有給休暇年月RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年次有給休暇累積RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年次有給休暇累積RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q残業集計累積RowChangeEventHandler(ByVal sender As Object, ByVal e As Q残業集計累積RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年度自RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年度自RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年度至RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年度至RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub FiscalYearFrom2RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年度自２RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub FiscalYearRowChangeEventHandler(ByVal sender As Object, ByVal e As FiscalYearRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tセキュリティ起動時RowChangeEventHandler(ByVal sender As Object, ByVal e As Tセキュリティ起動時RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tセキュリティアクセス保護RowChangeEventHandler(ByVal sender As Object, ByVal e As Tセキュリティアクセス保護RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q家族個人情報マスターサブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q家族個人情報マスターサブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q資格免許明細マスターサブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q資格免許明細マスターサブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社内履歴マスターサブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社内履歴マスターサブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q研修履歴マスターサブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q研修履歴マスターサブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q賞罰履歴マスターサブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q賞罰履歴マスターサブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q通勤経路サブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q通勤経路サブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q健康診断履歴マスターサブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q健康診断履歴マスターサブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社内履歴最新サブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社内履歴最新サブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q覚え書きサブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q覚え書きサブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q人事考課サブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q人事考課サブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q人事関連書類サブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q人事関連書類サブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q残業集計マスターサブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q残業集計マスターサブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年次有給休暇サブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q年次有給休暇サブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q車両履歴サブRowChangeEventHandler(ByVal sender As Object, ByVal e As Q車両履歴サブRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q駅名抽出RowChangeEventHandler(ByVal sender As Object, ByVal e As Q駅名抽出RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員マスターメインRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターメインRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub EmployeeMasterRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターメイン２RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員マスターメイン３RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターメイン３RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub EmployeeMaster4RowChangeEventHandler(ByVal sender As Object, ByVal e As EmployeeMaster4RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub EmployeeMaster5RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターメイン５RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員マスターメイン６RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターメイン６RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員マスターメイン７RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターメイン７RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員マスターメイン８RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターメイン８RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub EmployeeMasterRowChangeEventHandler2(ByVal sender As Object, ByVal e As Q社員マスターメイン９RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員マスターメイン１０RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターメイン１０RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub EmployeeMasterMainRowChangeEventHandler(ByVal sender As Object, ByVal e As EmployeeMasterMainRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub EmployeeMasterSubRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターメイン１２RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員マスターメイン１３RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターメイン１３RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T駅名RowChangeEventHandler(ByVal sender As Object, ByVal e As T駅名RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T鉄道RowChangeEventHandler(ByVal sender As Object, ByVal e As T鉄道RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub GINKOURowChangeEventHandler(ByVal sender As Object, ByVal e As GINKOURowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub SITENRowChangeEventHandler(ByVal sender As Object, ByVal e As SITENRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub GINKOUクエリRowChangeEventHandler(ByVal sender As Object, ByVal e As GINKOUクエリRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q銀行支店RowChangeEventHandler(ByVal sender As Object, ByVal e As Q銀行支店RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub SITENクエリRowChangeEventHandler(ByVal sender As Object, ByVal e As SITENクエリRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q支店抽出RowChangeEventHandler(ByVal sender As Object, ByVal e As Q支店抽出RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T人事考課セキュリティ２RowChangeEventHandler(ByVal sender As Object, ByVal e As T人事考課セキュリティ２RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員マスターコンボRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターコンボRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T社員マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T社員マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年次有給休暇集計RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年次有給休暇集計RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年次有給休暇RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年次有給休暇RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年次有給休暇合計抽出RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年次有給休暇合計抽出RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年次有給休暇次年度繰越RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年次有給休暇次年度繰越RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q年次有給休暇次年度繰越抽出RowChangeEventHandler(ByVal sender As Object, ByVal e As Q年次有給休暇次年度繰越抽出RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T社員給与情報マスターRowChangeEventHandler(ByVal sender As Object, ByVal e As T社員給与情報マスターRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T社員給与情報マスター累積RowChangeEventHandler(ByVal sender As Object, ByVal e As T社員給与情報マスター累積RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員給与情報マスター合計RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員給与情報マスター合計RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員給与情報マスター合計抽出RowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員給与情報マスター合計抽出RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q社員給与情報マスタークエリRowChangeEventHandler(ByVal sender As Object, ByVal e As Q社員給与情報マスタークエリRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q給与一覧表RowChangeEventHandler(ByVal sender As Object, ByVal e As Q給与一覧表RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Q給与台帳RowChangeEventHandler(ByVal sender As Object, ByVal e As Q給与台帳RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Tその他コンボRowChangeEventHandler(ByVal sender As Object, ByVal e As Tその他コンボRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T大学名RowChangeEventHandler(ByVal sender As Object, ByVal e As T大学名RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub T抽出RowChangeEventHandler(ByVal sender As Object, ByVal e As T抽出RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub _Q人事考課_個人別_RowChangeEventHandler(ByVal sender As Object, ByVal e As _Q人事考課_個人別_RowChangeEvent)
+    
 End Class

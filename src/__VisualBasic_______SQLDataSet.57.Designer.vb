@@ -433,6 +433,82 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
             Me.columnSSMSパス = MyBase.Columns("SSMSパス")
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.column会社名 = New Global.System.Data.DataColumn("会社名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column会社名)
+            Me.column郵便番号 = New Global.System.Data.DataColumn("郵便番号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column郵便番号)
+            Me.column住所１ = New Global.System.Data.DataColumn("住所１", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column住所１)
+            Me.column住所２ = New Global.System.Data.DataColumn("住所２", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column住所２)
+            Me.column代表電話番号 = New Global.System.Data.DataColumn("代表電話番号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column代表電話番号)
+            Me.columnファックス番号 = New Global.System.Data.DataColumn("ファックス番号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnファックス番号)
+            Me.column会社ロゴ = New Global.System.Data.DataColumn("会社ロゴ", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column会社ロゴ)
+            Me.column代表者役職 = New Global.System.Data.DataColumn("代表者役職", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column代表者役職)
+            Me.column代表者氏名 = New Global.System.Data.DataColumn("代表者氏名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column代表者氏名)
+            Me.columnメールアドレス = New Global.System.Data.DataColumn("メールアドレス", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnメールアドレス)
+            Me.columnメール署名 = New Global.System.Data.DataColumn("メール署名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnメール署名)
+            Me.column銀行名 = New Global.System.Data.DataColumn("銀行名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column銀行名)
+            Me.column支店名 = New Global.System.Data.DataColumn("支店名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column支店名)
+            Me.column口座種別 = New Global.System.Data.DataColumn("口座種別", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column口座種別)
+            Me.column口座名義 = New Global.System.Data.DataColumn("口座名義", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column口座名義)
+            Me.column口座番号 = New Global.System.Data.DataColumn("口座番号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column口座番号)
+            Me.column口座名義フリガナ = New Global.System.Data.DataColumn("口座名義フリガナ", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column口座名義フリガナ)
+            Me.columnブラウザ1コード = New Global.System.Data.DataColumn("ブラウザ1コード", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnブラウザ1コード)
+            Me.columnブラウザ2コード = New Global.System.Data.DataColumn("ブラウザ2コード", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnブラウザ2コード)
+            Me.column画像フォルダパス１ = New Global.System.Data.DataColumn("画像フォルダパス１", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column画像フォルダパス１)
+            Me.column画像フォルダパス２ = New Global.System.Data.DataColumn("画像フォルダパス２", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column画像フォルダパス２)
+            Me.column画像フォルダパス３ = New Global.System.Data.DataColumn("画像フォルダパス３", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column画像フォルダパス３)
+            Me.column画像フォルダパス４ = New Global.System.Data.DataColumn("画像フォルダパス４", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column画像フォルダパス４)
+            Me.column画像フォルダパス５ = New Global.System.Data.DataColumn("画像フォルダパス５", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column画像フォルダパス５)
+            Me.columnPDFフォルダパス = New Global.System.Data.DataColumn("PDFフォルダパス", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPDFフォルダパス)
+            Me.column接続文字列 = New Global.System.Data.DataColumn("接続文字列", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column接続文字列)
+            Me.column全面表示 = New Global.System.Data.DataColumn("全面表示", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column全面表示)
+            Me.columnプロダクトキー = New Global.System.Data.DataColumn("プロダクトキー", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnプロダクトキー)
+            Me.columnSSMSパス = New Global.System.Data.DataColumn("SSMSパス", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSSMSパス)
+            Me.column会社名.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New T会社情報Row(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(T会社情報Row)
+        End Function
+        
     End Class
     
 End Class

@@ -545,7 +545,7 @@ Partial Public Class __VisualBasic人事システム_SQLDataSet
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub AddQ社員マスターメイン６Row(ByVal row As Q社員マスターメイン６Row)
+        Public Overloads Sub AddQ社員マスターメイン６Row(ByVal row As Q社員マスターメイン６Row)
             Me.Rows.Add(row)
         End Sub
         
