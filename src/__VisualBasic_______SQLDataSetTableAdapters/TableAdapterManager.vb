@@ -790,14 +790,30 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
         End Property
         
         '''<summary>
+        '''Remove inserted rows that become updated rows after calling TableAdapter.Update(inserted rows) first
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Function GetRealUpdatedRows(ByVal updatedRows() As Global.System.Data.DataRow, ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Global.System.Data.DataRow()
+            Dim realUpdatedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            For Each row As Global.System.Data.DataRow In updatedRows
+                If (allAddedRows.Contains(row) = false) Then
+                    realUpdatedRows.Add(row)
+                End If
+            Next
+            Return realUpdatedRows.ToArray
+        End Function
+        
+        '''<summary>
         '''Update rows in top-down order.
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Private Function UpdateUpdatedRows(ByVal dataSet As __VisualBasic人事システム_SQLDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+        Private Function UpdateUpdatedRows(ByVal dataSet As __VisualBasic人事システム_SQLDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow), ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
             If (Not (Me._gINKOUTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.GINKOU.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._gINKOUTableAdapter.Update(updatedRows))
@@ -806,6 +822,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._sITENTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.SITEN.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._sITENTableAdapter.Update(updatedRows))
@@ -814,6 +831,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._tその他コンボTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.Tその他コンボ.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._tその他コンボTableAdapter.Update(updatedRows))
@@ -822,6 +840,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._tセキュリティアクセス保護TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.Tセキュリティアクセス保護.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._tセキュリティアクセス保護TableAdapter.Update(updatedRows))
@@ -830,6 +849,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._tセキュリティ起動時TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.Tセキュリティ起動時.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._tセキュリティ起動時TableAdapter.Update(updatedRows))
@@ -838,6 +858,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._tテーブル名TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.Tテーブル名.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._tテーブル名TableAdapter.Update(updatedRows))
@@ -846,6 +867,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t人事考課セキュリティTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T人事考課セキュリティ.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t人事考課セキュリティTableAdapter.Update(updatedRows))
@@ -854,6 +876,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t人事考課セキュリティ２TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T人事考課セキュリティ２.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t人事考課セキュリティ２TableAdapter.Update(updatedRows))
@@ -862,6 +885,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t人事関連書類TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T人事関連書類.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t人事関連書類TableAdapter.Update(updatedRows))
@@ -870,6 +894,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t会社情報TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T会社情報.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t会社情報TableAdapter.Update(updatedRows))
@@ -878,6 +903,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t大学名TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T大学名.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t大学名TableAdapter.Update(updatedRows))
@@ -886,6 +912,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t年月TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T年月.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t年月TableAdapter.Update(updatedRows))
@@ -894,6 +921,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t役職マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T役職マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t役職マスターTableAdapter.Update(updatedRows))
@@ -902,6 +930,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t手紙文TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T手紙文.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t手紙文TableAdapter.Update(updatedRows))
@@ -910,6 +939,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t抽出TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T抽出.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t抽出TableAdapter.Update(updatedRows))
@@ -918,6 +948,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t最終学歴マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T最終学歴マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t最終学歴マスターTableAdapter.Update(updatedRows))
@@ -926,6 +957,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t期日制限TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T期日制限.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t期日制限TableAdapter.Update(updatedRows))
@@ -934,6 +966,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t研修マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T研修マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t研修マスターTableAdapter.Update(updatedRows))
@@ -942,6 +975,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t社員マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T社員マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t社員マスターTableAdapter.Update(updatedRows))
@@ -950,6 +984,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t人事考課TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T人事考課.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t人事考課TableAdapter.Update(updatedRows))
@@ -958,6 +993,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t健康診断履歴マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T健康診断履歴マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t健康診断履歴マスターTableAdapter.Update(updatedRows))
@@ -966,6 +1002,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t家族個人情報マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T家族個人情報マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t家族個人情報マスターTableAdapter.Update(updatedRows))
@@ -974,6 +1011,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t年次有給休暇TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T年次有給休暇.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t年次有給休暇TableAdapter.Update(updatedRows))
@@ -982,6 +1020,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t残業集計マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T残業集計マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t残業集計マスターTableAdapter.Update(updatedRows))
@@ -990,6 +1029,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t研修履歴マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T研修履歴マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t研修履歴マスターTableAdapter.Update(updatedRows))
@@ -998,6 +1038,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t社員給与マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T社員給与マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t社員給与マスターTableAdapter.Update(updatedRows))
@@ -1006,6 +1047,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t社員給与情報マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T社員給与情報マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t社員給与情報マスターTableAdapter.Update(updatedRows))
@@ -1014,6 +1056,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t社員給与情報マスター累積TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T社員給与情報マスター累積.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t社員給与情報マスター累積TableAdapter.Update(updatedRows))
@@ -1022,6 +1065,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t等級マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T等級マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t等級マスターTableAdapter.Update(updatedRows))
@@ -1030,6 +1074,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t覚え書きTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T覚え書き.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t覚え書きTableAdapter.Update(updatedRows))
@@ -1038,6 +1083,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t覚え書き項目TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T覚え書き項目.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t覚え書き項目TableAdapter.Update(updatedRows))
@@ -1046,6 +1092,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t資格免許マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T資格免許マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t資格免許マスターTableAdapter.Update(updatedRows))
@@ -1054,6 +1101,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t資格免許明細マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T資格免許明細マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t資格免許明細マスターTableAdapter.Update(updatedRows))
@@ -1062,6 +1110,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t賞罰マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T賞罰マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t賞罰マスターTableAdapter.Update(updatedRows))
@@ -1070,6 +1119,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t賞罰履歴マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T賞罰履歴マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t賞罰履歴マスターTableAdapter.Update(updatedRows))
@@ -1078,6 +1128,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t車両マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T車両マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t車両マスターTableAdapter.Update(updatedRows))
@@ -1086,6 +1137,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t車両履歴TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T車両履歴.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t車両履歴TableAdapter.Update(updatedRows))
@@ -1094,6 +1146,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t通信文TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T通信文.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t通信文TableAdapter.Update(updatedRows))
@@ -1102,6 +1155,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t通勤経路TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T通勤経路.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t通勤経路TableAdapter.Update(updatedRows))
@@ -1110,6 +1164,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t部署マスターTableAdapter1) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T部署マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t部署マスターTableAdapter1.Update(updatedRows))
@@ -1118,6 +1173,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t社内履歴マスターTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T社内履歴マスター.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t社内履歴マスターTableAdapter.Update(updatedRows))
@@ -1126,6 +1182,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t鉄道TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T鉄道.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t鉄道TableAdapter.Update(updatedRows))
@@ -1134,6 +1191,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             End If
             If (Not (Me._t駅名TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T駅名.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t駅名TableAdapter.Update(updatedRows))
@@ -2281,11 +2339,11 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
                 '---- Perform updates -----------
                 '
                 If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
-                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows))
+                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows, allAddedRows))
                     result = (result + Me.UpdateInsertedRows(dataSet, allAddedRows))
                 Else
                     result = (result + Me.UpdateInsertedRows(dataSet, allAddedRows))
-                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows))
+                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows, allAddedRows))
                 End If
                 result = (result + Me.UpdateDeletedRows(dataSet, allChangedRows))
                 '
