@@ -158,11 +158,10 @@ Friend Class Engine
         Try
             Using cmd = conn.CreateCommand()
                 cmd.CommandText = sql
-                For Each p In params
-                    If Text.RegularExpressions.Regex.IsMatch(sql, Text.RegularExpressions.Regex.Escape(p.Key) & "(?![\w])",
-                                                             Text.RegularExpressions.RegexOptions.IgnoreCase) Then
-                        cmd.Parameters.Add(New SqliteParameter(p.Key, ToSqlite(p.Value)))
-                    End If
+                Dim code = Text.RegularExpressions.Regex.Replace(sql, "'(?:[^']|'')*'", "''")
+                For Each name As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(code, "(?<![@\w])@\w+")
+                    If Not params.ContainsKey(name.Value) Then Throw New StandInError(137, "Must declare the scalar variable """ & name.Value & """.", 15)
+                    If Not cmd.Parameters.Contains(name.Value) Then cmd.Parameters.Add(New SqliteParameter(name.Value, ToSqlite(params(name.Value))))
                 Next
                 If first = "SELECT" OrElse first = "WITH" Then
                     result.CurCmd = &HC1
@@ -192,12 +191,15 @@ Friend Class Engine
     ' SQL Server's error numbers for the SQLite errors that the program can meet.
     Private Shared Function ToSqlError(ex As SqliteException) As StandInError
         Dim msg = ex.Message.Replace(vbCr, " ").Replace(vbLf, " ")
+        Dim failed = Text.RegularExpressions.Regex.Match(msg, "failed: (\w+)\.(\w+)")
         If msg.Contains("UNIQUE constraint failed") Then
-            Return New StandInError(2627, "Violation of PRIMARY KEY constraint. Cannot insert duplicate key. (" & msg & ")", 14)
+            Return New StandInError(2627, "Violation of PRIMARY KEY constraint 'PK_" & failed.Groups(1).Value &
+                "'. Cannot insert duplicate key in object 'dbo." & failed.Groups(1).Value & "'.", 14)
         ElseIf msg.Contains("FOREIGN KEY constraint failed") Then
-            Return New StandInError(547, "The statement conflicted with a FOREIGN KEY constraint. (" & msg & ")")
+            Return New StandInError(547, "The statement conflicted with a FOREIGN KEY constraint.")
         ElseIf msg.Contains("NOT NULL constraint failed") Then
-            Return New StandInError(515, "Cannot insert the value NULL into a column that does not allow nulls. (" & msg & ")")
+            Return New StandInError(515, "Cannot insert the value NULL into column '" & failed.Groups(2).Value &
+                "', table '人事システム.dbo." & failed.Groups(1).Value & "'; column does not allow nulls.")
         ElseIf msg.Contains("no such table") Then
             Return New StandInError(208, "Invalid object name. (" & msg & ")")
         ElseIf msg.Contains("no such column") Then
