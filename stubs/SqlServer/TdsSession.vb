@@ -22,23 +22,28 @@ Friend Class TdsSession
                 Dim type As Byte
                 Dim message = ReadMessage(type)
                 If message Is Nothing Then Exit Do
-                Select Case type
-                    Case &H12
-                        PreLogin()
-                    Case &H10
-                        Login()
-                    Case &H1
-                        Batch(message)
-                    Case &H3
-                        Rpc(message)
-                    Case &HE
-                        TransactionManager(message)
-                    Case &H6
-                        Done(&HFD, &H20, 0, -1)
-                    Case Else
-                        [Error](New StandInError(50000, "TDS message type " & type & " is not supported."))
-                        Done(&HFD, &H2, 0, -1)
-                End Select
+                Try
+                    Select Case type
+                        Case &H12
+                            PreLogin()
+                        Case &H10
+                            Login()
+                        Case &H1
+                            Batch(message)
+                        Case &H3
+                            Rpc(message)
+                        Case &HE
+                            TransactionManager(message)
+                        Case &H6
+                            Done(&HFD, &H20, 0, -1)
+                        Case Else
+                            Throw New StandInError(50000, "TDS message type " & type & " is not supported.")
+                    End Select
+                Catch ex As StandInError
+                    output.SetLength(0)
+                    [Error](ex)
+                    Done(&HFD, &H2, 0, -1)
+                End Try
                 Send()
             Loop
         Catch ex As IOException
