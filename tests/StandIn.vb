@@ -1,6 +1,7 @@
 ' Test helper for the SQL Server stand-in (stubs/SqlServer): Start gives the calling test its own stand-in on a free
-' port over a fresh database (a copy of one made from database/schema.sql) and points the program's connection
-' setting at it; Query and Execute run SQL against it through SqlClient, to set up rows and read the database back.
+' port over a fresh database (a copy of one made from database/schema.sql, kept in the tests' output folder) and points
+' the program's connection setting at it; Query and Execute run SQL against it through SqlClient, to set up rows and
+' read the database back.
 Friend Module StandIn
 
     Private ReadOnly gate As New Object()
@@ -13,11 +14,11 @@ Friend Module StandIn
 
     Friend Sub Start()
         SyncLock gate
-            Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "jinji-standin-" & Diagnostics.Process.GetCurrentProcess().Id)
+            Dim folder = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "standin")
             If template Is Nothing Then
+                If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
                 IO.Directory.CreateDirectory(folder)
                 template = IO.Path.Combine(folder, "schema.db")
-                If IO.File.Exists(template) Then IO.File.Delete(template)
                 SqlServerStandIn.Server.CreateDatabase(template, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
             End If
             If server IsNot Nothing Then
