@@ -328,6 +328,7 @@ Partial Public Class 社員給与情報マスター
     ''' Writes what the entry boxes show into the current record. Mono's EndEdit does not pull the
     ''' bound controls' values as .NET's does, and Validate is a no-op there. A value that does not
     ''' parse (an amount shown as "1,234" or as an empty box) leaves the record's value as it was.
+    ''' Each box then shows the record's value again, unformatted, for 社員データ読込 to format.
     ''' </summary>
     Private Sub 入力反映()
         For Each 結合 As Binding In T社員給与情報マスターBindingSource.CurrencyManager.Bindings
@@ -335,6 +336,7 @@ Partial Public Class 社員給与情報マスター
                 結合.WriteValue()
             Catch ex As Exception
             End Try
+            結合.ReadValue()
         Next
     End Sub
 
@@ -415,7 +417,6 @@ Partial Public Class 社員給与情報マスター
 
         Me.Cursor = Cursors.WaitCursor
 
-        入力反映()
         T社員給与情報マスターBindingSource.EndEdit()
         Dim 給与 As DataRow = CType(T社員給与情報マスターBindingSource.Current, DataRowView).Row
         Dim 台帳 As DataTable = Me.__VisualBasic人事システム_SQLDataSet.T社員給与情報マスター累積
