@@ -36,6 +36,21 @@ Public Class AdapterTests
         Assert.Equal(1, Count("役職手当"))
     End Sub
 
+    ' T車両履歴's delete matches its row by every original value, 返却日 among them: a row with a 返却日 is deleted.
+    <Fact>
+    Public Sub T車両履歴DeleteRemovesARowWithA返却日()
+        StandIn.Start()
+        StandIn.Execute("INSERT INTO dbo.T社員マスター (社員番号, 氏名) VALUES (@p0, @p1)", "000001", "山田太郎")
+        StandIn.Execute("INSERT INTO dbo.T車両履歴 (社員番号, 貸出日, 返却日) VALUES (@p0, @p1, @p2)", "000001", #4/1/2026#, #4/30/2026#)
+        Dim ds As New VisualBasic人事システム.__VisualBasic人事システム_SQLDataSet()
+        Dim adapter As New VisualBasic人事システム.__VisualBasic人事システム_SQLDataSetTableAdapters.T車両履歴TableAdapter()
+        adapter.Fill(ds.T車両履歴)
+
+        ds.T車両履歴(0).Delete()
+        Assert.Equal(1, adapter.Update(ds.T車両履歴))
+        Assert.Equal(0, StandIn.Query("SELECT * FROM dbo.T車両履歴").Rows.Count)
+    End Sub
+
     Private Shared Sub AddRow(ds As VisualBasic人事システム.__VisualBasic人事システム_SQLDataSet, 手当１ As String)
         Dim row = ds.T社員給与マスター.NewT社員給与マスターRow()
         row("手当１") = 手当１

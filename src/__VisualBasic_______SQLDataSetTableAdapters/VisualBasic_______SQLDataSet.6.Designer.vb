@@ -138,7 +138,7 @@ Namespace __VisualBasic人事システム_SQLDataSetTableAdapters
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T車両履歴] WHERE (([明細コード] = @Original_明細コード) AND ([社員番"& _ 
                 "号] = @Original_社員番号) AND ((@IsNull_貸出日 = 1 AND [貸出日] IS NULL) OR ([貸出日] ="& _ 
-                " @Original_貸出日)) AND ((@IsNull_返却日 = 1 AND [返却日] IS NULL) OR ([返却日] = @Org"& _ 
+                " @Original_貸出日)) AND ((@IsNull_返却日 = 1 AND [返却日] IS NULL) OR ([返却日] = @Orig"& _ 
                 "inal_返却日)) AND ((@IsNull_車両コード = 1 AND [車両コード] IS NULL) OR ([車両コード]"& _ 
                 " = @Original_車両コード)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
