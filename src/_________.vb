@@ -18,7 +18,7 @@ Public Class 人事考課パスワード
         ' 入力パスワードが一致した場合
         If パスワードTextBox.Text = パスワード照合 Then
             Close() ' Form'人事考課パスワード'を閉じる
-            人事考課.Show() ' Form'人事考課'へ
+            人事考課入力.Show() ' Form'人事考課入力'へ
         Else
             If MsgBox("パスワードが間違いです、再度入力してください。", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical) = MsgBoxResult.Yes Then
                 パスワードTextBox.Select()  ' パスワードTEXTBOXにフォーカスをセット
