@@ -129,6 +129,7 @@ Partial Class 鉄道情報
         '
         'T鉄道DataGridView
         '
+        Me.T鉄道DataGridView.AllowUserToAddRows = False
         Me.T鉄道DataGridView.AutoGenerateColumns = False
         Me.T鉄道DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T鉄道DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.鉄道コードDataGridViewTextBoxColumn, Me.鉄道名DataGridViewTextBoxColumn, Me.フリガナDataGridViewTextBoxColumn})
@@ -179,6 +180,7 @@ Partial Class 鉄道情報
         Me.T鉄道BindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.T鉄道BindingNavigator.BindingSource = Me.T鉄道BindingSource
         Me.T鉄道BindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.T鉄道BindingNavigator.CountItemFormat = "/ {0}"
         Me.T鉄道BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.T鉄道BindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.T鉄道BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

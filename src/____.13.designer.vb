@@ -138,6 +138,7 @@ Partial Class 銀行編集
         '
         'GINKOUDataGridView
         '
+        Me.GINKOUDataGridView.AllowUserToAddRows = False
         Me.GINKOUDataGridView.AutoGenerateColumns = False
         Me.GINKOUDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.GINKOUDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.銀行コードDataGridViewTextBoxColumn, Me.銀行名DataGridViewTextBoxColumn, Me.銀行名カナDataGridViewTextBoxColumn})
@@ -188,6 +189,7 @@ Partial Class 銀行編集
         Me.GINKOUBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.GINKOUBindingNavigator.BindingSource = Me.GINKOUBindingSource
         Me.GINKOUBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.GINKOUBindingNavigator.CountItemFormat = "/ {0}"
         Me.GINKOUBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.GINKOUBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GINKOUBindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

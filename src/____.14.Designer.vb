@@ -89,6 +89,7 @@ Partial Class 駅名情報
         '
         'T駅名DataGridView
         '
+        Me.T駅名DataGridView.AllowUserToAddRows = False
         Me.T駅名DataGridView.AutoGenerateColumns = False
         Me.T駅名DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T駅名DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.鉄道コードDataGridViewTextBoxColumn, Me.駅コードDataGridViewTextBoxColumn, Me.駅名DataGridViewTextBoxColumn, Me.フリガナDataGridViewTextBoxColumn})
@@ -188,6 +189,7 @@ Partial Class 駅名情報
         Me.T駅名BindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.T駅名BindingNavigator.BindingSource = Me.T駅名BindingSource
         Me.T駅名BindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.T駅名BindingNavigator.CountItemFormat = "/ {0}"
         Me.T駅名BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.T駅名BindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.T駅名BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

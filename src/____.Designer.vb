@@ -139,6 +139,7 @@ Partial Class 支店編集
         '
         'SITENDataGridView
         '
+        Me.SITENDataGridView.AllowUserToAddRows = False
         Me.SITENDataGridView.AutoGenerateColumns = False
         Me.SITENDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SITENDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.銀行コードDataGridViewTextBoxColumn, Me.支店コードDataGridViewTextBoxColumn, Me.支店名DataGridViewTextBoxColumn, Me.支店名カナDataGridViewTextBoxColumn})
@@ -197,6 +198,7 @@ Partial Class 支店編集
         Me.SITENBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.SITENBindingNavigator.BindingSource = Me.SITENBindingSource
         Me.SITENBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.SITENBindingNavigator.CountItemFormat = "/ {0}"
         Me.SITENBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.SITENBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.SITENBindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

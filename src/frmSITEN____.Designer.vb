@@ -93,6 +93,7 @@ Partial Class 銀行支店一覧
         BindingNavigator.AddNewItem = Nothing
         BindingNavigator.BindingSource = SITENクエリBindingSource
         BindingNavigator.CountItem = BindingNavigatorCountItem
+        BindingNavigator.CountItemFormat = "/ {0}"
         BindingNavigator.DeleteItem = Nothing
         BindingNavigator.Dock = DockStyle.Bottom
         BindingNavigator.ImageScalingSize = New Size(20, 20)
