@@ -1,8 +1,9 @@
 ' Test helper: lets a test go through the program's modal windows. MessageBoxes answers the message boxes that
 ' MsgBox/MessageBox show (Mono's modal MessageBoxForm) from a timer on the test's own thread, in the order given, and
-' keeps their texts; WhenShown runs the test's steps on a form once it is up (for one opened with ShowDialog); Click
-' raises a control's Click, or a LinkLabel's LinkClicked, as the mouse would; EnterRow clicks the cells of a grid's
-' last bound row (where the navigator's add puts the new row) and types values into them, from the first column on.
+' keeps their texts; WhileShown opens a modal form (open: the click that opens it) and runs the test's steps on it
+' once it is up, a failing step closing it and failing the test; Click raises a control's Click, or a LinkLabel's
+' LinkClicked, as the mouse would; EnterRow clicks the cells of a grid's last bound row (where the navigator's add
+' puts the new row) and types values into them, from the first column on.
 Friend Class MessageBoxes
     Implements IDisposable
 
@@ -35,19 +36,25 @@ End Class
 
 Friend Module Dialogs
 
-    Friend Sub WhenShown(Of T As Form)(steps As Action(Of T))
+    Friend Sub WhileShown(Of T As Form)(open As Action, steps As Action(Of T))
+        Dim failure As Exception = Nothing
         Dim ticker As New Timer() With {.Interval = 50}
         AddHandler ticker.Tick,
             Sub()
-                For Each form As Form In Application.OpenForms
-                    If TypeOf form Is T AndAlso form.Visible Then
-                        ticker.Dispose()
-                        steps(DirectCast(form, T))
-                        Return
-                    End If
-                Next
+                Dim form = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If form Is Nothing Then Return
+                ticker.Stop()
+                Try
+                    steps(form)
+                Catch ex As Exception
+                    failure = ex
+                    form.Close()
+                End Try
             End Sub
         ticker.Start()
+        open()
+        ticker.Dispose()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
     Friend Sub Click(control As Control)
