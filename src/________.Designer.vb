@@ -975,7 +975,7 @@ Partial Class 社員給与マスター
         '
         '手当１TextBox
         '
-        Me.手当１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１", True))
+        Me.手当１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１TextBox.Location = New System.Drawing.Point(99, 22)
         Me.手当１TextBox.Name = "手当１TextBox"
@@ -984,7 +984,7 @@ Partial Class 社員給与マスター
         '
         '手当２TextBox
         '
-        Me.手当２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当２", True))
+        Me.手当２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当２", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当２TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当２TextBox.Location = New System.Drawing.Point(99, 50)
         Me.手当２TextBox.Name = "手当２TextBox"
@@ -993,7 +993,7 @@ Partial Class 社員給与マスター
         '
         '手当３TextBox
         '
-        Me.手当３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当３", True))
+        Me.手当３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当３", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当３TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当３TextBox.Location = New System.Drawing.Point(99, 78)
         Me.手当３TextBox.Name = "手当３TextBox"
@@ -1002,7 +1002,7 @@ Partial Class 社員給与マスター
         '
         '手当４TextBox
         '
-        Me.手当４TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当４", True))
+        Me.手当４TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当４", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当４TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当４TextBox.Location = New System.Drawing.Point(99, 106)
         Me.手当４TextBox.Name = "手当４TextBox"
@@ -1011,7 +1011,7 @@ Partial Class 社員給与マスター
         '
         '手当５TextBox
         '
-        Me.手当５TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当５", True))
+        Me.手当５TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当５", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当５TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当５TextBox.Location = New System.Drawing.Point(99, 134)
         Me.手当５TextBox.Name = "手当５TextBox"
@@ -1020,7 +1020,7 @@ Partial Class 社員給与マスター
         '
         '手当６TextBox
         '
-        Me.手当６TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当６", True))
+        Me.手当６TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当６", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当６TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当６TextBox.Location = New System.Drawing.Point(99, 162)
         Me.手当６TextBox.Name = "手当６TextBox"
@@ -1029,7 +1029,7 @@ Partial Class 社員給与マスター
         '
         '手当７TextBox
         '
-        Me.手当７TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当７", True))
+        Me.手当７TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当７", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当７TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当７TextBox.Location = New System.Drawing.Point(99, 190)
         Me.手当７TextBox.Name = "手当７TextBox"
@@ -1038,7 +1038,7 @@ Partial Class 社員給与マスター
         '
         '手当８TextBox
         '
-        Me.手当８TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当８", True))
+        Me.手当８TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当８", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当８TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当８TextBox.Location = New System.Drawing.Point(99, 218)
         Me.手当８TextBox.Name = "手当８TextBox"
@@ -1047,7 +1047,7 @@ Partial Class 社員給与マスター
         '
         '手当９TextBox
         '
-        Me.手当９TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当９", True))
+        Me.手当９TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当９", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当９TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当９TextBox.Location = New System.Drawing.Point(99, 246)
         Me.手当９TextBox.Name = "手当９TextBox"
@@ -1056,7 +1056,7 @@ Partial Class 社員給与マスター
         '
         '手当１０TextBox
         '
-        Me.手当１０TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１０", True))
+        Me.手当１０TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１０", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１０TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１０TextBox.Location = New System.Drawing.Point(99, 274)
         Me.手当１０TextBox.Name = "手当１０TextBox"
@@ -1065,7 +1065,7 @@ Partial Class 社員給与マスター
         '
         '手当１１TextBox
         '
-        Me.手当１１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１１", True))
+        Me.手当１１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１１", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１１TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１１TextBox.Location = New System.Drawing.Point(99, 302)
         Me.手当１１TextBox.Name = "手当１１TextBox"
@@ -1074,7 +1074,7 @@ Partial Class 社員給与マスター
         '
         '手当１２TextBox
         '
-        Me.手当１２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１２", True))
+        Me.手当１２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１２", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１２TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１２TextBox.Location = New System.Drawing.Point(99, 330)
         Me.手当１２TextBox.Name = "手当１２TextBox"
@@ -1083,7 +1083,7 @@ Partial Class 社員給与マスター
         '
         '手当１３TextBox
         '
-        Me.手当１３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１３", True))
+        Me.手当１３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１３", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１３TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１３TextBox.Location = New System.Drawing.Point(99, 358)
         Me.手当１３TextBox.Name = "手当１３TextBox"
@@ -1092,7 +1092,7 @@ Partial Class 社員給与マスター
         '
         '手当１４TextBox
         '
-        Me.手当１４TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１４", True))
+        Me.手当１４TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１４", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１４TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１４TextBox.Location = New System.Drawing.Point(99, 386)
         Me.手当１４TextBox.Name = "手当１４TextBox"
@@ -1101,7 +1101,7 @@ Partial Class 社員給与マスター
         '
         '手当１５TextBox
         '
-        Me.手当１５TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１５", True))
+        Me.手当１５TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１５", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１５TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１５TextBox.Location = New System.Drawing.Point(99, 414)
         Me.手当１５TextBox.Name = "手当１５TextBox"
@@ -1110,7 +1110,7 @@ Partial Class 社員給与マスター
         '
         '手当１６TextBox
         '
-        Me.手当１６TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１６", True))
+        Me.手当１６TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１６", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１６TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１６TextBox.Location = New System.Drawing.Point(99, 442)
         Me.手当１６TextBox.Name = "手当１６TextBox"
@@ -1119,7 +1119,7 @@ Partial Class 社員給与マスター
         '
         '手当１７TextBox
         '
-        Me.手当１７TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１７", True))
+        Me.手当１７TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１７", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１７TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１７TextBox.Location = New System.Drawing.Point(99, 470)
         Me.手当１７TextBox.Name = "手当１７TextBox"
@@ -1128,7 +1128,7 @@ Partial Class 社員給与マスター
         '
         '手当１８TextBox
         '
-        Me.手当１８TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１８", True))
+        Me.手当１８TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１８", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１８TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１８TextBox.Location = New System.Drawing.Point(99, 498)
         Me.手当１８TextBox.Name = "手当１８TextBox"
@@ -1137,7 +1137,7 @@ Partial Class 社員給与マスター
         '
         '手当１９TextBox
         '
-        Me.手当１９TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１９", True))
+        Me.手当１９TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当１９", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当１９TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当１９TextBox.Location = New System.Drawing.Point(99, 526)
         Me.手当１９TextBox.Name = "手当１９TextBox"
@@ -1146,7 +1146,7 @@ Partial Class 社員給与マスター
         '
         '手当２０TextBox
         '
-        Me.手当２０TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当２０", True))
+        Me.手当２０TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "手当２０", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.手当２０TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.手当２０TextBox.Location = New System.Drawing.Point(99, 554)
         Me.手当２０TextBox.Name = "手当２０TextBox"
@@ -1156,7 +1156,7 @@ Partial Class 社員給与マスター
         '
         '控除１TextBox
         '
-        Me.控除１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１", True))
+        Me.控除１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１TextBox.Location = New System.Drawing.Point(352, 22)
         Me.控除１TextBox.Name = "控除１TextBox"
@@ -1165,7 +1165,7 @@ Partial Class 社員給与マスター
         '
         '控除２TextBox
         '
-        Me.控除２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除２", True))
+        Me.控除２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除２", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除２TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除２TextBox.Location = New System.Drawing.Point(352, 50)
         Me.控除２TextBox.Name = "控除２TextBox"
@@ -1174,7 +1174,7 @@ Partial Class 社員給与マスター
         '
         '控除３TextBox
         '
-        Me.控除３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除３", True))
+        Me.控除３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除３", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除３TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除３TextBox.Location = New System.Drawing.Point(352, 78)
         Me.控除３TextBox.Name = "控除３TextBox"
@@ -1183,7 +1183,7 @@ Partial Class 社員給与マスター
         '
         '控除４TextBox
         '
-        Me.控除４TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除４", True))
+        Me.控除４TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除４", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除４TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除４TextBox.Location = New System.Drawing.Point(352, 106)
         Me.控除４TextBox.Name = "控除４TextBox"
@@ -1192,7 +1192,7 @@ Partial Class 社員給与マスター
         '
         '控除５TextBox
         '
-        Me.控除５TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除５", True))
+        Me.控除５TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除５", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除５TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除５TextBox.Location = New System.Drawing.Point(352, 134)
         Me.控除５TextBox.Name = "控除５TextBox"
@@ -1201,7 +1201,7 @@ Partial Class 社員給与マスター
         '
         '控除６TextBox
         '
-        Me.控除６TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除６", True))
+        Me.控除６TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除６", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除６TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除６TextBox.Location = New System.Drawing.Point(352, 162)
         Me.控除６TextBox.Name = "控除６TextBox"
@@ -1210,7 +1210,7 @@ Partial Class 社員給与マスター
         '
         '控除７TextBox
         '
-        Me.控除７TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除７", True))
+        Me.控除７TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除７", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除７TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除７TextBox.Location = New System.Drawing.Point(352, 190)
         Me.控除７TextBox.Name = "控除７TextBox"
@@ -1219,7 +1219,7 @@ Partial Class 社員給与マスター
         '
         '控除８TextBox
         '
-        Me.控除８TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除８", True))
+        Me.控除８TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除８", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除８TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除８TextBox.Location = New System.Drawing.Point(352, 218)
         Me.控除８TextBox.Name = "控除８TextBox"
@@ -1228,7 +1228,7 @@ Partial Class 社員給与マスター
         '
         '控除９TextBox
         '
-        Me.控除９TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除９", True))
+        Me.控除９TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除９", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除９TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除９TextBox.Location = New System.Drawing.Point(352, 246)
         Me.控除９TextBox.Name = "控除９TextBox"
@@ -1237,7 +1237,7 @@ Partial Class 社員給与マスター
         '
         '控除１０TextBox
         '
-        Me.控除１０TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１０", True))
+        Me.控除１０TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１０", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１０TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１０TextBox.Location = New System.Drawing.Point(352, 274)
         Me.控除１０TextBox.Name = "控除１０TextBox"
@@ -1246,7 +1246,7 @@ Partial Class 社員給与マスター
         '
         '控除１１TextBox
         '
-        Me.控除１１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１１", True))
+        Me.控除１１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１１", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１１TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１１TextBox.Location = New System.Drawing.Point(352, 302)
         Me.控除１１TextBox.Name = "控除１１TextBox"
@@ -1255,7 +1255,7 @@ Partial Class 社員給与マスター
         '
         '控除１２TextBox
         '
-        Me.控除１２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１２", True))
+        Me.控除１２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１２", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１２TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１２TextBox.Location = New System.Drawing.Point(352, 330)
         Me.控除１２TextBox.Name = "控除１２TextBox"
@@ -1264,7 +1264,7 @@ Partial Class 社員給与マスター
         '
         '控除１３TextBox
         '
-        Me.控除１３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１３", True))
+        Me.控除１３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１３", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１３TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１３TextBox.Location = New System.Drawing.Point(352, 358)
         Me.控除１３TextBox.Name = "控除１３TextBox"
@@ -1273,7 +1273,7 @@ Partial Class 社員給与マスター
         '
         '控除１４TextBox
         '
-        Me.控除１４TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１４", True))
+        Me.控除１４TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１４", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１４TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１４TextBox.Location = New System.Drawing.Point(352, 386)
         Me.控除１４TextBox.Name = "控除１４TextBox"
@@ -1282,7 +1282,7 @@ Partial Class 社員給与マスター
         '
         '控除１５TextBox
         '
-        Me.控除１５TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１５", True))
+        Me.控除１５TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１５", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１５TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１５TextBox.Location = New System.Drawing.Point(352, 414)
         Me.控除１５TextBox.Name = "控除１５TextBox"
@@ -1291,7 +1291,7 @@ Partial Class 社員給与マスター
         '
         '控除１６TextBox
         '
-        Me.控除１６TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１６", True))
+        Me.控除１６TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１６", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１６TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１６TextBox.Location = New System.Drawing.Point(352, 442)
         Me.控除１６TextBox.Name = "控除１６TextBox"
@@ -1300,7 +1300,7 @@ Partial Class 社員給与マスター
         '
         '控除１７TextBox
         '
-        Me.控除１７TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１７", True))
+        Me.控除１７TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１７", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１７TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１７TextBox.Location = New System.Drawing.Point(352, 470)
         Me.控除１７TextBox.Name = "控除１７TextBox"
@@ -1309,7 +1309,7 @@ Partial Class 社員給与マスター
         '
         '控除１８TextBox
         '
-        Me.控除１８TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１８", True))
+        Me.控除１８TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１８", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１８TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１８TextBox.Location = New System.Drawing.Point(352, 498)
         Me.控除１８TextBox.Name = "控除１８TextBox"
@@ -1318,7 +1318,7 @@ Partial Class 社員給与マスター
         '
         '控除１９TextBox
         '
-        Me.控除１９TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１９", True))
+        Me.控除１９TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除１９", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除１９TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除１９TextBox.Location = New System.Drawing.Point(352, 526)
         Me.控除１９TextBox.Name = "控除１９TextBox"
@@ -1327,7 +1327,7 @@ Partial Class 社員給与マスター
         '
         '控除２０TextBox
         '
-        Me.控除２０TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除２０", True))
+        Me.控除２０TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "控除２０", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.控除２０TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.控除２０TextBox.Location = New System.Drawing.Point(352, 554)
         Me.控除２０TextBox.Name = "控除２０TextBox"
@@ -1336,7 +1336,7 @@ Partial Class 社員給与マスター
         '
         '項目１TextBox
         '
-        Me.項目１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "項目１", True))
+        Me.項目１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "項目１", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.項目１TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.項目１TextBox.Location = New System.Drawing.Point(164, 20)
         Me.項目１TextBox.Name = "項目１TextBox"
@@ -1345,7 +1345,7 @@ Partial Class 社員給与マスター
         '
         '項目２TextBox
         '
-        Me.項目２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "項目２", True))
+        Me.項目２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "項目２", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.項目２TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.項目２TextBox.Location = New System.Drawing.Point(164, 48)
         Me.項目２TextBox.Name = "項目２TextBox"
@@ -1354,7 +1354,7 @@ Partial Class 社員給与マスター
         '
         '項目３TextBox
         '
-        Me.項目３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "項目３", True))
+        Me.項目３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "項目３", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.項目３TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.項目３TextBox.Location = New System.Drawing.Point(164, 76)
         Me.項目３TextBox.Name = "項目３TextBox"
@@ -1515,7 +1515,7 @@ Partial Class 社員給与マスター
         '
         'その他の年金６TextBox
         '
-        Me.その他の年金６TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金６", True))
+        Me.その他の年金６TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金６", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.その他の年金６TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.その他の年金６TextBox.Location = New System.Drawing.Point(164, 161)
         Me.その他の年金６TextBox.Name = "その他の年金６TextBox"
@@ -1524,7 +1524,7 @@ Partial Class 社員給与マスター
         '
         'その他の年金５TextBox
         '
-        Me.その他の年金５TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金５", True))
+        Me.その他の年金５TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金５", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.その他の年金５TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.その他の年金５TextBox.Location = New System.Drawing.Point(164, 133)
         Me.その他の年金５TextBox.Name = "その他の年金５TextBox"
@@ -1533,7 +1533,7 @@ Partial Class 社員給与マスター
         '
         'その他の年金４TextBox
         '
-        Me.その他の年金４TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金４", True))
+        Me.その他の年金４TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金４", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.その他の年金４TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.その他の年金４TextBox.Location = New System.Drawing.Point(164, 105)
         Me.その他の年金４TextBox.Name = "その他の年金４TextBox"
@@ -1542,7 +1542,7 @@ Partial Class 社員給与マスター
         '
         'その他の年金３TextBox
         '
-        Me.その他の年金３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金３", True))
+        Me.その他の年金３TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金３", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.その他の年金３TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.その他の年金３TextBox.Location = New System.Drawing.Point(164, 77)
         Me.その他の年金３TextBox.Name = "その他の年金３TextBox"
@@ -1551,7 +1551,7 @@ Partial Class 社員給与マスター
         '
         'その他の年金２TextBox
         '
-        Me.その他の年金２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金２", True))
+        Me.その他の年金２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金２", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.その他の年金２TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.その他の年金２TextBox.Location = New System.Drawing.Point(164, 49)
         Me.その他の年金２TextBox.Name = "その他の年金２TextBox"
@@ -1560,7 +1560,7 @@ Partial Class 社員給与マスター
         '
         'その他の年金１TextBox
         '
-        Me.その他の年金１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金１", True))
+        Me.その他の年金１TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "その他の年金１", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.その他の年金１TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.その他の年金１TextBox.Location = New System.Drawing.Point(164, 21)
         Me.その他の年金１TextBox.Name = "その他の年金１TextBox"
@@ -1623,7 +1623,7 @@ Partial Class 社員給与マスター
         '
         '至２TextBox
         '
-        Me.至２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "至２", True))
+        Me.至２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "至２", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.至２TextBox.Location = New System.Drawing.Point(197, 102)
         Me.至２TextBox.Name = "至２TextBox"
         Me.至２TextBox.Size = New System.Drawing.Size(95, 22)
@@ -1631,7 +1631,7 @@ Partial Class 社員給与マスター
         '
         '自２TextBox
         '
-        Me.自２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "自２", True))
+        Me.自２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "自２", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.自２TextBox.Location = New System.Drawing.Point(197, 74)
         Me.自２TextBox.Name = "自２TextBox"
         Me.自２TextBox.Size = New System.Drawing.Size(95, 22)
@@ -1639,7 +1639,7 @@ Partial Class 社員給与マスター
         '
         '至TextBox
         '
-        Me.至TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "至", True))
+        Me.至TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "至", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.至TextBox.Location = New System.Drawing.Point(197, 47)
         Me.至TextBox.Name = "至TextBox"
         Me.至TextBox.Size = New System.Drawing.Size(95, 22)
@@ -1647,7 +1647,7 @@ Partial Class 社員給与マスター
         '
         '自TextBox
         '
-        Me.自TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "自", True))
+        Me.自TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "自", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.自TextBox.Location = New System.Drawing.Point(197, 19)
         Me.自TextBox.Name = "自TextBox"
         Me.自TextBox.Size = New System.Drawing.Size(95, 22)

@@ -3,7 +3,7 @@
 ' keeps their texts; WhileShown opens a modal form (open: the click that opens it) and runs the test's steps on it
 ' once it is up, a failing step closing it and failing the test; Click raises a control's Click, or a LinkLabel's
 ' LinkClicked, as the mouse would; EnterRow clicks the cells of a grid's last bound row (where the navigator's add
-' puts the new row) and types values into them, from the first column on.
+' puts the new row) and types values into them, from the first column on; PickDate clicks a day on a calendar.
 Friend Class MessageBoxes
     Implements IDisposable
 
@@ -72,6 +72,11 @@ Friend Module Dialogs
             grid.CurrentCell = row.Cells(i)
             grid.CurrentCell.Value = values(i)
         Next
+    End Sub
+
+    Friend Sub PickDate(calendar As MonthCalendar, day As Date)
+        calendar.SetDate(day)
+        GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(calendar, {New DateRangeEventArgs(day, day)})
     End Sub
 
 End Module
