@@ -14,4 +14,21 @@ Public Class StartTests
         Assert.Equal("臨時メニュー", CType(main, VisualBasic人事システム.メニュー).臨時メニューButton.Text)
         main.Close()
     End Sub
+
+    ' Each メニュー button with a screen opens that screen.
+    <Fact>
+    Public Sub MenuButtonsOpenTheirScreens()
+        StandIn.Start()
+        Dim menu = VisualBasic人事システム.My.MyProject.Forms.メニュー
+        menu.Show()
+        Using boxes As New MessageBoxes()
+            For Each name In {"社員給与マスター", "会社情報", "銀行支店一覧", "駅名情報", "鉄道情報", "アクセス保護パスワード", "人事考課パスワード", "銀行データ削除", "プロダクトキー"}
+                CType(menu.Controls(name & "Button"), Button).PerformClick()
+                Dim screen = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = name)
+                Assert.True(screen IsNot Nothing AndAlso screen.Visible, name)
+                screen.Close()
+            Next
+        End Using
+        menu.Close()
+    End Sub
 End Class
