@@ -918,6 +918,7 @@ Partial Class 社内履歴
         '
         'T社内履歴マスターDataGridView
         '
+        Me.T社内履歴マスターDataGridView.AllowUserToAddRows = False
         Me.T社内履歴マスターDataGridView.AutoGenerateColumns = False
         Me.T社内履歴マスターDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T社内履歴マスターDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.社員番号DataGridViewTextBoxColumn, Me.明細コードDataGridViewTextBoxColumn, Me.年月日DataGridViewTextBoxColumn, Me.部署コードDataGridViewTextBoxColumn, Me.役職コードDataGridViewTextBoxColumn, Me.等級コードDataGridViewTextBoxColumn, Me.備考DataGridViewTextBoxColumn})
