@@ -542,6 +542,7 @@ Partial Class 家族
         '
         'T家族個人情報マスターDataGridView
         '
+        Me.T家族個人情報マスターDataGridView.AllowUserToAddRows = False
         Me.T家族個人情報マスターDataGridView.AutoGenerateColumns = False
         Me.T家族個人情報マスターDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T家族個人情報マスターDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.社員番号DataGridViewTextBoxColumn2, Me.年月日DataGridViewTextBoxColumn2, Me.続柄DataGridViewTextBoxColumn2, Me.家族氏名DataGridViewTextBoxColumn2, Me.家族氏名フリガナDataGridViewTextBoxColumn2, Me.家族生年月日DataGridViewTextBoxColumn2, Me.扶養義務の有無DataGridViewTextBoxColumn2, Me.明細コードDataGridViewTextBoxColumn2})
@@ -645,6 +646,7 @@ Partial Class 家族
         '家族氏名フリガナTextBox
         '
         Me.家族氏名フリガナTextBox.ImeMode = System.Windows.Forms.ImeMode.KatakanaHalf
+        Me.家族氏名フリガナTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q家族個人情報マスターBindingSource, "家族氏名フリガナ", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.家族氏名フリガナTextBox.Location = New System.Drawing.Point(734, 150)
         Me.家族氏名フリガナTextBox.Name = "家族氏名フリガナTextBox"
         Me.家族氏名フリガナTextBox.Size = New System.Drawing.Size(159, 22)
@@ -654,6 +656,7 @@ Partial Class 家族
         '家族氏名TextBox
         '
         Me.家族氏名TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
+        Me.家族氏名TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q家族個人情報マスターBindingSource, "家族氏名", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.家族氏名TextBox.Location = New System.Drawing.Point(567, 150)
         Me.家族氏名TextBox.Name = "家族氏名TextBox"
         Me.家族氏名TextBox.Size = New System.Drawing.Size(159, 22)
@@ -674,6 +677,7 @@ Partial Class 家族
         '
         '家族生年月日TextBox
         '
+        Me.家族生年月日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q家族個人情報マスターBindingSource, "家族生年月日", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, "d"))
         Me.家族生年月日TextBox.Location = New System.Drawing.Point(900, 150)
         Me.家族生年月日TextBox.MaxLength = 10
         Me.家族生年月日TextBox.Name = "家族生年月日TextBox"
@@ -705,6 +709,7 @@ Partial Class 家族
         Me.社員番号ComboBox.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
         Me.社員番号ComboBox.DropDownWidth = 200
         Me.社員番号ComboBox.FormattingEnabled = True
+        Me.社員番号ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q家族個人情報マスターBindingSource, "社員番号", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.社員番号ComboBox.Location = New System.Drawing.Point(106, 150)
         Me.社員番号ComboBox.MaxDropDownItems = 32
         Me.社員番号ComboBox.Name = "社員番号ComboBox"
@@ -713,6 +718,7 @@ Partial Class 家族
         '
         '年月日TextBox
         '
+        Me.年月日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q家族個人情報マスターBindingSource, "年月日", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, "d"))
         Me.年月日TextBox.Location = New System.Drawing.Point(380, 150)
         Me.年月日TextBox.MaxLength = 10
         Me.年月日TextBox.Name = "年月日TextBox"
@@ -727,6 +733,7 @@ Partial Class 家族
         Me.扶養義務の有無ComboBox.FormattingEnabled = True
         Me.扶養義務の有無ComboBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.扶養義務の有無ComboBox.Items.AddRange(New Object() {"有", "無"})
+        Me.扶養義務の有無ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q家族個人情報マスターBindingSource, "扶養義務の有無", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.扶養義務の有無ComboBox.Location = New System.Drawing.Point(1086, 150)
         Me.扶養義務の有無ComboBox.MaxDropDownItems = 32
         Me.扶養義務の有無ComboBox.Name = "扶養義務の有無ComboBox"
@@ -736,6 +743,7 @@ Partial Class 家族
         '年齢TextBox
         '
         Me.年齢TextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.年齢TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q家族個人情報マスターBindingSource, "家族年齢", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.年齢TextBox.Location = New System.Drawing.Point(1008, 150)
         Me.年齢TextBox.MaxLength = 4
         Me.年齢TextBox.Name = "年齢TextBox"
@@ -968,6 +976,7 @@ Partial Class 家族
         Me.続柄ComboBox.DataSource = Me.Tその他コンボBindingSource
         Me.続柄ComboBox.DisplayMember = "続柄"
         Me.続柄ComboBox.FormattingEnabled = True
+        Me.続柄ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q家族個人情報マスターBindingSource, "続柄", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.続柄ComboBox.Location = New System.Drawing.Point(486, 150)
         Me.続柄ComboBox.MaxDropDownItems = 16
         Me.続柄ComboBox.Name = "続柄ComboBox"
