@@ -518,6 +518,7 @@ Partial Class 通勤経路
         Me.降車駅ComboBox.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
         Me.降車駅ComboBox.DropDownWidth = 250
         Me.降車駅ComboBox.FormattingEnabled = True
+        Me.降車駅ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q通勤経路BindingSource, "降車駅", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.降車駅ComboBox.Location = New System.Drawing.Point(871, 41)
         Me.降車駅ComboBox.MaxDropDownItems = 32
         Me.降車駅ComboBox.Name = "降車駅ComboBox"
@@ -529,6 +530,7 @@ Partial Class 通勤経路
         Me.乗車駅ComboBox.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
         Me.乗車駅ComboBox.DropDownWidth = 250
         Me.乗車駅ComboBox.FormattingEnabled = True
+        Me.乗車駅ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q通勤経路BindingSource, "乗車駅", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.乗車駅ComboBox.Location = New System.Drawing.Point(705, 41)
         Me.乗車駅ComboBox.MaxDropDownItems = 32
         Me.乗車駅ComboBox.Name = "乗車駅ComboBox"
@@ -599,6 +601,7 @@ Partial Class 通勤経路
         Me.社員番号ComboBox.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
         Me.社員番号ComboBox.DropDownWidth = 250
         Me.社員番号ComboBox.FormattingEnabled = True
+        Me.社員番号ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q通勤経路BindingSource, "社員番号", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.社員番号ComboBox.Location = New System.Drawing.Point(105, 41)
         Me.社員番号ComboBox.MaxDropDownItems = 32
         Me.社員番号ComboBox.Name = "社員番号ComboBox"
@@ -630,6 +633,7 @@ Partial Class 通勤経路
         '
         '金額TextBox
         '
+        Me.金額TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q通勤経路BindingSource, "金額", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.金額TextBox.Location = New System.Drawing.Point(1036, 40)
         Me.金額TextBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.金額TextBox.Name = "金額TextBox"
@@ -652,6 +656,7 @@ Partial Class 通勤経路
         '
         '年月日TextBox
         '
+        Me.年月日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q通勤経路BindingSource, "年月日", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, "d"))
         Me.年月日TextBox.Location = New System.Drawing.Point(379, 41)
         Me.年月日TextBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.年月日TextBox.MaxLength = 10
@@ -780,6 +785,7 @@ Partial Class 通勤経路
         Me.鉄道名ComboBox.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
         Me.鉄道名ComboBox.DropDownWidth = 250
         Me.鉄道名ComboBox.FormattingEnabled = True
+        Me.鉄道名ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q通勤経路BindingSource, "会社路線名", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.鉄道名ComboBox.Location = New System.Drawing.Point(485, 41)
         Me.鉄道名ComboBox.MaxDropDownItems = 32
         Me.鉄道名ComboBox.Name = "鉄道名ComboBox"
@@ -816,6 +822,7 @@ Partial Class 通勤経路
         '
         'T通勤経路DataGridView
         '
+        Me.T通勤経路DataGridView.AllowUserToAddRows = False
         Me.T通勤経路DataGridView.AutoGenerateColumns = False
         Me.T通勤経路DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T通勤経路DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.社員番号DataGridViewTextBoxColumn, Me.明細コードDataGridViewTextBoxColumn, Me.年月日DataGridViewTextBoxColumn, Me.会社路線名DataGridViewTextBoxColumn, Me.乗車駅DataGridViewTextBoxColumn, Me.降車駅DataGridViewTextBoxColumn, Me.金額DataGridViewTextBoxColumn})
