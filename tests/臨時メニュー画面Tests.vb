@@ -84,4 +84,22 @@ Public Class 臨時メニュー画面Tests
     Public Sub 車両履歴()
         一覧して保存する(画面一覧.車両履歴, New __VisualBasic人事システム_SQLDataSetTableAdapters.T車両履歴TableAdapter())
     End Sub
+
+    ' The shared 保存 when the database refuses (here a 社員番号 with no employee): 鉄道情報's message, and the grid
+    ' reloaded from the database.
+    <Fact>
+    Public Sub 保存が断られると知らせて読み直す()
+        Dim 画面 = 画面一覧.覚え書き
+        画面.Show()
+        Using boxes As New MessageBoxes()
+            画面.明細BindingNavigator.AddNewItem.PerformClick()
+            画面.明細DataGridView.CurrentCell = 画面.明細DataGridView.Rows(0).Cells("社員番号")
+            画面.明細DataGridView.CurrentCell.Value = "999999"
+            画面.保存Button.PerformClick()
+            Assert.Equal({"他のテーブルにリレーションが設定されているため削除は出来ません。"}, boxes.Texts)
+        End Using
+        Assert.Equal(0, 画面.明細DataGridView.Rows.Count)
+        Assert.Equal(0, StandIn.Query("SELECT COUNT(*) FROM dbo.T覚え書き").Rows(0)(0))
+        画面.閉じるButton.PerformClick()
+    End Sub
 End Class
