@@ -293,4 +293,62 @@ Public Class 通勤経路
 
     End Sub
 
+    Private Sub 年月日TextBox_Enter(sender As Object, e As EventArgs) Handles 年月日TextBox.Enter
+
+        MonthCalendar1.Visible = True
+
+    End Sub
+
+    Private Sub 年月日TextBox_Leave(sender As Object, e As EventArgs) Handles 年月日TextBox.Leave
+
+        MonthCalendar1.Visible = False
+
+    End Sub
+
+    ''' <summary>
+    ''' The station lists hold the names that DropDown put in; each is drawn as its text.
+    ''' </summary>
+    Private Sub 駅ComboBox_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles 乗車駅ComboBox.DrawItem, 降車駅ComboBox.DrawItem
+
+        If e.Index < 0 Then Exit Sub
+
+        Dim cb As ComboBox = CType(sender, ComboBox)
+
+        e.DrawBackground()
+        e.Graphics.DrawString(cb.GetItemText(cb.Items(e.Index)), e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+
+    End Sub
+
+    ''' <summary>
+    ''' Owner draw paints each entry as two columns, number then name, split by a gray line. e.Index
+    ''' is used directly as a row index into Q社員マスターコンボ, so the list order must match the table
+    ''' order.
+    ''' </summary>
+    Private Sub 社員番号ComboBox_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles 社員番号ComboBox.DrawItem
+
+        If e.Index < 0 Then Exit Sub
+
+        Dim cb As ComboBox = CType(sender, ComboBox)
+        Dim dt As DataTable = Me.__VisualBasic人事システム_SQLDataSet.Q社員マスターコンボ
+        Dim pen As New Pen(Color.Gray)
+        Dim brush As Brush = New SolidBrush(e.ForeColor)
+
+        e.DrawBackground()
+
+        e.Graphics.DrawString(Convert.ToString(dt.Rows(e.Index).Item("社員番号")), e.Font, brush, e.Bounds.X, e.Bounds.Y)
+
+        ' The split sits at the width of a run of zeros as long as the first row's number.
+        Dim g As Graphics = cb.CreateGraphics
+        Dim splitPos As Single = g.MeasureString(New String("0"c, dt.Rows(0).Item("社員番号").ToString.Length), cb.Font).Width
+        g.Dispose()
+
+        e.Graphics.DrawLine(pen, splitPos, e.Bounds.Top, splitPos, e.Bounds.Bottom)
+        e.Graphics.DrawString(Convert.ToString(dt.Rows(e.Index).Item("氏名")), e.Font, brush, splitPos, e.Bounds.Y)
+
+        If (e.State And DrawItemState.Selected) <> 0 Then
+            ControlPaint.DrawFocusRectangle(e.Graphics, e.Bounds)
+        End If
+
+    End Sub
+
 End Class

@@ -131,6 +131,8 @@ Public Class 通勤経路Tests
     <Fact>
     Public Sub カレンダーで選んだ日が年月日に入る()
         Dim f = 開く()
+        f.年月日TextBox.Focus()
+        Assert.True(f.MonthCalendar1.Visible)
         PickDate(f.MonthCalendar1, #2024-06-07#)
         Assert.Equal(#2024-06-07#, CDate(f.年月日TextBox.Text))
     End Sub
