@@ -52,7 +52,7 @@ Partial Class 会社情報
         '
         '全面表示CheckBox
         '
-        Me.全面表示CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.T会社情報BindingSource, "全面表示", True))
+        Me.全面表示CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.T会社情報BindingSource, "全面表示", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.全面表示CheckBox.Location = New System.Drawing.Point(130, 20)
         Me.全面表示CheckBox.Name = "全面表示CheckBox"
         Me.全面表示CheckBox.Size = New System.Drawing.Size(200, 24)
@@ -71,7 +71,7 @@ Partial Class 会社情報
         '
         '接続文字列TextBox
         '
-        Me.接続文字列TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T会社情報BindingSource, "接続文字列", True))
+        Me.接続文字列TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T会社情報BindingSource, "接続文字列", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.接続文字列TextBox.Location = New System.Drawing.Point(130, 57)
         Me.接続文字列TextBox.Name = "接続文字列TextBox"
         Me.接続文字列TextBox.Size = New System.Drawing.Size(480, 22)
@@ -88,7 +88,7 @@ Partial Class 会社情報
         '
         'プロダクトキーTextBox
         '
-        Me.プロダクトキーTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T会社情報BindingSource, "プロダクトキー", True))
+        Me.プロダクトキーTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T会社情報BindingSource, "プロダクトキー", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.プロダクトキーTextBox.Location = New System.Drawing.Point(130, 92)
         Me.プロダクトキーTextBox.Name = "プロダクトキーTextBox"
         Me.プロダクトキーTextBox.Size = New System.Drawing.Size(240, 22)
