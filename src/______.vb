@@ -98,7 +98,7 @@ Public Class 人事考課入力
 
         Me.Cursor = Cursors.WaitCursor
 
-        T人事考課BindingSource.AddNew()
+        T人事考課BindingSource.Position = T人事考課BindingSource.IndexOf(T人事考課BindingSource.AddNew())
 
         変更Button.Enabled = False
         社員番号ComboBox.Select()
@@ -319,6 +319,7 @@ Public Class 人事考課入力
     Private Sub MonthCalendar1_DateSelected(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar1.DateSelected
 
         年月日TextBox.Text = MonthCalendar1.SelectionStart
+        年月日TextBox.DataBindings("Text").WriteValue()
 
     End Sub
 

@@ -1623,7 +1623,7 @@ Partial Class 社員給与マスター
         '
         '至２TextBox
         '
-        Me.至２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "至２", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.至２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "至２", True))
         Me.至２TextBox.Location = New System.Drawing.Point(197, 102)
         Me.至２TextBox.Name = "至２TextBox"
         Me.至２TextBox.Size = New System.Drawing.Size(95, 22)
@@ -1631,7 +1631,7 @@ Partial Class 社員給与マスター
         '
         '自２TextBox
         '
-        Me.自２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "自２", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.自２TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "自２", True))
         Me.自２TextBox.Location = New System.Drawing.Point(197, 74)
         Me.自２TextBox.Name = "自２TextBox"
         Me.自２TextBox.Size = New System.Drawing.Size(95, 22)
@@ -1639,7 +1639,7 @@ Partial Class 社員給与マスター
         '
         '至TextBox
         '
-        Me.至TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "至", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.至TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "至", True))
         Me.至TextBox.Location = New System.Drawing.Point(197, 47)
         Me.至TextBox.Name = "至TextBox"
         Me.至TextBox.Size = New System.Drawing.Size(95, 22)
@@ -1647,7 +1647,7 @@ Partial Class 社員給与マスター
         '
         '自TextBox
         '
-        Me.自TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "自", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.自TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T社員給与マスターBindingSource, "自", True))
         Me.自TextBox.Location = New System.Drawing.Point(197, 19)
         Me.自TextBox.Name = "自TextBox"
         Me.自TextBox.Size = New System.Drawing.Size(95, 22)

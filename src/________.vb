@@ -156,6 +156,7 @@ hoge:   MsgBox("他のテーブルにリレーションが設定されている�
     ''' </summary>
     Private Sub MonthCalendar1_DateSelected(sender As System.Object, e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateSelected
         自TextBox.Text = MonthCalendar1.SelectionStart
+        自TextBox.DataBindings("Text").WriteValue()
     End Sub
 
     Private Sub 自TextBox_Leave(sender As System.Object, e As System.EventArgs) Handles 自TextBox.Leave
@@ -168,6 +169,7 @@ hoge:   MsgBox("他のテーブルにリレーションが設定されている�
 
     Private Sub MonthCalendar2_DateSelected(sender As System.Object, e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar2.DateSelected
         至TextBox.Text = MonthCalendar2.SelectionStart
+        至TextBox.DataBindings("Text").WriteValue()
     End Sub
 
     Private Sub 至TextBox_Leave(sender As System.Object, e As System.EventArgs) Handles 至TextBox.Leave
@@ -180,6 +182,7 @@ hoge:   MsgBox("他のテーブルにリレーションが設定されている�
 
     Private Sub MonthCalendar3_DateSelected(sender As System.Object, e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar3.DateSelected
         自２TextBox.Text = MonthCalendar3.SelectionStart
+        自２TextBox.DataBindings("Text").WriteValue()
     End Sub
 
     Private Sub 自２TextBox_Leave(sender As System.Object, e As System.EventArgs) Handles 自２TextBox.Leave
@@ -192,6 +195,7 @@ hoge:   MsgBox("他のテーブルにリレーションが設定されている�
 
     Private Sub MonthCalendar4_DateSelected(sender As System.Object, e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar4.DateSelected
         至２TextBox.Text = MonthCalendar4.SelectionStart
+        至２TextBox.DataBindings("Text").WriteValue()
     End Sub
 
 

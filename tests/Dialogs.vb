@@ -3,7 +3,8 @@
 ' keeps their texts; WhileShown opens a modal form (open: the click that opens it) and runs the test's steps on it
 ' once it is up, a failing step closing it and failing the test; Click raises a control's Click, or a LinkLabel's
 ' LinkClicked, as the mouse would; EnterRow clicks the cells of a grid's last bound row (where the navigator's add
-' puts the new row) and types values into them, from the first column on; PickDate clicks a day on a calendar.
+' puts the new row) and types values into them, from the first column on; PickDate clicks a day on a calendar
+' (which takes the focus, as a click does).
 Friend Class MessageBoxes
     Implements IDisposable
 
@@ -75,6 +76,7 @@ Friend Module Dialogs
     End Sub
 
     Friend Sub PickDate(calendar As MonthCalendar, day As Date)
+        calendar.Select()
         calendar.SetDate(day)
         GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(calendar, {New DateRangeEventArgs(day, day)})
     End Sub
