@@ -176,8 +176,8 @@ Public Class 人事考課入力
         Me.Cursor = Cursors.WaitCursor
 
         入力日TextBox.Text = Now
-        ' Pushes the control values, including the stamp just set, into the current row. Without
-        ' it Update would not see pending edits.
+        入力日TextBox.DataBindings("Text").WriteValue()
+        ' Ends the edit of the current row, so Update sees the pending edits.
         T人事考課BindingSource.EndEdit()
         Me.T人事考課TableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T人事考課)
         Me.T人事考課TableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T人事考課)

@@ -72,6 +72,7 @@ Public Class 人事考課入力Tests
             Assert.Equal({"検索完了です。", "変更しました。"}, boxes.Texts)
         End Using
         Assert.Equal({"000020 2024-01-10 良好"}, Reviews())
+        Assert.Equal(Today, CDate(StandIn.Query("SELECT 入力日 FROM dbo.T人事考課").Rows(0)(0)).Date)
     End Sub
 
     <Fact>
