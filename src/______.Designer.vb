@@ -509,7 +509,7 @@ Partial Class 人事考課入力
         '最終コードTextBox
         '
         Me.最終コードTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.最終コードTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q人事考課最終BindingSource, "人事考課最終", True))
+        Me.最終コードTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q人事考課最終BindingSource, "人事考課最終", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.最終コードTextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.最終コードTextBox.Location = New System.Drawing.Point(718, 112)
         Me.最終コードTextBox.Name = "最終コードTextBox"

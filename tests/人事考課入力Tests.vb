@@ -91,9 +91,8 @@ Public Class 人事考課入力Tests
     End Sub
 
     <Fact>
-    Public Sub 新規登録WithoutAnEmployeeAnd検索OfAnUnknownCodeShowTheirMessages()
+    Public Sub OnAnEmptyTable新規登録WithoutAnEmployeeAnd検索ShowTheirMessagesAnd閉じるCloses()
         StandIn.Start()
-        EnterEmployeesAndAReview()
         Dim screen = VisualBasic人事システム.My.MyProject.Forms.人事考課入力
         screen.Show()
         Using boxes As New MessageBoxes(DialogResult.OK, DialogResult.Yes)
@@ -101,13 +100,12 @@ Public Class 人事考課入力Tests
             screen.明細コードTextBox.Text = "999"
             Press(screen.検索Button)
             screen.クリアButton.PerformClick()
-            screen.社員番号ComboBox.Select()
-            screen.社員番号ComboBox.Text = ""
             Press(screen.新規登録Button)
             Assert.Equal({"その検索値は存在しません。", "このデータを追加しますか？", "社員番号を入力して下さい。"}, boxes.Texts)
         End Using
-        screen.Close()
-        Assert.Single(Reviews())
+        Press(screen.閉じるButton)
+        Assert.True(screen.IsDisposed)
+        Assert.Empty(Reviews())
     End Sub
 
 End Class
