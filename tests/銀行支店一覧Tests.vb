@@ -60,4 +60,28 @@ Public Class 銀行支店一覧Tests
         Assert.Equal({"0005"}, StandIn.Query("SELECT 銀行コード FROM dbo.GINKOU").Rows.Cast(Of Data.DataRow).Select(Function(r) r(0)))
     End Sub
 
+    <Fact>
+    Public Sub 支店編集DeletesAfterYesAndSavesAnEditedBranch()
+        StandIn.Start()
+        Call New __VisualBasic人事システム_SQLDataSetTableAdapters.GINKOUTableAdapter().Insert("0001", "ダイイチ", "第一銀行")
+        StandIn.Execute("INSERT INTO dbo.SITEN (銀行コード, 支店コード, 支店名) VALUES ('0001', '001', '本店'), ('0001', '002', '駅前')")
+        Dim list = VisualBasic人事システム.My.MyProject.Forms.銀行支店一覧
+        list.Show()
+        Using boxes As New MessageBoxes(DialogResult.Yes)
+            WhileShown(Of 支店編集)(Sub() Click(list.支店編集LinkLabel),
+                Sub(editor)
+                    editor.削除Button.PerformClick()
+                    editor.SITENDataGridView.CurrentCell = editor.SITENDataGridView.Rows(0).Cells(2)
+                    editor.SITENDataGridView.CurrentCell.Value = "駅前出張所"
+                    editor.保存Button.PerformClick()
+                    editor.閉じるButton.PerformClick()
+                End Sub)
+            Assert.Equal({"このデータを削除しますか？", "保存しました。"}, boxes.Texts)
+        End Using
+        list.Close()
+        Dim rows = StandIn.Query("SELECT 支店コード, 支店名 FROM dbo.SITEN").Rows
+        Assert.Equal(1, rows.Count)
+        Assert.Equal({"002", "駅前出張所"}, {rows(0)(0), rows(0)(1)})
+    End Sub
+
 End Class
