@@ -48,6 +48,7 @@ Public Class 銀行データ削除Tests
             Assert.Equal({"パスワードが間違いです、再度入力してください。"}, boxes.Texts)
         End Using
         Assert.True(forms.銀行データ削除.Visible)
+        Assert.Equal(1, StandIn.Query("SELECT COUNT(*) FROM dbo.GINKOU").Rows(0)(0))
         forms.銀行データ削除.Close()
         forms.会社情報.Close()
     End Sub

@@ -56,7 +56,6 @@ Friend Class Engine
         conn.Open()
         NonQuery("PRAGMA foreign_keys = ON")
         NonQuery("PRAGMA busy_timeout = 10000")
-        NonQuery("PRAGMA journal_mode = WAL")
     End Sub
 
     ' A new database file made from database/schema.sql (batches separated by GO lines).
@@ -73,7 +72,6 @@ Friend Class Engine
                                                                  End Sub)
             Next
             e.NonQuery("COMMIT")
-            e.NonQuery("PRAGMA journal_mode = DELETE")
         End Using
         File.Move(made, path)
     End Sub
