@@ -56,7 +56,7 @@ Public Class 臨時メニュー
 
     Private Sub 人事考課Button_Click(sender As Object, e As EventArgs) Handles 人事考課Button.Click
         '人事考課へジャンプ
-        人事考課.Show()
+        人事考課入力.Show()
     End Sub
 
 

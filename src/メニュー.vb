@@ -44,4 +44,18 @@ Public Class メニュー
         'プロダクトキーへジャンプ
         プロダクトキー.Show()
     End Sub
+    Private Sub 部署マスターButton_Click(sender As Object, e As EventArgs) Handles 部署マスターButton.Click
+        '部署マスターへジャンプ
+        部署マスター.Show()
+    End Sub
+
+    Private Sub 給与台帳Button_Click(sender As Object, e As EventArgs) Handles 給与台帳Button.Click
+        '給与台帳へジャンプ
+        給与台帳.Show()
+    End Sub
+
+    Private Sub 臨時メニューButton_Click(sender As Object, e As EventArgs) Handles 臨時メニューButton.Click
+        '臨時メニューへジャンプ
+        臨時メニュー.Show()
+    End Sub
 End Class

@@ -22,7 +22,7 @@ Public Class StartTests
         Dim menu = VisualBasic人事システム.My.MyProject.Forms.メニュー
         menu.Show()
         Using boxes As New MessageBoxes()
-            For Each name In {"社員給与マスター", "会社情報", "銀行支店一覧", "駅名情報", "鉄道情報", "アクセス保護パスワード", "人事考課パスワード", "銀行データ削除", "プロダクトキー"}
+            For Each name In {"社員給与マスター", "会社情報", "銀行支店一覧", "駅名情報", "鉄道情報", "アクセス保護パスワード", "人事考課パスワード", "銀行データ削除", "プロダクトキー", "部署マスター", "給与台帳", "臨時メニュー"}
                 CType(menu.Controls(name & "Button"), Button).PerformClick()
                 Dim screen = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = name)
                 Assert.True(screen IsNot Nothing AndAlso screen.Visible, name)
@@ -30,5 +30,26 @@ Public Class StartTests
             Next
         End Using
         menu.Close()
+    End Sub
+
+    ' Each 臨時メニュー button opens its screen (人事考課 is 人事考課入力).
+    <Fact>
+    Public Sub 臨時メニューButtonsOpenTheirScreens()
+        StandIn.Start()
+        Dim menu = VisualBasic人事システム.My.MyProject.Forms.臨時メニュー
+        menu.Show()
+        Using boxes As New MessageBoxes()
+            For Each pair In {"家族個人情報:家族", "資格免許:資格免許", "社内履歴:社内履歴", "研修履歴:研修履歴", "賞罰履歴:賞罰履歴", "通勤経路:通勤経路",
+                              "健康診断履歴:健康診断履歴", "覚え書き:覚え書き", "人事考課:人事考課入力", "人事関連書類:人事関連書類", "残業履歴:残業履歴",
+                              "年次有給休暇:年次有給休暇", "車両履歴:車両履歴", "コンボボックス:コンボボックス"}
+                Dim names = pair.Split(":"c)
+                CType(menu.Controls.Find(names(0) & "Button", True)(0), Button).PerformClick()
+                Dim screen = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = names(1))
+                Assert.True(screen IsNot Nothing AndAlso screen.Visible, names(1))
+                screen.Close()
+            Next
+        End Using
+        menu.閉じるButton.PerformClick()
+        Assert.False(menu.Visible)
     End Sub
 End Class
