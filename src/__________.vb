@@ -433,6 +433,13 @@ Partial Public Class 社員給与情報マスター
         MsgBox("  台帳に追加しました。  ", MsgBoxStyle.Information)
     End Sub
 
+    ''' <summary>
+    ''' Opens the payroll ledger the records are added to.
+    ''' </summary>
+    Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click
+        給与台帳.Show()
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         Me.Close()
     End Sub

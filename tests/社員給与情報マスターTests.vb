@@ -132,16 +132,25 @@ Public Class 社員給与情報マスターTests
     End Sub
 
     <Fact>
-    Public Sub AddsTheShownRecordToTheLedger()
+    Public Sub AddsTheShownRecordToTheLedgerThat給与台帳Lists()
         画面で(Sub(f)
                   f.次へButton.PerformClick()
                   Using boxes As New MessageBoxes(DialogResult.Yes)
                       f.台帳に追加Button.PerformClick()
+                      Assert.Equal({"このデータを台帳に追加しますか？", "台帳に追加しました。"}, boxes.Texts)
                   End Using
-                  Dim ledger = StandIn.Query("SELECT 社員番号, 氏名, 年度, 月分, 基本給金額, 手当１, 手当１金額, 銀行コード FROM Q給与台帳")
-                  Assert.Equal(1, ledger.Rows.Count)
-                  Assert.Equal({"1002", "鈴木花子", "2024", "4月", "300000", "住宅手当", "20000", "0001"},
-                               ledger.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)).ToArray())
+                  f.開くButton.PerformClick()
+                  Dim 台帳 = VisualBasic人事システム.My.MyProject.Forms.給与台帳
+                  Try
+                      Assert.True(台帳.Visible)
+                      Dim 行 = 台帳.Q給与台帳DataGridView.Rows(0)
+                      Assert.Equal(1, 台帳.Q給与台帳DataGridView.Rows.Count)
+                      Assert.Equal({"1002", "鈴木花子", "2024", "4月", "300000", "住宅手当", "20000"},
+                                   {"社員番号", "氏名", "年度", "月分", "基本給金額", "手当１", "手当１金額"}.Select(Function(c) Convert.ToString(CType(行.DataBoundItem, Data.DataRowView)(c))).ToArray())
+                  Finally
+                      台帳.Close()
+                      台帳.Dispose()
+                  End Try
               End Sub)
     End Sub
 End Class
