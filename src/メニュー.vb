@@ -58,4 +58,8 @@ Public Class メニュー
         '臨時メニューへジャンプ
         臨時メニュー.Show()
     End Sub
+    Private Sub 社員給与情報マスターButton_Click(sender As Object, e As EventArgs) Handles 社員給与情報マスターButton.Click
+        '社員給与情報マスターへジャンプ
+        社員給与情報マスター.Show()
+    End Sub
 End Class

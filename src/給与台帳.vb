@@ -120,6 +120,11 @@ Public Class 給与台帳
 
     End Sub
 
+    Private Sub 給与Button_Click(sender As Object, e As EventArgs) Handles 給与Button.Click
+        '社員給与情報マスターへジャンプ
+        社員給与情報マスター.Show()
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         Me.Close()
     End Sub

@@ -22,7 +22,7 @@ Public Class StartTests
         Dim menu = VisualBasic人事システム.My.MyProject.Forms.メニュー
         menu.Show()
         Using boxes As New MessageBoxes()
-            For Each name In {"社員給与マスター", "会社情報", "銀行支店一覧", "駅名情報", "鉄道情報", "アクセス保護パスワード", "人事考課パスワード", "銀行データ削除", "プロダクトキー", "部署マスター", "給与台帳", "臨時メニュー"}
+            For Each name In {"社員給与マスター", "会社情報", "銀行支店一覧", "駅名情報", "鉄道情報", "アクセス保護パスワード", "人事考課パスワード", "銀行データ削除", "プロダクトキー", "部署マスター", "給与台帳", "臨時メニュー", "社員給与情報マスター"}
                 CType(menu.Controls(name & "Button"), Button).PerformClick()
                 Dim screen = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = name)
                 Assert.True(screen IsNot Nothing AndAlso screen.Visible, name)

@@ -38,6 +38,11 @@ Public Class 給与台帳Tests
 
         給与台帳.抽出解除Button.PerformClick()
         Assert.Equal("2", 給与台帳.件数TextBox.Text)
+
+        ' 給与 opens the salary screen.
+        給与台帳.給与Button.PerformClick()
+        Assert.True(Application.OpenForms.OfType(Of 社員給与情報マスター)().Single().Visible)
+        Application.OpenForms.OfType(Of 社員給与情報マスター)().Single().Close()
         給与台帳.Close()
     End Sub
 
