@@ -15,6 +15,32 @@ Public Class StartTests
         main.Close()
     End Sub
 
+    ' The connection string in the program's .exe.config (set here to another port) is the one the program uses. Mono's
+    ' settings read the entry assembly's config, so the program runs from its own Main in a domain of its own, and
+    ' reads the setting and exits once idle.
+    <Fact>
+    Public Sub TheConfigsConnectionStringIsTheOneUsed()
+        Dim exe = GetType(VisualBasic人事システム.メニュー).Assembly.Location
+        Dim text = IO.File.ReadAllText(exe & ".config")
+        IO.File.WriteAllText(exe & ".config", text.Replace("localhost,14330", "localhost,14331"))
+        Try
+            Dim domain = AppDomain.CreateDomain("program", Nothing, AppDomain.CurrentDomain.SetupInformation)
+            domain.DoCallBack(AddressOf ReadAndExitWhenIdle)
+            domain.ExecuteAssembly(exe)
+            Assert.StartsWith("Data Source=localhost,14331;", CStr(domain.GetData("connection")))
+            AppDomain.Unload(domain)
+        Finally
+            IO.File.WriteAllText(exe & ".config", text)
+        End Try
+    End Sub
+
+    Private Shared Sub ReadAndExitWhenIdle()
+        AddHandler Application.Idle, Sub()
+                                         AppDomain.CurrentDomain.SetData("connection", VisualBasic人事システム.My.MySettings.Default._VisualBasic人事システム_SQLConnectionString)
+                                         Application.Exit()
+                                     End Sub
+    End Sub
+
     ' Each メニュー button with a screen opens that screen.
     <Fact>
     Public Sub MenuButtonsOpenTheirScreens()

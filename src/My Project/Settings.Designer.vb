@@ -13,7 +13,6 @@ Namespace My
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=localhost,14330;Initial Catalog=人事システム;User ID=jinji;Password=jinji;Encrypt=False")> _
         Public ReadOnly Property _VisualBasic人事システム_SQLConnectionString() As String
             Get
