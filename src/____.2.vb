@@ -8,6 +8,7 @@ Public Class 鉄道情報
         Me.Cursor = Cursors.WaitCursor
         On Error GoTo L0
         Me.Validate()
+        編集を終える(Me)
         Me.T鉄道BindingSource.EndEdit()
         Me.T鉄道TableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T鉄道)
         Me.Cursor = Cursors.Default

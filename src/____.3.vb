@@ -60,8 +60,9 @@ Public Class 銀行編集
 
     Private Sub GINKOUBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles GINKOUBindingNavigatorSaveItem.Click
         Cursor = Cursors.WaitCursor
-        ' Validate ends the edit of the focused cell before the commit.
+        ' 編集を終える ends the edit of the focused cell before the commit.
         Validate()
+        編集を終える(Me)
         GINKOUBindingSource.EndEdit()
         Me.GINKOUTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet)
         MsgBox("  保存しました。  ", MsgBoxStyle.Information)

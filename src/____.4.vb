@@ -5,9 +5,10 @@ Public Class 駅名情報
         Me.Cursor = Cursors.WaitCursor
         On Error GoTo L0
 
-        ' Validate commits the cell being edited before EndEdit closes the current row, so Update
+        ' 編集を終える commits the cell being edited before EndEdit closes the current row, so Update
         ' sees it.
         Me.Validate()
+        編集を終える(Me)
         Me.T駅名BindingSource.EndEdit()
         Me.T駅名TableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T駅名)
         Me.Cursor = Cursors.Default

@@ -52,6 +52,7 @@ Public Class 支店編集
     Private Sub SITENBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles SITENBindingNavigatorSaveItem.Click
         Me.Cursor = Cursors.WaitCursor
         Me.Validate()
+        編集を終える(Me)
         Me.SITENBindingSource.EndEdit()
         ' This updates every table in the dataset, not only SITEN.
         Me.SITENTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet)

@@ -26,8 +26,9 @@ Public Class コンボボックス
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Cursor = Cursors.WaitCursor
-        ' Validate and EndEdit push the cell being edited into its row before Update.
+        ' 編集を終える and EndEdit push the cell being edited into its row before Update.
         Me.Validate()
+        編集を終える(Me)
         Me.Tその他コンボBindingSource.EndEdit()
         Me.Tその他コンボTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.Tその他コンボ)
         件数TextBox.Text = String.Format("{0:##,###,###}", Tその他コンボBindingSource.Count)

@@ -29,6 +29,7 @@ Public MustInherit Class 明細画面
         Me.Cursor = Cursors.WaitCursor
         Try
             Me.Validate()
+            編集を終える(Me)
             Me.明細BindingSource.EndEdit()
             書込()
             Me.Cursor = Cursors.Default

@@ -202,6 +202,7 @@ Public Class 社内履歴
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Cursor = Cursors.WaitCursor
         Me.Validate()
+        編集を終える(Me)
         Me.T社内履歴マスターBindingSource.EndEdit()
         Me.T社内履歴マスターTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T社内履歴マスター)
         一覧を読み直す()
@@ -215,6 +216,7 @@ Public Class 社内履歴
         Me.Cursor = Cursors.WaitCursor
         On Error GoTo hoge
         Me.Validate()
+        編集を終える(Me)
         Me.T社内履歴マスターBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__VisualBasic人事システム_SQLDataSet)
         Me.Cursor = Cursors.Default

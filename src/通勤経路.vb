@@ -177,6 +177,7 @@ Public Class 通勤経路
 
         Me.Cursor = Cursors.WaitCursor
         Me.Validate()
+        編集を終える(Me)
         Me.T通勤経路BindingSource.EndEdit()
         Me.T通勤経路TableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T通勤経路)
         再表示()

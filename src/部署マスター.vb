@@ -26,6 +26,7 @@ Public Class 部署マスター
         Me.Cursor = Cursors.WaitCursor
         On Error GoTo L0
         Me.Validate()
+        編集を終える(Me)
         Me.T部署マスターBindingSource.EndEdit()
         Me.T部署マスターTableAdapter1.Update(Me.__VisualBasic人事システム_SQLDataSet.T部署マスター)
         Me.Cursor = Cursors.Default

@@ -30,7 +30,8 @@ Public Class 臨時メニュー画面Tests
             一覧.Rows(0).Cells("社員番号").Value = "000002"
             画面.明細BindingNavigator.AddNewItem.PerformClick()
             一覧.CurrentCell = 一覧.Rows(1).Cells("社員番号")
-            一覧.CurrentCell.Value = "000003"
+            一覧.BeginEdit(True)
+            一覧.EditingControl.Text = "000003"
             画面.保存Button.PerformClick()
             Assert.Equal({"保存しました。"}, boxes.Texts)
         End Using

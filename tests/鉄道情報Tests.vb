@@ -13,7 +13,8 @@ Public Class 鉄道情報Tests
             EnterRow(screen.T鉄道DataGridView, "0002", "中央線", "チュウオウセン")
             screen.保存Button.PerformClick()
             screen.T鉄道DataGridView.CurrentCell = screen.T鉄道DataGridView.Rows(1).Cells(1)
-            screen.T鉄道DataGridView.CurrentCell.Value = "中央本線"
+            screen.T鉄道DataGridView.BeginEdit(True)
+            screen.T鉄道DataGridView.EditingControl.Text = "中央本線"
             screen.T鉄道BindingNavigatorSaveItem.PerformClick()
             Assert.Equal({"保存しました。", "保存しました。"}, boxes.Texts)
         End Using
