@@ -247,18 +247,18 @@ Public Class 通勤経路
     End Sub
 
     ''' <summary>
-    ''' Each station list is refilled on drop-down with the stations of the railway chosen in
+    ''' Both station lists are refilled, before they drop down, with the stations of the railway chosen in
     ''' 鉄道名ComboBox (鉄道コードComboBox follows it, both being bound to Q鉄道コンボボックス).
     ''' </summary>
-    Private Sub 駅ComboBox_DropDown(sender As Object, e As EventArgs) Handles 乗車駅ComboBox.DropDown, 降車駅ComboBox.DropDown
-
-        Dim cb As ComboBox = CType(sender, ComboBox)
+    Private Sub 鉄道コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 鉄道コードComboBox.TextChanged
 
         Me.Q駅名抽出TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q駅名抽出, 鉄道コードComboBox.Text)
 
-        cb.Items.Clear()
-        For Each row As DataRow In Me.__VisualBasic人事システム_SQLDataSet.Q駅名抽出.Rows
-            cb.Items.Add(row("駅名"))
+        For Each cb As ComboBox In {乗車駅ComboBox, 降車駅ComboBox}
+            cb.Items.Clear()
+            For Each row As DataRow In Me.__VisualBasic人事システム_SQLDataSet.Q駅名抽出.Rows
+                cb.Items.Add(row("駅名"))
+            Next
         Next
 
     End Sub
@@ -307,7 +307,7 @@ Public Class 通勤経路
     End Sub
 
     ''' <summary>
-    ''' The station lists hold the names that DropDown put in; each is drawn as its text.
+    ''' The station lists hold the names put in when the railway changed; each is drawn as its text.
     ''' </summary>
     Private Sub 駅ComboBox_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles 乗車駅ComboBox.DrawItem, 降車駅ComboBox.DrawItem
 

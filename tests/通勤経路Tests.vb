@@ -27,12 +27,13 @@ Public Class 通勤経路Tests
         StandIn.Execute("INSERT INTO dbo.T通勤経路 (社員番号, 年月日, 会社路線名, 乗車駅, 降車駅, 金額) VALUES (@p0, @p2, N'山手線', N'東京', N'品川', @p1)", 社員番号, 金額, #2024-04-01#)
     End Sub
 
-    ' Opens the drop-down list, as a click on its arrow does, and returns its entries.
+    ' Clicks the arrow of the drop-down list, as the user does, and returns the entries it shows: none where it
+    ' does not drop down (Mono drops down only a list that holds entries before its DropDown event).
     Private Shared Function 開いた一覧(cb As ComboBox) As Object()
-        cb.DroppedDown = True
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        GetType(Control).GetMethod("OnMouseDown", flags).Invoke(cb, {New MouseEventArgs(MouseButtons.Left, 1, cb.Width - 5, cb.Height \ 2, 0)})
+        Dim items = If(cb.DroppedDown, cb.Items.Cast(Of Object)().ToArray(), {})
         cb.DroppedDown = False
-        Dim items(cb.Items.Count - 1) As Object
-        cb.Items.CopyTo(items, 0)
         Return items
     End Function
 
