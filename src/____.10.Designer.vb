@@ -1239,7 +1239,6 @@ Partial Class 通勤経路
         Me.Q通勤経路BindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.Q通勤経路BindingNavigator.BindingSource = Me.Q通勤経路BindingSource
         Me.Q通勤経路BindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.Q通勤経路BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.Q通勤経路BindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Q通勤経路BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)
         Me.Q通勤経路BindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.T通勤経路BindingNavigatorSaveItem})

@@ -147,7 +147,7 @@ Public Class 通勤経路
 
     End Sub
 
-    Private Sub 削除Button_Click(sender As Object, e As EventArgs) Handles 削除Button.Click
+    Private Sub 削除Button_Click(sender As Object, e As EventArgs) Handles 削除Button.Click, BindingNavigatorDeleteItem.Click
 
         If Q通勤経路BindingSource.Current Is Nothing Then
             MsgBox("削除するデータを呼び出してから押して下さい。", MsgBoxStyle.Critical)

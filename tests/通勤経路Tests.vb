@@ -130,6 +130,21 @@ Public Class 通勤経路Tests
     End Sub
 
     <Fact>
+    Public Sub ナビゲーターの削除と保存で経路がデータベースと一覧から消える()
+        経路を登録("000001", 10000)
+        経路を登録("000002", 20000)
+        Dim f = 開く()
+        f.Q通勤経路BindingSource.Position = 1
+
+        f.BindingNavigatorDeleteItem.PerformClick()
+        f.T通勤経路BindingNavigatorSaveItem.PerformClick()
+        f.Close()
+
+        Assert.Equal({"000001"}, StandIn.Query("SELECT 社員番号 FROM dbo.T通勤経路").Rows.Cast(Of Data.DataRow).Select(Function(r) r(0)))
+        Assert.Equal(1, 開く().Q通勤経路BindingSource.Count)
+    End Sub
+
+    <Fact>
     Public Sub カレンダーで選んだ日が年月日に入る()
         Dim f = 開く()
         f.年月日TextBox.Focus()
