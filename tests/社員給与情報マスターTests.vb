@@ -70,6 +70,20 @@ Public Class 社員給与情報マスターTests
     End Sub
 
     <Fact>
+    Public Sub ClicksThatStayOnTheShownRecordShowItsAmountsAndTotals()
+        画面で(Sub(f)
+                  f.最初へButton.PerformClick()
+                  Assert.Equal({"250,000", "0", "270,000"}, {f.基本給TextBox.Text, f.手当２金額TextBox.Text, f.総支給額TextBox.Text})
+                  f.最後へButton.PerformClick()
+                  f.次へButton.PerformClick()
+                  Assert.Equal({"300,000", "0", "320,000"}, {f.基本給TextBox.Text, f.控除２金額TextBox.Text, f.総支給額TextBox.Text})
+                  f.社員番号ToolStripTextBox.Text = "1002"
+                  f.検索Button.PerformClick()
+                  Assert.Equal({"300,000", "0", "308,000"}, {f.基本給TextBox.Text, f.手当２金額TextBox.Text, f.振込額TextBox.Text})
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AddsARecordWithTheItemNamesOfTheSalaryMaster()
         画面で(Sub(f)
                   f.クリアButton.PerformClick()
