@@ -200,6 +200,11 @@ Partial Public Class 社員給与情報マスター
         Me.GINKOUクエリTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.GINKOUクエリ)
         Me.Q給与情報最終TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q給与情報最終)
 
+        ' Mono's binding parses an amount back only as plain digits: the amount boxes read it as CInt does, "15,000" too.
+        For Each 欄 As Control In 給与情報TabPage.Controls
+            If 欄.Name.EndsWith("金額TextBox") OrElse 欄 Is 基本給TextBox Then AddHandler 欄.DataBindings("Text").Parse, Sub(s, ev) ev.Value = CInt(ev.Value)
+        Next
+
         会社情報.Show()
         ' 会社情報 is opened only to read its full-screen setting, then closed again.
         If 会社情報.全面表示CheckBox.Checked = True Then
@@ -327,7 +332,7 @@ Partial Public Class 社員給与情報マスター
     ''' <summary>
     ''' Writes what the entry boxes show into the current record. Mono's EndEdit does not pull the
     ''' bound controls' values as .NET's does, and Validate is a no-op there. A value that does not
-    ''' parse (an amount shown as "1,234" or as an empty box) leaves the record's value as it was.
+    ''' parse (an amount box left empty) leaves the record's value as it was.
     ''' Each box then shows the record's value again, unformatted, for 社員データ読込 to format.
     ''' </summary>
     Private Sub 入力反映()

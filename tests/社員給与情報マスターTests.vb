@@ -107,9 +107,13 @@ Public Class 社員給与情報マスターTests
     Public Sub ChangesTheShownRecord()
         画面で(Sub(f)
                   f.次へButton.PerformClick()
-                  f.基本給TextBox.Text = "310000"
+                  f.基本給TextBox.Select()
+                  f.基本給TextBox.Text = "310,000"
                   Using boxes As New MessageBoxes()
+                      f.変更Button.Select()
+                      Assert.True(f.変更Button.Focused)
                       f.変更Button.PerformClick()
+                      Assert.Equal({"変更しました。"}, boxes.Texts)
                   End Using
                   Assert.Equal(310000, StandIn.Query("SELECT 基本給金額 FROM T社員給与情報マスター WHERE 社員番号 = N'1002'").Rows(0)(0))
                   Assert.Equal(250000, StandIn.Query("SELECT 基本給金額 FROM T社員給与情報マスター WHERE 社員番号 = N'1001'").Rows(0)(0))
