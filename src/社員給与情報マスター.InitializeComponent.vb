@@ -873,6 +873,7 @@ Partial Class 社員給与情報マスター
         '
         Me.社員番号ToolStripTextBox1.Name = "社員番号ToolStripTextBox1"
         Me.社員番号ToolStripTextBox1.Size = New System.Drawing.Size(100, 25)
+        Me.社員番号ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'FillToolStripButton1
         '
@@ -906,6 +907,7 @@ Partial Class 社員給与情報マスター
         '
         Me.社員番号ToolStripTextBox.Name = "社員番号ToolStripTextBox"
         Me.社員番号ToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.社員番号ToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         '氏名ToolStripLabel
         '
@@ -916,6 +918,7 @@ Partial Class 社員給与情報マスター
         '
         Me.氏名ToolStripTextBox.Name = "氏名ToolStripTextBox"
         Me.氏名ToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.氏名ToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         '社員番号FillToolStrip
         '
@@ -935,6 +938,7 @@ Partial Class 社員給与情報マスター
         '
         Me.社員番号FillToolStripTextBox.Name = "社員番号FillToolStripTextBox"
         Me.社員番号FillToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.社員番号FillToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'FillToolStripButton
         '
@@ -959,6 +963,7 @@ Partial Class 社員給与情報マスター
         '
         Me.銀行コードFillToolStripTextBox.Name = "銀行コードFillToolStripTextBox"
         Me.銀行コードFillToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.銀行コードFillToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'FillToolStripButton3
         '
@@ -2752,6 +2757,7 @@ Partial Class 社員給与情報マスター
         '
         Me.支店コードToolStripTextBox.Name = "支店コードToolStripTextBox"
         Me.支店コードToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.支店コードToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         '支店抽出ToolStripButton
         '
@@ -2762,11 +2768,13 @@ Partial Class 社員給与情報マスター
         '
         Me.支店名ToolStripTextBox.Name = "支店名ToolStripTextBox"
         Me.支店名ToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.支店名ToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         '銀行支店コード代入用ToolStripTextBox
         '
         Me.銀行支店コード代入用ToolStripTextBox.Name = "銀行支店コード代入用ToolStripTextBox"
         Me.銀行支店コード代入用ToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.銀行支店コード代入用ToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         '銀行コードToolStrip
         '
@@ -2785,11 +2793,13 @@ Partial Class 社員給与情報マスター
         '
         Me.銀行コードToolStripTextBox.Name = "銀行コードToolStripTextBox"
         Me.銀行コードToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.銀行コードToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         '銀行名ToolStripTextBox
         '
         Me.銀行名ToolStripTextBox.Name = "銀行名ToolStripTextBox"
         Me.銀行名ToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.銀行名ToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         '銀行コードToolStripButton
         '

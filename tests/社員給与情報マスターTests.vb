@@ -136,6 +136,8 @@ Public Class 社員給与情報マスターTests
     <Fact>
     Public Sub FindsAnEmployeesRecordOrSaysThereIsNone()
         画面で(Sub(f)
+                  Assert.Equal(100, f.社員番号ToolStripTextBox.TextBox.Width)
+                  f.社員番号ToolStripTextBox.Focus()
                   f.社員番号ToolStripTextBox.Text = "1002"
                   f.検索Button.PerformClick()
                   Assert.Equal("1002", f.社員番号ComboBox.Text)
