@@ -129,65 +129,65 @@ Partial Public Class 社員給与情報マスター
         Me.社員番号件数TextBox.Text = BindingNavigatorPositionItem.Text & BindingNavigatorCountItem.Text
 
         ' The cursor is reset before the amounts are formatted, so an error in the formatting
-        ' leaves the normal cursor showing. "{0:##,###,###}" has no zero placeholder, so 0 shows
-        ' as an empty box, 1234567 shows as "1,234,567" and -5000 shows as "-5,000". CLng rounds
+        ' leaves the normal cursor showing. "{0:#,0}" shows 0 as "0", 1234567 as "1,234,567" and
+        ' -5000 as "-5,000", which CLng reads back when the record shown has not changed. CLng rounds
         ' fractions to even, so 2.5 becomes 2. None of these conversions is inside a Try, so an
         ' empty or non-numeric box throws and leaves every later box unformatted.
         Me.Cursor = Cursors.Default
 
         '次へ or 前へをクリックした場合でも3桁区切り関数を実行.
-        基本給TextBox.Text = String.Format("{0:##,###,###}", CLng(基本給TextBox.Text))
-        手当１金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１金額TextBox.Text))
-        手当２金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当２金額TextBox.Text))
-        手当３金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当３金額TextBox.Text))
-        手当４金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当４金額TextBox.Text))
-        手当５金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当５金額TextBox.Text))
-        手当６金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当６金額TextBox.Text))
-        手当７金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当７金額TextBox.Text))
-        手当８金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当８金額TextBox.Text))
-        手当９金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当９金額TextBox.Text))
-        手当１０金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１０金額TextBox.Text))
-        手当１１金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１１金額TextBox.Text))
-        手当１２金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１２金額TextBox.Text))
-        手当１３金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１３金額TextBox.Text))
-        手当１４金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１４金額TextBox.Text))
-        手当１５金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１５金額TextBox.Text))
-        手当１６金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１６金額TextBox.Text))
-        手当１７金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１７金額TextBox.Text))
-        手当１８金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１８金額TextBox.Text))
-        手当１９金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当１９金額TextBox.Text))
-        手当２０金額TextBox.Text = String.Format("{0:##,###,###}", CLng(手当２０金額TextBox.Text))
-        総支給額TextBox.Text = String.Format("{0:##,###,###}", CLng(総支給額TextBox.Text))
-        内課税対象額TextBox.Text = String.Format("{0:##,###,###}", CLng(内課税対象額TextBox.Text))
-        内非課税対象額TextBox.Text = String.Format("{0:##,###,###}", CLng(内非課税対象額TextBox.Text))
+        基本給TextBox.Text = String.Format("{0:#,0}", CLng(基本給TextBox.Text))
+        手当１金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１金額TextBox.Text))
+        手当２金額TextBox.Text = String.Format("{0:#,0}", CLng(手当２金額TextBox.Text))
+        手当３金額TextBox.Text = String.Format("{0:#,0}", CLng(手当３金額TextBox.Text))
+        手当４金額TextBox.Text = String.Format("{0:#,0}", CLng(手当４金額TextBox.Text))
+        手当５金額TextBox.Text = String.Format("{0:#,0}", CLng(手当５金額TextBox.Text))
+        手当６金額TextBox.Text = String.Format("{0:#,0}", CLng(手当６金額TextBox.Text))
+        手当７金額TextBox.Text = String.Format("{0:#,0}", CLng(手当７金額TextBox.Text))
+        手当８金額TextBox.Text = String.Format("{0:#,0}", CLng(手当８金額TextBox.Text))
+        手当９金額TextBox.Text = String.Format("{0:#,0}", CLng(手当９金額TextBox.Text))
+        手当１０金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１０金額TextBox.Text))
+        手当１１金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１１金額TextBox.Text))
+        手当１２金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１２金額TextBox.Text))
+        手当１３金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１３金額TextBox.Text))
+        手当１４金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１４金額TextBox.Text))
+        手当１５金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１５金額TextBox.Text))
+        手当１６金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１６金額TextBox.Text))
+        手当１７金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１７金額TextBox.Text))
+        手当１８金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１８金額TextBox.Text))
+        手当１９金額TextBox.Text = String.Format("{0:#,0}", CLng(手当１９金額TextBox.Text))
+        手当２０金額TextBox.Text = String.Format("{0:#,0}", CLng(手当２０金額TextBox.Text))
+        総支給額TextBox.Text = String.Format("{0:#,0}", CLng(総支給額TextBox.Text))
+        内課税対象額TextBox.Text = String.Format("{0:#,0}", CLng(内課税対象額TextBox.Text))
+        内非課税対象額TextBox.Text = String.Format("{0:#,0}", CLng(内非課税対象額TextBox.Text))
 
-        控除１金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１金額TextBox.Text))
-        控除２金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除２金額TextBox.Text))
-        控除３金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除３金額TextBox.Text))
-        控除４金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除４金額TextBox.Text))
-        控除５金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除５金額TextBox.Text))
-        社保控除計TextBox.Text = String.Format("{0:##,###,###}", CLng(社保控除計TextBox.Text))
-        社保控除後給与TextBox.Text = String.Format("{0:##,###,###}", CLng(社保控除後給与TextBox.Text))
-        内課税対象額TextBox2.Text = String.Format("{0:##,###,###}", CLng(内課税対象額TextBox2.Text))
+        控除１金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１金額TextBox.Text))
+        控除２金額TextBox.Text = String.Format("{0:#,0}", CLng(控除２金額TextBox.Text))
+        控除３金額TextBox.Text = String.Format("{0:#,0}", CLng(控除３金額TextBox.Text))
+        控除４金額TextBox.Text = String.Format("{0:#,0}", CLng(控除４金額TextBox.Text))
+        控除５金額TextBox.Text = String.Format("{0:#,0}", CLng(控除５金額TextBox.Text))
+        社保控除計TextBox.Text = String.Format("{0:#,0}", CLng(社保控除計TextBox.Text))
+        社保控除後給与TextBox.Text = String.Format("{0:#,0}", CLng(社保控除後給与TextBox.Text))
+        内課税対象額TextBox2.Text = String.Format("{0:#,0}", CLng(内課税対象額TextBox2.Text))
 
-        控除６金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除６金額TextBox.Text))
-        控除７金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除７金額TextBox.Text))
-        控除８金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除８金額TextBox.Text))
-        控除９金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除９金額TextBox.Text))
-        控除１０金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１０金額TextBox.Text))
-        控除１１金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１１金額TextBox.Text))
-        控除１２金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１２金額TextBox.Text))
-        控除１３金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１３金額TextBox.Text))
-        控除１４金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１４金額TextBox.Text))
-        控除１５金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１５金額TextBox.Text))
-        控除１６金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１６金額TextBox.Text))
-        控除１７金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１７金額TextBox.Text))
-        控除１８金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１８金額TextBox.Text))
-        控除１９金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除１９金額TextBox.Text))
-        控除２０金額TextBox.Text = String.Format("{0:##,###,###}", CLng(控除２０金額TextBox.Text))
-        その他控除計TextBox.Text = String.Format("{0:##,###,###}", CLng(その他控除計TextBox.Text))
-        控除計TextBox.Text = String.Format("{0:##,###,###}", CLng(控除計TextBox.Text))
-        振込額TextBox.Text = String.Format("{0:##,###,###}", CLng(振込額TextBox.Text))
+        控除６金額TextBox.Text = String.Format("{0:#,0}", CLng(控除６金額TextBox.Text))
+        控除７金額TextBox.Text = String.Format("{0:#,0}", CLng(控除７金額TextBox.Text))
+        控除８金額TextBox.Text = String.Format("{0:#,0}", CLng(控除８金額TextBox.Text))
+        控除９金額TextBox.Text = String.Format("{0:#,0}", CLng(控除９金額TextBox.Text))
+        控除１０金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１０金額TextBox.Text))
+        控除１１金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１１金額TextBox.Text))
+        控除１２金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１２金額TextBox.Text))
+        控除１３金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１３金額TextBox.Text))
+        控除１４金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１４金額TextBox.Text))
+        控除１５金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１５金額TextBox.Text))
+        控除１６金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１６金額TextBox.Text))
+        控除１７金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１７金額TextBox.Text))
+        控除１８金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１８金額TextBox.Text))
+        控除１９金額TextBox.Text = String.Format("{0:#,0}", CLng(控除１９金額TextBox.Text))
+        控除２０金額TextBox.Text = String.Format("{0:#,0}", CLng(控除２０金額TextBox.Text))
+        その他控除計TextBox.Text = String.Format("{0:#,0}", CLng(その他控除計TextBox.Text))
+        控除計TextBox.Text = String.Format("{0:#,0}", CLng(控除計TextBox.Text))
+        振込額TextBox.Text = String.Format("{0:#,0}", CLng(振込額TextBox.Text))
     End Sub
 
     Private Sub 社員給与情報マスター_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -199,6 +199,11 @@ Partial Public Class 社員給与情報マスター
         Me.Q社員マスターコンボTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q社員マスターコンボ)
         Me.GINKOUクエリTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.GINKOUクエリ)
         Me.Q給与情報最終TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q給与情報最終)
+
+        ' Mono's binding parses an amount back only as plain digits: the amount boxes read it as CInt does, "15,000" too.
+        For Each 欄 As Control In 給与情報TabPage.Controls
+            If 欄.Name.EndsWith("金額TextBox") OrElse 欄 Is 基本給TextBox Then AddHandler 欄.DataBindings("Text").Parse, Sub(s, ev) ev.Value = CInt(ev.Value)
+        Next
 
         会社情報.Show()
         ' 会社情報 is opened only to read its full-screen setting, then closed again.
@@ -327,7 +332,7 @@ Partial Public Class 社員給与情報マスター
     ''' <summary>
     ''' Writes what the entry boxes show into the current record. Mono's EndEdit does not pull the
     ''' bound controls' values as .NET's does, and Validate is a no-op there. A value that does not
-    ''' parse (an amount shown as "1,234" or as an empty box) leaves the record's value as it was.
+    ''' parse (an amount box left empty) leaves the record's value as it was.
     ''' Each box then shows the record's value again, unformatted, for 社員データ読込 to format.
     ''' </summary>
     Private Sub 入力反映()

@@ -70,6 +70,20 @@ Public Class 社員給与情報マスターTests
     End Sub
 
     <Fact>
+    Public Sub ClicksThatStayOnTheShownRecordShowItsAmountsAndTotals()
+        画面で(Sub(f)
+                  f.最初へButton.PerformClick()
+                  Assert.Equal({"250,000", "0", "270,000"}, {f.基本給TextBox.Text, f.手当２金額TextBox.Text, f.総支給額TextBox.Text})
+                  f.最後へButton.PerformClick()
+                  f.次へButton.PerformClick()
+                  Assert.Equal({"300,000", "0", "320,000"}, {f.基本給TextBox.Text, f.控除２金額TextBox.Text, f.総支給額TextBox.Text})
+                  f.社員番号ToolStripTextBox.Text = "1002"
+                  f.検索Button.PerformClick()
+                  Assert.Equal({"300,000", "0", "308,000"}, {f.基本給TextBox.Text, f.手当２金額TextBox.Text, f.振込額TextBox.Text})
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AddsARecordWithTheItemNamesOfTheSalaryMaster()
         画面で(Sub(f)
                   f.クリアButton.PerformClick()
@@ -93,9 +107,13 @@ Public Class 社員給与情報マスターTests
     Public Sub ChangesTheShownRecord()
         画面で(Sub(f)
                   f.次へButton.PerformClick()
-                  f.基本給TextBox.Text = "310000"
+                  f.基本給TextBox.Select()
+                  f.基本給TextBox.Text = "310,000"
                   Using boxes As New MessageBoxes()
+                      f.変更Button.Select()
+                      Assert.True(f.変更Button.Focused)
                       f.変更Button.PerformClick()
+                      Assert.Equal({"変更しました。"}, boxes.Texts)
                   End Using
                   Assert.Equal(310000, StandIn.Query("SELECT 基本給金額 FROM T社員給与情報マスター WHERE 社員番号 = N'1002'").Rows(0)(0))
                   Assert.Equal(250000, StandIn.Query("SELECT 基本給金額 FROM T社員給与情報マスター WHERE 社員番号 = N'1001'").Rows(0)(0))
@@ -118,6 +136,8 @@ Public Class 社員給与情報マスターTests
     <Fact>
     Public Sub FindsAnEmployeesRecordOrSaysThereIsNone()
         画面で(Sub(f)
+                  Assert.Equal(100, f.社員番号ToolStripTextBox.TextBox.Width)
+                  f.社員番号ToolStripTextBox.Focus()
                   f.社員番号ToolStripTextBox.Text = "1002"
                   f.検索Button.PerformClick()
                   Assert.Equal("1002", f.社員番号ComboBox.Text)
