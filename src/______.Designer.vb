@@ -662,7 +662,7 @@ Partial Class 人事考課入力
         '
         '入力日TextBox
         '
-        Me.入力日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T人事考課BindingSource, "入力日", True))
+        Me.入力日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T人事考課BindingSource, "入力日", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.入力日TextBox.Location = New System.Drawing.Point(600, 592)
         Me.入力日TextBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.入力日TextBox.Name = "入力日TextBox"

@@ -27,8 +27,8 @@ Public Class 人事考課入力
     End Sub
 
     ''' <summary>
-    ''' 入力日TextBox is bound, so the stamp saved is whatever this text holds when the row is
-    ''' committed.
+    ''' 入力日TextBox only shows this clock: its binding writes nothing back (the text can't be
+    ''' parsed as a date), and 変更 writes the stamp into the row itself.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         入力日TextBox.Text = Now.ToString("yyyy/MM/dd") + "_" + DateTime.Now.ToLongTimeString()

@@ -68,9 +68,18 @@ Public Class 人事考課入力Tests
             Assert.Equal("000020", screen.社員番号ComboBox.Text)
             screen.項目１TextBox.Select()
             screen.項目１TextBox.Text = "良好"
-            Press(screen.変更Button)
+            ' The user reads 変更しました。 while the screen's clock ticks on.
+            Using reading As New Timer() With {.Interval = 1}
+                AddHandler reading.Tick, Sub()
+                                             reading.Stop()
+                                             Do : Application.DoEvents() : Loop Until screen.入力日TextBox.Text.Contains("_")
+                                         End Sub
+                reading.Start()
+                Press(screen.変更Button)
+            End Using
             Assert.Equal({"検索完了です。", "変更しました。"}, boxes.Texts)
         End Using
+        Assert.True(screen.IsDisposed)
         Assert.Equal({"000020 2024-01-10 良好"}, Reviews())
         Assert.Equal(Today, CDate(StandIn.Query("SELECT 入力日 FROM dbo.T人事考課").Rows(0)(0)).Date)
     End Sub
