@@ -661,6 +661,9 @@ INSERT INTO [dbo].[T会社情報] ([会社名], [郵便番号], [住所１], [�
 VALUES (N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', N'', 0, N'', N'');
 GO
 
+INSERT INTO [dbo].[T社員給与マスター] ([手当１]) VALUES (N'');
+GO
+
 CREATE VIEW [dbo].[GINKOUクエリ] AS
 SELECT 銀行コード, 銀行名, 銀行名カナ FROM dbo.GINKOU;
 GO

@@ -6,7 +6,6 @@ Public Class 社員給与マスターTests
         Dim screen = VisualBasic人事システム.My.MyProject.Forms.社員給与マスター
         screen.Show()
         Using boxes As New MessageBoxes()
-            screen.BindingNavigatorAddNewItem.PerformClick()
             screen.手当１TextBox.Text = "役職手当"
             screen.控除１TextBox.Text = "住民税"
             screen.項目１TextBox.Text = "協調性"
@@ -29,12 +28,7 @@ Public Class 社員給与マスターTests
     <Fact>
     Public Sub 全削除EmptiesTheBoxesAfterTwoOKsAndTheNavigatorSavesThroughUpdateAll()
         StandIn.Start()
-        Dim data As New __VisualBasic人事システム_SQLDataSet()
-        Dim row = data.T社員給与マスター.NewT社員給与マスターRow()
-        row("手当１") = "役職手当"
-        row("控除１") = "住民税"
-        data.T社員給与マスター.AddT社員給与マスターRow(row)
-        Call New __VisualBasic人事システム_SQLDataSetTableAdapters.T社員給与マスターTableAdapter().Update(data.T社員給与マスター)
+        StandIn.Execute("UPDATE dbo.T社員給与マスター SET 手当１ = @p0, 控除１ = @p1", "役職手当", "住民税")
         Dim screen = VisualBasic人事システム.My.MyProject.Forms.社員給与マスター
         screen.Show()
         Using boxes As New MessageBoxes(DialogResult.OK, DialogResult.Cancel, DialogResult.OK, DialogResult.OK)

@@ -10,7 +10,7 @@ Public Class 社員給与情報マスターTests
         Next
         StandIn.Execute("INSERT INTO GINKOU (銀行コード, 銀行名) VALUES (N'0001', N'みずほ銀行')")
         StandIn.Execute("INSERT INTO SITEN (銀行コード, 支店コード, 支店名) VALUES (N'0001', N'001', N'東京営業部'), (N'0001', N'002', N'丸の内')")
-        StandIn.Execute("INSERT INTO T社員給与マスター (手当１, 控除１) VALUES (N'住宅手当', N'健康保険')")
+        StandIn.Execute("UPDATE T社員給与マスター SET 手当１ = N'住宅手当', 控除１ = N'健康保険'")
         給与("1001", 250000)
         給与("1002", 300000)
     End Sub
