@@ -12,6 +12,7 @@ Public Class 人事考課入力
         T人事考課TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T人事考課)
         Q社員マスターコンボTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q社員マスターコンボ)
         Q人事考課TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q人事考課)
+        空欄はNull(年月日TextBox)
 
 
         入力日TextBox.Text = System.DateTime.Now.ToString("yyyy/MM/dd") + "_" + System.DateTime.Now.ToLongTimeString()

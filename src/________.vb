@@ -3,6 +3,7 @@ Public Class 社員給与マスター
     Private Sub 社員給与マスター_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Fill must run before 自TextBox is read below, or the year label has no row to show.
         Me.T社員給与マスターTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T社員給与マスター)
+        空欄はNull(自TextBox, 至TextBox, 自２TextBox, 至２TextBox)
 
         会社情報.Show()
         ' 会社情報 is opened only to read its full-screen setting, then closed again.

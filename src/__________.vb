@@ -199,6 +199,7 @@ Partial Public Class 社員給与情報マスター
         Me.Q社員マスターコンボTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q社員マスターコンボ)
         Me.GINKOUクエリTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.GINKOUクエリ)
         Me.Q給与情報最終TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q給与情報最終)
+        空欄はNull(入力日TextBox)
 
         会社情報.Show()
         ' 会社情報 is opened only to read its full-screen setting, then closed again.

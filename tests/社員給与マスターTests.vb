@@ -16,13 +16,16 @@ Public Class 社員給与マスターTests
             Assert.False(screen.MonthCalendar1.Visible)
             Assert.True(screen.MonthCalendar2.Visible)
             PickDate(screen.MonthCalendar2, #3/31/2025#)
+            ' 至２ entered and left empty: stored as Null.
+            screen.至２TextBox.Select()
+            screen.保存Button.Select()
             screen.保存Button.PerformClick()
             Assert.Equal({"保存しました。"}, boxes.Texts)
         End Using
         screen.Close()
 
-        Dim row = StandIn.Query("SELECT 手当１, 控除１, 項目１, 自, 至 FROM dbo.T社員給与マスター").Rows.Cast(Of Data.DataRow).Single()
-        Assert.Equal({"役職手当", "住民税", "協調性", #4/1/2024#, #3/31/2025#}, row.ItemArray)
+        Dim row = StandIn.Query("SELECT 手当１, 控除１, 項目１, 自, 至, 至２ FROM dbo.T社員給与マスター").Rows.Cast(Of Data.DataRow).Single()
+        Assert.Equal({"役職手当", "住民税", "協調性", #4/1/2024#, #3/31/2025#, DBNull.Value}, row.ItemArray)
     End Sub
 
     <Fact>
