@@ -31,9 +31,12 @@ Public Class 社員給与マスターTests
     <Fact>
     Public Sub 全削除EmptiesTheBoxesAfterTwoOKsAndTheNavigatorSavesThroughUpdateAll()
         StandIn.Start()
-        StandIn.Execute("UPDATE dbo.T社員給与マスター SET 手当１ = @p0, 控除１ = @p1", "役職手当", "住民税")
+        StandIn.Execute("UPDATE dbo.T社員給与マスター SET 手当１ = @p0, 控除１ = @p1, 自 = @p2", "役職手当", "住民税", #4/1/2024#)
         Dim screen = VisualBasic人事システム.My.MyProject.Forms.社員給与マスター
         screen.Show()
+        ' The year label shows the stored 自, its whole line (Mono draws no line taller than the label).
+        Assert.Equal(screen.自TextBox.Text, screen.Label2.Text)
+        Assert.True(screen.Label2.Height >= screen.Label2.PreferredHeight)
         Using boxes As New MessageBoxes(DialogResult.OK, DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
             screen.全削除Button.PerformClick()
             Assert.Equal("住民税", screen.控除１TextBox.Text)
