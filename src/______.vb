@@ -12,6 +12,7 @@ Public Class 人事考課入力
         T人事考課TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T人事考課)
         Q社員マスターコンボTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q社員マスターコンボ)
         Q人事考課TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q人事考課)
+        空欄はNull(年月日TextBox)
 
 
         入力日TextBox.Text = System.DateTime.Now.ToString("yyyy/MM/dd") + "_" + System.DateTime.Now.ToLongTimeString()
@@ -27,8 +28,8 @@ Public Class 人事考課入力
     End Sub
 
     ''' <summary>
-    ''' 入力日TextBox is bound, so the stamp saved is whatever this text holds when the row is
-    ''' committed.
+    ''' 入力日TextBox only shows this clock: its binding writes nothing back (the text can't be
+    ''' parsed as a date), and 変更 writes the stamp into the row itself.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         入力日TextBox.Text = Now.ToString("yyyy/MM/dd") + "_" + DateTime.Now.ToLongTimeString()

@@ -6,7 +6,6 @@ Public Class 社員給与マスターTests
         Dim screen = VisualBasic人事システム.My.MyProject.Forms.社員給与マスター
         screen.Show()
         Using boxes As New MessageBoxes()
-            screen.BindingNavigatorAddNewItem.PerformClick()
             screen.手当１TextBox.Text = "役職手当"
             screen.控除１TextBox.Text = "住民税"
             screen.項目１TextBox.Text = "協調性"
@@ -17,26 +16,27 @@ Public Class 社員給与マスターTests
             Assert.False(screen.MonthCalendar1.Visible)
             Assert.True(screen.MonthCalendar2.Visible)
             PickDate(screen.MonthCalendar2, #3/31/2025#)
+            ' 至２ entered and left empty: stored as Null.
+            screen.至２TextBox.Select()
+            screen.保存Button.Select()
             screen.保存Button.PerformClick()
             Assert.Equal({"保存しました。"}, boxes.Texts)
         End Using
         screen.Close()
 
-        Dim row = StandIn.Query("SELECT 手当１, 控除１, 項目１, 自, 至 FROM dbo.T社員給与マスター").Rows.Cast(Of Data.DataRow).Single()
-        Assert.Equal({"役職手当", "住民税", "協調性", #4/1/2024#, #3/31/2025#}, row.ItemArray)
+        Dim row = StandIn.Query("SELECT 手当１, 控除１, 項目１, 自, 至, 至２ FROM dbo.T社員給与マスター").Rows.Cast(Of Data.DataRow).Single()
+        Assert.Equal({"役職手当", "住民税", "協調性", #4/1/2024#, #3/31/2025#, DBNull.Value}, row.ItemArray)
     End Sub
 
     <Fact>
     Public Sub 全削除EmptiesTheBoxesAfterTwoOKsAndTheNavigatorSavesThroughUpdateAll()
         StandIn.Start()
-        Dim data As New __VisualBasic人事システム_SQLDataSet()
-        Dim row = data.T社員給与マスター.NewT社員給与マスターRow()
-        row("手当１") = "役職手当"
-        row("控除１") = "住民税"
-        data.T社員給与マスター.AddT社員給与マスターRow(row)
-        Call New __VisualBasic人事システム_SQLDataSetTableAdapters.T社員給与マスターTableAdapter().Update(data.T社員給与マスター)
+        StandIn.Execute("UPDATE dbo.T社員給与マスター SET 手当１ = @p0, 控除１ = @p1, 自 = @p2", "役職手当", "住民税", #4/1/2024#)
         Dim screen = VisualBasic人事システム.My.MyProject.Forms.社員給与マスター
         screen.Show()
+        ' The year label shows the stored 自, its whole line (Mono draws no line taller than the label).
+        Assert.Equal(screen.自TextBox.Text, screen.Label2.Text)
+        Assert.True(screen.Label2.Height >= screen.Label2.PreferredHeight)
         Using boxes As New MessageBoxes(DialogResult.OK, DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
             screen.全削除Button.PerformClick()
             Assert.Equal("住民税", screen.控除１TextBox.Text)
