@@ -93,5 +93,5 @@ Partial Class 家族
     ''' the form. The Win32 call returns milliseconds since Windows started, and that counter wraps
     ''' after 2^32 ms, about 49.7 days, so an elapsed time computed across a wrap comes out wrong.
     ''' </summary>
-    Public Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Public Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 End Class
