@@ -17,14 +17,19 @@ Public Class 鉄道情報
         キャプションLabel.Text = ""
         Exit Sub
 L0:
-        ' Any error in Validate, EndEdit or Update jumps here, so this message shows whatever the
-        ' cause.
-        MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
+        ' Any error in Validate, EndEdit or Update jumps here; a FOREIGN KEY refusal (547) shows the
+        ' relation message, any other error its own text.
+        Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
         キャプションLabel.Text = ""
         Me.Cursor = Cursors.Default
-        ' ClearBeforeFill is True, so this reload drops every unsaved edit and brings back rows
-        ' whose delete was refused.
-        Me.T鉄道TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T鉄道)
+        If sqlEx IsNot Nothing AndAlso sqlEx.Number = 547 Then
+            MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
+            ' ClearBeforeFill is True, so this reload drops every unsaved edit and brings back rows
+            ' whose delete was refused.
+            Me.T鉄道TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T鉄道)
+        Else
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End If
     End Sub
 
     Private Sub 鉄道情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -54,12 +59,18 @@ L0:
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Cursor = Cursors.WaitCursor
-        Me.T鉄道BindingSource.EndEdit()
-        Me.T鉄道TableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T鉄道)
-        キャプションLabel.Text = "保存しました。"
-        MsgBox("  保存しました。  ", MsgBoxStyle.Information)
-        キャプションLabel.Text = ""
-        Me.Cursor = Cursors.Default
+        Try
+            Me.T鉄道BindingSource.EndEdit()
+            Me.T鉄道TableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T鉄道)
+            キャプションLabel.Text = "保存しました。"
+            MsgBox("  保存しました。  ", MsgBoxStyle.Information)
+            キャプションLabel.Text = ""
+        Catch ex As Exception
+            キャプションLabel.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

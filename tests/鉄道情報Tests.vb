@@ -40,9 +40,28 @@ Public Class 鉄道情報Tests
             Assert.Equal(0, screen.T鉄道BindingSource.Count)
             screen.T鉄道BindingNavigatorSaveItem.PerformClick()
             Assert.Equal({"他のテーブルにリレーションが設定されているため削除は出来ません。"}, boxes.Texts)
+            Assert.Equal(1, screen.T鉄道BindingSource.Count)
+            screen.BindingNavigatorDeleteItem.PerformClick()
+            screen.保存Button.PerformClick()
+            Assert.StartsWith("The statement conflicted with a FOREIGN KEY constraint.", boxes.Texts(1))
         End Using
-        Assert.Equal(1, screen.T鉄道BindingSource.Count)
         Assert.Equal(1, StandIn.Query("SELECT COUNT(*) FROM dbo.T鉄道").Rows(0)(0))
+        screen.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AnotherRefusedSaveShowsTheErrorAndKeepsTheEdits()
+        StandIn.Start()
+        Call New __VisualBasic人事システム_SQLDataSetTableAdapters.T鉄道TableAdapter().Insert("0001", "山手線", "ヤマノテセン")
+        Dim screen = VisualBasic人事システム.My.MyProject.Forms.鉄道情報
+        screen.Show()
+        Using boxes As New MessageBoxes()
+            screen.BindingNavigatorAddNewItem.PerformClick()
+            EnterRow(screen.T鉄道DataGridView, "0001", "中央線", "チュウオウセン")
+            screen.T鉄道BindingNavigatorSaveItem.PerformClick()
+            Assert.StartsWith("Violation of PRIMARY KEY constraint", boxes.Texts.Single())
+        End Using
+        Assert.Equal(2, screen.T鉄道BindingSource.Count)
         screen.Close()
     End Sub
 
