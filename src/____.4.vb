@@ -21,11 +21,16 @@ Public Class 駅名情報
 
 L0:
 
-        MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
+        Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
         キャプションLabel.Text = ""
         Me.Cursor = Cursors.Default
-        ' Refilling discards all pending changes and reloads the table from the database.
-        Me.T駅名TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T駅名)
+        If sqlEx IsNot Nothing AndAlso sqlEx.Number = 547 Then
+            MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
+            ' Refilling discards all pending changes and reloads the table from the database.
+            Me.T駅名TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T駅名)
+        Else
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End If
         Exit Sub
 
     End Sub
