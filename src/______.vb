@@ -1,5 +1,5 @@
 Public Class 人事考課入力
-    Declare Function timeGetTime Lib "winmm.dll" Alias "timeGetTime" () As Long
+    Declare Function timeGetTime Lib "winmm.dll" Alias "timeGetTime" () As UInteger
 
     Private Sub 人事考課入力_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -41,7 +41,7 @@ Public Class 人事考課入力
     Private Sub 人事考課入力_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
 
         Dim clock As DateTime = DateTime.Now
-        現在時刻TextBox.Text = clock.ToString("hh_mm_ss")
+        現在時刻TextBox.Text = clock.ToString("HH_mm_ss")
         本日日付TextBox.Text = clock.ToLongDateString()
         本日曜日TextBox.Text = clock.ToString("dddd")
 
@@ -56,6 +56,8 @@ Public Class 人事考課入力
         Dim cb As ComboBox = CType(sender, ComboBox)
         Dim dt As DataTable = Me.__VisualBasic人事システム_SQLDataSet.Q社員マスターコンボ
         Dim splitPos As Single
+
+        If e.Index < 0 Then Exit Sub
 
         Dim pen As New Pen(Color.Gray)
         Dim brush As Brush = New SolidBrush(e.ForeColor)
@@ -86,6 +88,9 @@ Public Class 人事考課入力
             ControlPaint.DrawFocusRectangle(
                     e.Graphics, e.Bounds)
         End If
+
+        pen.Dispose()
+        brush.Dispose()
 
     End Sub
 
