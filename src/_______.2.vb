@@ -45,64 +45,71 @@ Public Class 銀行データ削除
             ' The connection opens before the password check, so an unreachable server raises an
             ' error whatever password was typed.
             call接続式.Open()
+            Try
 
-            If パスワードTextBox.Text = "YOUR_ADMIN_PASSWORD" Then
+                If パスワードTextBox.Text = "YOUR_ADMIN_PASSWORD" Then
 
-                call実行フラグ = MsgBox("銀行データを削除します。", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "銀行データ削除")
+                    call実行フラグ = MsgBox("銀行データを削除します。", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "銀行データ削除")
 
-                ' 1 is MsgBoxResult.Ok; Cancel at any of the three prompts only closes 会社情報.
-                If call実行フラグ = 1 Then
+                    ' 1 is MsgBoxResult.Ok; Cancel at any of the three prompts only closes 会社情報.
+                    If call実行フラグ = 1 Then
 
-                    call締め実行再度 = MsgBox("銀行データを白紙に戻します。よろしいですか？", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "銀行データ白紙化")
+                        call締め実行再度 = MsgBox("銀行データを白紙に戻します。よろしいですか？", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "銀行データ白紙化")
 
-                    If call締め実行再度 = 1 Then
+                        If call締め実行再度 = 1 Then
 
-                        call締め実行 = MsgBox("結果は元には戻せません。実行してよろしいですか？", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "銀行データ白紙化の確認")
+                            call締め実行 = MsgBox("結果は元には戻せません。実行してよろしいですか？", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "銀行データ白紙化の確認")
 
-                        If call締め実行 = 1 Then
+                            If call締め実行 = 1 Then
 
-                            Cursor = Cursors.WaitCursor
+                                Cursor = Cursors.WaitCursor
 
-                            csalCMND.CommandType = CommandType.StoredProcedure
-                            csalCMND.CommandText = "Q銀行データ一括削除"
-                            csalCMND.Connection = call接続式
+                                csalCMND.CommandType = CommandType.StoredProcedure
+                                csalCMND.CommandText = "Q銀行データ一括削除"
+                                csalCMND.Connection = call接続式
 
-                            ' One call with no parameters deletes all bank data and cannot be
-                            ' undone.
-                            csalCMND.ExecuteNonQuery()
+                                ' One call with no parameters deletes all bank data and cannot be
+                                ' undone.
+                                csalCMND.ExecuteNonQuery()
 
-                            call接続式.Dispose()
+                                call接続式.Dispose()
 
-                            call接続式.Close()
+                                call接続式.Close()
 
-                            ProgressBar1.Visible = True
+                                ProgressBar1.Visible = True
 
-                            Dim i As Integer
+                                Dim i As Integer
 
-                            ' The bar runs only after the procedure has returned; i goes 0 to
-                            ' 10000, matching the designer Maximum.
-                            For i = 0 To 10000
-                                Dim j As Integer
+                                ' The bar runs only after the procedure has returned; i goes 0 to
+                                ' 10000, matching the designer Maximum.
+                                For i = 0 To 10000
+                                    Dim j As Integer
 
-                                For j = 0 To 100000
+                                    For j = 0 To 100000
+                                    Next
+
+                                    ProgressBar1.Value = i
                                 Next
 
-                                ProgressBar1.Value = i
-                            Next
+                                Cursor = Cursors.Default
 
-                            Cursor = Cursors.Default
+                                Me.Close()
 
-                            Me.Close()
+                                MsgBox("    削除しました。    ", MsgBoxStyle.Information)
 
-                            MsgBox("    削除しました。    ", MsgBoxStyle.Information)
+                                Me.Close()
 
-                            Me.Close()
+                                MsgBox("結果を反映させるには、フォームを再度開いてください。", MsgBoxStyle.Exclamation)
 
-                            MsgBox("結果を反映させるには、フォームを再度開いてください。", MsgBoxStyle.Exclamation)
+                            End If
+
+                            会社情報.Close()
+
+                        Else
+
+                            会社情報.Close()
 
                         End If
-
-                        会社情報.Close()
 
                     Else
 
@@ -112,17 +119,14 @@ Public Class 銀行データ削除
 
                 Else
 
-                    会社情報.Close()
+                    MsgBox("パスワードが間違いです、再度入力してください。", MsgBoxStyle.Critical)
+
+                    パスワードTextBox.Select()
 
                 End If
-
-            Else
-
-                MsgBox("パスワードが間違いです、再度入力してください。", MsgBoxStyle.Critical)
-
-                パスワードTextBox.Select()
-
-            End If
+            Finally
+                call接続式.Dispose()
+            End Try
 
         End If
 
