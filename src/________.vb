@@ -34,18 +34,23 @@ Public Class 社員給与マスター
     ''' </summary>
     Private Sub 保存Button_Click(sender As System.Object, e As System.EventArgs) Handles 保存Button.Click
         Me.Cursor = Cursors.WaitCursor
-        キャプションLabel.Text = "保存しました。"
-        ' Validate and EndEdit push the focused box's edit into the current row before Update, or
-        ' the last change would be lost.
-        Me.Validate()
+        Try
+            ' Validate and EndEdit push the focused box's edit into the current row before Update, or
+            ' the last change would be lost.
+            Me.Validate()
 
-        Me.T社員給与マスターBindingSource.EndEdit()
-        Me.T社員給与マスターTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T社員給与マスター)
-        MsgBox("  保存しました。  ", MsgBoxStyle.Information)
+            Me.T社員給与マスターBindingSource.EndEdit()
+            Me.T社員給与マスターTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet.T社員給与マスター)
+            キャプションLabel.Text = "保存しました。"
+            MsgBox("  保存しました。  ", MsgBoxStyle.Information)
 
-        キャプションLabel.Text = ""
-
-        Me.Cursor = Cursors.Default
+            キャプションLabel.Text = ""
+        Catch ex As Exception
+            キャプションLabel.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub T社員給与マスターBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles T社員給与マスターBindingNavigatorSaveItem.Click
@@ -61,12 +66,10 @@ Public Class 社員給与マスター
         MsgBox("  保存しました。  ", MsgBoxStyle.Information)
         キャプションLabel.Text = ""
         Exit Sub
-hoge:   MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
+hoge:   MsgBox(Err.Description, MsgBoxStyle.Critical)
         キャプションLabel.Text = ""
 
         Me.Cursor = Cursors.Default
-        ' Reloading throws away the unsaved edits, so the form shows what the database holds.
-        Me.T社員給与マスターTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T社員給与マスター)
     End Sub
 
     ''' <summary>
