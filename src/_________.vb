@@ -20,7 +20,7 @@ Public Class 人事考課パスワード
             Close() ' Form'人事考課パスワード'を閉じる
             人事考課入力.Show() ' Form'人事考課入力'へ
         Else
-            If MsgBox("パスワードが間違いです、再度入力してください。", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical) = MsgBoxResult.Yes Then
+            If MsgBox("パスワードが間違いです、再度入力してください。", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical) = MsgBoxResult.Yes Then
                 パスワードTextBox.Select()  ' パスワードTEXTBOXにフォーカスをセット
                 パスワードTextBox.Text = ""  ' パスワードTEXTBOXをクリア
             Else
