@@ -29,7 +29,7 @@ Public Class アクセス保護パスワード
 
     Private Sub アクセス保護パスワード_Load(sender As Object, e As EventArgs) Handles Me.Load
         Tセキュリティアクセス保護TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Tセキュリティアクセス保護)
-        パスワードTextBox.Text = "99999999"
+        パスワードTextBox.Text = ""
         会社情報.Show()
         If 会社情報.全面表示CheckBox.Checked = True Then
             Me.WindowState = FormWindowState.Maximized

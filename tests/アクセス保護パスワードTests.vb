@@ -34,6 +34,7 @@ Public Class アクセス保護パスワードTests
         StandIn.Execute("INSERT INTO dbo.Tセキュリティアクセス保護 (パスワード, パスワード確認) VALUES (@p0, @p0)", "4649")
         Dim screen = VisualBasic人事システム.My.MyProject.Forms.アクセス保護パスワード
         screen.Show()
+        Assert.Equal("", screen.パスワードTextBox.Text)
         Using boxes As New MessageBoxes(DialogResult.Yes, DialogResult.No)
             screen.パスワードTextBox.Text = "1234"
             screen.アクセスButton.PerformClick()
