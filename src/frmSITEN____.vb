@@ -41,8 +41,8 @@ Public Class 銀行支店一覧
         If frm_gin Is Nothing OrElse frm_gin.IsDisposed Then
             frm_gin = New 銀行編集
         End If
-        frm_gin.ShowDialog()
         frm_gin.TopMost = True
+        frm_gin.ShowDialog()
 
         ' The wait cursor stays until the modal editor closes.
         Me.Cursor = Cursors.Default
@@ -56,8 +56,8 @@ Public Class 銀行支店一覧
         If frm_stn Is Nothing OrElse frm_stn.IsDisposed Then
             frm_stn = New 支店編集
         End If
-        frm_stn.ShowDialog()
         frm_stn.TopMost = True
+        frm_stn.ShowDialog()
 
         Me.Cursor = Cursors.Default
     End Sub
