@@ -35,10 +35,13 @@ Public MustInherit Class 明細画面
             Me.Cursor = Cursors.Default
             キャプションLabel.Text = "保存しました。"
             MsgBox("  保存しました。  ", MsgBoxStyle.Information)
-        Catch
+        Catch ex As SqlClient.SqlException When ex.Number = 547
             MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
             Me.Cursor = Cursors.Default
             読込()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Me.Cursor = Cursors.Default
         End Try
         キャプションLabel.Text = ""
     End Sub

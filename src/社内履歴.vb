@@ -224,10 +224,15 @@ Public Class 社内履歴
         MsgBox("  保存しました。  ", MsgBoxStyle.Information)
         キャプションLabel.Text = ""
         Exit Sub
-hoge:   MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
+hoge:   Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
         キャプションLabel.Text = ""
         Me.Cursor = Cursors.Default
-        Me.T社内履歴マスターTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T社内履歴マスター)
+        If sqlEx IsNot Nothing AndAlso sqlEx.Number = 547 Then
+            MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
+            Me.T社内履歴マスターTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T社内履歴マスター)
+        Else
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End If
     End Sub
 
     ''' <summary>

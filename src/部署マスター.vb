@@ -36,12 +36,17 @@ Public Class 部署マスター
         キャプションLabel.Text = ""
         Exit Sub
 L0:
-        ' A department still used elsewhere cannot be deleted: the save is refused and the reload
-        ' brings it back.
-        MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
+        Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
         キャプションLabel.Text = ""
         Me.Cursor = Cursors.Default
-        Me.T部署マスターTableAdapter1.Fill(Me.__VisualBasic人事システム_SQLDataSet.T部署マスター)
+        If sqlEx IsNot Nothing AndAlso sqlEx.Number = 547 Then
+            ' A department still used elsewhere cannot be deleted: the save is refused and the reload
+            ' brings it back.
+            MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
+            Me.T部署マスターTableAdapter1.Fill(Me.__VisualBasic人事システム_SQLDataSet.T部署マスター)
+        Else
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End If
     End Sub
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
