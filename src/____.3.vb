@@ -31,17 +31,21 @@ Public Class 銀行編集
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Cursor = Cursors.WaitCursor
+        Try
 
-        ' Commits the row still being edited in the grid so Update writes it too.
-        GINKOUBindingSource.EndEdit()
-        Me.GINKOUTableAdapter.Update(__VisualBasic人事システム_SQLDataSet.GINKOU)
-        キャプションLabel.Text = "保存しました。"
+            ' Commits the row still being edited in the grid so Update writes it too.
+            GINKOUBindingSource.EndEdit()
+            Me.GINKOUTableAdapter.Update(__VisualBasic人事システム_SQLDataSet.GINKOU)
+            キャプションLabel.Text = "保存しました。"
 
-        '保存ダイアログ表示
-        MsgBox("  保存しました。  ", MsgBoxStyle.Information)
-        キャプションLabel.Text = ""
-
-        Cursor = Cursors.Default
+            '保存ダイアログ表示
+            MsgBox("  保存しました。  ", MsgBoxStyle.Information)
+            キャプションLabel.Text = ""
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub 新規登録Button_Click(sender As Object, e As EventArgs) Handles 新規登録Button.Click
@@ -60,13 +64,18 @@ Public Class 銀行編集
 
     Private Sub GINKOUBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles GINKOUBindingNavigatorSaveItem.Click
         Cursor = Cursors.WaitCursor
-        ' 編集を終える ends the edit of the focused cell before the commit.
-        Validate()
-        編集を終える(Me)
-        GINKOUBindingSource.EndEdit()
-        Me.GINKOUTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet)
-        MsgBox("  保存しました。  ", MsgBoxStyle.Information)
-        Cursor = Cursors.Default
+        Try
+            ' 編集を終える ends the edit of the focused cell before the commit.
+            Validate()
+            編集を終える(Me)
+            GINKOUBindingSource.EndEdit()
+            Me.GINKOUTableAdapter.Update(Me.__VisualBasic人事システム_SQLDataSet)
+            MsgBox("  保存しました。  ", MsgBoxStyle.Information)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

@@ -61,6 +61,27 @@ Public Class 銀行支店一覧Tests
     End Sub
 
     <Fact>
+    Public Sub 銀行編集KeepsABankWithBranchesAndSaysWhy()
+        StandIn.Start()
+        Call New __VisualBasic人事システム_SQLDataSetTableAdapters.GINKOUTableAdapter().Insert("0001", "ダイイチ", "第一銀行")
+        StandIn.Execute("INSERT INTO dbo.SITEN (銀行コード, 支店コード, 支店名) VALUES ('0001', '001', '本店')")
+        Dim list = VisualBasic人事システム.My.MyProject.Forms.銀行支店一覧
+        list.Show()
+        Using boxes As New MessageBoxes(DialogResult.Yes)
+            WhileShown(Of 銀行編集)(Sub() Click(list.銀行編集LinkLabel),
+                Sub(editor)
+                    editor.削除Button.PerformClick()
+                    editor.保存Button.PerformClick()
+                    editor.閉じるButton.PerformClick()
+                End Sub)
+            Assert.Equal(2, boxes.Texts.Count)
+            Assert.StartsWith("The statement conflicted with a FOREIGN KEY constraint.", boxes.Texts(1))
+        End Using
+        list.Close()
+        Assert.Equal(1, StandIn.Query("SELECT COUNT(*) FROM dbo.GINKOU").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub 支店編集DeletesAfterYesAndSavesAnEditedBranch()
         StandIn.Start()
         Call New __VisualBasic人事システム_SQLDataSetTableAdapters.GINKOUTableAdapter().Insert("0001", "ダイイチ", "第一銀行")
