@@ -295,6 +295,9 @@ Public Class 家族
             ControlPaint.DrawFocusRectangle(e.Graphics, e.Bounds)
         End If
 
+        pen.Dispose()
+        brush.Dispose()
+
     End Sub
 
 End Class

@@ -32,6 +32,8 @@ Public Class 給与台帳
         Dim dt As DataTable = Me.__VisualBasic人事システム_SQLDataSet.Q社員マスターコンボ
         Dim splitPos As Single
 
+        If e.Index < 0 Then Exit Sub
+
         Dim pen As New Pen(Color.Gray)
         Dim brush As Brush = New SolidBrush(e.ForeColor)
 
@@ -59,6 +61,9 @@ Public Class 給与台帳
             ControlPaint.DrawFocusRectangle(
                     e.Graphics, e.Bounds)
         End If
+
+        pen.Dispose()
+        brush.Dispose()
 
     End Sub
 

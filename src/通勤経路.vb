@@ -292,6 +292,9 @@ Public Class 通勤経路
             ControlPaint.DrawFocusRectangle(e.Graphics, e.Bounds)
         End If
 
+        pen.Dispose()
+        brush.Dispose()
+
     End Sub
 
     Private Sub 年月日TextBox_Enter(sender As Object, e As EventArgs) Handles 年月日TextBox.Enter
@@ -316,7 +319,9 @@ Public Class 通勤経路
         Dim cb As ComboBox = CType(sender, ComboBox)
 
         e.DrawBackground()
-        e.Graphics.DrawString(cb.GetItemText(cb.Items(e.Index)), e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using brush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(cb.GetItemText(cb.Items(e.Index)), e.Font, brush, e.Bounds.X, e.Bounds.Y)
+        End Using
 
     End Sub
 
@@ -349,6 +354,9 @@ Public Class 通勤経路
         If (e.State And DrawItemState.Selected) <> 0 Then
             ControlPaint.DrawFocusRectangle(e.Graphics, e.Bounds)
         End If
+
+        pen.Dispose()
+        brush.Dispose()
 
     End Sub
 
