@@ -1,4 +1,0 @@
-Partial Class 給与台帳
-    Inherits System.Windows.Forms.Form
-
-End Class
