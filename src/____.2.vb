@@ -6,7 +6,7 @@ Imports VB = Microsoft.VisualBasic
 Public Class 鉄道情報
     Private Sub T鉄道BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T鉄道BindingNavigatorSaveItem.Click
         Me.Cursor = Cursors.WaitCursor
-        On Error GoTo L0
+        On Error GoTo 保存失敗
         Me.Validate()
         編集を終える(Me)
         Me.T鉄道BindingSource.EndEdit()
@@ -16,7 +16,7 @@ Public Class 鉄道情報
         MsgBox("  保存しました。  ", MsgBoxStyle.Information)
         キャプションLabel.Text = ""
         Exit Sub
-L0:
+保存失敗:
         ' Any error in Validate, EndEdit or Update jumps here; a FOREIGN KEY refusal (547) shows the
         ' relation message, any other error its own text.
         Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)

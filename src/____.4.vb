@@ -3,7 +3,7 @@ Public Class 駅名情報
     Private Sub T駅名BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T駅名BindingNavigatorSaveItem.Click
 
         Me.Cursor = Cursors.WaitCursor
-        On Error GoTo L0
+        On Error GoTo 保存失敗
 
         ' 編集を終える commits the cell being edited before EndEdit closes the current row, so Update
         ' sees it.
@@ -19,7 +19,7 @@ Public Class 駅名情報
         Exit Sub
 
 
-L0:
+保存失敗:
 
         Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
         キャプションLabel.Text = ""

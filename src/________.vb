@@ -55,8 +55,8 @@ Public Class 社員給与マスター
 
     Private Sub T社員給与マスターBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles T社員給与マスターBindingNavigatorSaveItem.Click
         Me.Cursor = Cursors.WaitCursor
-        ' Any error during the save jumps to hoge, whatever its cause.
-        On Error GoTo hoge
+        ' Any error during the save jumps to 保存失敗, whatever its cause.
+        On Error GoTo 保存失敗
         Me.Validate()
 
         Me.T社員給与マスターBindingSource.EndEdit()
@@ -66,7 +66,7 @@ Public Class 社員給与マスター
         MsgBox("  保存しました。  ", MsgBoxStyle.Information)
         キャプションLabel.Text = ""
         Exit Sub
-hoge:   MsgBox(Err.Description, MsgBoxStyle.Critical)
+保存失敗:   MsgBox(Err.Description, MsgBoxStyle.Critical)
         キャプションLabel.Text = ""
 
         Me.Cursor = Cursors.Default

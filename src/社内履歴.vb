@@ -214,7 +214,7 @@ Public Class 社内履歴
 
     Private Sub Q社内履歴一覧表BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Q社内履歴一覧表BindingNavigatorSaveItem.Click
         Me.Cursor = Cursors.WaitCursor
-        On Error GoTo hoge
+        On Error GoTo 保存失敗
         Me.Validate()
         編集を終える(Me)
         Me.T社内履歴マスターBindingSource.EndEdit()
@@ -224,7 +224,7 @@ Public Class 社内履歴
         MsgBox("  保存しました。  ", MsgBoxStyle.Information)
         キャプションLabel.Text = ""
         Exit Sub
-hoge:   Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
+保存失敗:   Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
         キャプションLabel.Text = ""
         Me.Cursor = Cursors.Default
         If sqlEx IsNot Nothing AndAlso sqlEx.Number = 547 Then

@@ -24,7 +24,7 @@ Public Class 部署マスター
 
     Private Sub T部署マスターBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T部署マスターBindingNavigatorSaveItem.Click
         Me.Cursor = Cursors.WaitCursor
-        On Error GoTo L0
+        On Error GoTo 保存失敗
         Me.Validate()
         編集を終える(Me)
         Me.T部署マスターBindingSource.EndEdit()
@@ -35,7 +35,7 @@ Public Class 部署マスター
         MsgBox("  保存しました。  ", MsgBoxStyle.Information)
         キャプションLabel.Text = ""
         Exit Sub
-L0:
+保存失敗:
         Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
         キャプションLabel.Text = ""
         Me.Cursor = Cursors.Default
