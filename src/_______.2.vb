@@ -8,13 +8,13 @@ Public Class 銀行データ削除
 
     Private Sub 実行Button_Click(sender As System.Object, e As System.EventArgs) Handles 実行Button.Click
 
-        Dim call実行フラグ As String
-        Dim call締め実行 As String
-        Dim call締め実行再度 As String
+        Dim call実行フラグ As MsgBoxResult
+        Dim call締め実行 As MsgBoxResult
+        Dim call締め実行再度 As MsgBoxResult
 
         Dim call接続式 As New SqlClient.SqlConnection()
 
-        Dim csalCMND As New SqlClient.SqlCommand()
+        Dim callCMND As New SqlClient.SqlCommand()
 
         Dim call接続文字列 As String = String.Empty
 
@@ -51,26 +51,26 @@ Public Class 銀行データ削除
 
                     call実行フラグ = MsgBox("銀行データを削除します。", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "銀行データ削除")
 
-                    ' 1 is MsgBoxResult.Ok; Cancel at any of the three prompts only closes 会社情報.
-                    If call実行フラグ = 1 Then
+                    ' Cancel at any of the three prompts only closes 会社情報.
+                    If call実行フラグ = MsgBoxResult.Ok Then
 
                         call締め実行再度 = MsgBox("銀行データを白紙に戻します。よろしいですか？", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "銀行データ白紙化")
 
-                        If call締め実行再度 = 1 Then
+                        If call締め実行再度 = MsgBoxResult.Ok Then
 
                             call締め実行 = MsgBox("結果は元には戻せません。実行してよろしいですか？", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "銀行データ白紙化の確認")
 
-                            If call締め実行 = 1 Then
+                            If call締め実行 = MsgBoxResult.Ok Then
 
                                 Cursor = Cursors.WaitCursor
 
-                                csalCMND.CommandType = CommandType.StoredProcedure
-                                csalCMND.CommandText = "Q銀行データ一括削除"
-                                csalCMND.Connection = call接続式
+                                callCMND.CommandType = CommandType.StoredProcedure
+                                callCMND.CommandText = "Q銀行データ一括削除"
+                                callCMND.Connection = call接続式
 
                                 ' One call with no parameters deletes all bank data and cannot be
                                 ' undone.
-                                csalCMND.ExecuteNonQuery()
+                                callCMND.ExecuteNonQuery()
 
                                 call接続式.Dispose()
 
