@@ -206,11 +206,11 @@ Public Class 人事考課入力
 
         Me.Cursor = Cursors.WaitCursor
 
-        Dim index As String
+        Dim index As Integer
         ' Find returns the position in the sorted view, or -1 when no row has this 明細コード.
-        index = CStr(T人事考課BindingSource.Find("明細コード", 明細コードTextBox.Text))
+        index = T人事考課BindingSource.Find("明細コード", 明細コードTextBox.Text)
 
-        If CInt(index) < 0 Then
+        If index < 0 Then
             キャプションLabel.Text = "その検索値は存在しません。"
             MsgBox("  その検索値は存在しません。  ", MsgBoxStyle.Critical)
             明細コードTextBox.Focus()
@@ -222,14 +222,14 @@ Public Class 人事考課入力
         キャプションLabel.Text = "検索中です。"
 
         Try
-            T人事考課BindingSource.Position = CInt(index)
+            T人事考課BindingSource.Position = index
 
         Catch ex As Exception
         End Try
 
         社員番号ComboBox.Select()
 
-        T人事考課BindingSource.Position = CInt(index)
+        T人事考課BindingSource.Position = index
 
         検索Button.Visible = False
 
