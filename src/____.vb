@@ -12,10 +12,7 @@ Public Class 支店編集
         ' The navigator label holds "/ n" after Fill, so the text after the slash is parsed and
         ' regrouped, e.g. "/ 1234" becomes "1,234". With zero rows the pattern leaves the box
         ' empty. The box is not refreshed after adds or deletes.
-        Dim 位置 As String, 件数 As Long
-        位置 = BindingNavigatorCountItem.Text '### 下段のレコード数表示
-        件数 = InStr(位置, "/") + 1
-        件数TextBox.Text = Mid(位置, 件数)
+        件数TextBox.Text = Mid(BindingNavigatorCountItem.Text, InStr(BindingNavigatorCountItem.Text, "/") + 1) '### 下段のレコード数表示
         件数TextBox.Text = String.Format("{0:##,###,###}", CLng(件数TextBox.Text))
         '### レコードの表示順序
         SITENBindingSource.Sort = "銀行コード ASC"
