@@ -66,7 +66,7 @@ Public Class 銀行支店一覧
         Me.Close()
     End Sub
 
-    Private Sub 最新データLinkLabel_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles 最新データLinkLabel.LinkClicked
+    Private Sub 最新データLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles 最新データLinkLabel.LinkClicked
         Me.Cursor = Cursors.WaitCursor
         最新データLinkLabel.LinkVisited = True
         Process.Start("http://vendor-site.example/archive/4552")
