@@ -77,12 +77,12 @@ Public Class 社員給与マスター
     ''' until a save. The date and folder-path fields keep their values.
     ''' </summary>
     Private Sub 全削除Button_Click(sender As System.Object, e As System.EventArgs) Handles 全削除Button.Click
-        Dim gmsg As String
+        Dim gmsg As MsgBoxResult
 
         gmsg = MsgBox("　　　すべての給与項目が削除されます。よろしいですか？　　　", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "データの削除")
 
         If gmsg = vbOK Then
-            Dim answer As String
+            Dim answer As MsgBoxResult
 
             answer = MsgBox("　　　　削除したデータは元に戻せません。本当によろしいですか？　　　", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "データの削除の確認")
             If answer = vbOK Then
