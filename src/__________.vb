@@ -114,11 +114,10 @@ Partial Public Class 社員給与情報マスター
         Me.支店名TextBox.Text = Me.支店名代入用TextBox.Text
 
         '銀行コードに応じた支店を抽出
-        Dim 銀行コードtoolstrip As String = Me.銀行コードToolStripTextBox.Text
         ' This load has no Try, unlike the loads above. The bank code is passed as text exactly as
         ' copied from the combo box, even when it is empty. The grid is rebound so it lists only
         ' the branches of the current employee's bank.
-        Me.Q支店抽出TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q支店抽出, 銀行コードtoolstrip)
+        Me.Q支店抽出TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.Q支店抽出, Me.銀行コードToolStripTextBox.Text)
         Me.支店抽出DataGridView.DataSource = Me.__VisualBasic人事システム_SQLDataSet.Q支店抽出
 
         ' This runs only after the branch list has been bound for the current bank.
