@@ -19,10 +19,9 @@ Public Class 鉄道情報
 保存失敗:
         ' Any error in Validate, EndEdit or Update jumps here; a FOREIGN KEY refusal (547) shows the
         ' relation message, any other error its own text.
-        Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
         キャプションLabel.Text = ""
         Me.Cursor = Cursors.Default
-        If sqlEx IsNot Nothing AndAlso sqlEx.Number = 547 Then
+        If 外部キーで断られた(Err.GetException()) Then
             MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
             ' ClearBeforeFill is True, so this reload drops every unsaved edit and brings back rows
             ' whose delete was refused.

@@ -21,10 +21,9 @@ Public Class 駅名情報
 
 保存失敗:
 
-        Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
         キャプションLabel.Text = ""
         Me.Cursor = Cursors.Default
-        If sqlEx IsNot Nothing AndAlso sqlEx.Number = 547 Then
+        If 外部キーで断られた(Err.GetException()) Then
             MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
             ' Refilling discards all pending changes and reloads the table from the database.
             Me.T駅名TableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T駅名)

@@ -35,7 +35,7 @@ Public MustInherit Class 明細画面
             Me.Cursor = Cursors.Default
             キャプションLabel.Text = "保存しました。"
             MsgBox("  保存しました。  ", MsgBoxStyle.Information)
-        Catch ex As SqlClient.SqlException When ex.Number = 547
+        Catch ex As Exception When 外部キーで断られた(ex)
             MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
             Me.Cursor = Cursors.Default
             読込()

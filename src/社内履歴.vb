@@ -224,10 +224,9 @@ Public Class 社内履歴
         MsgBox("  保存しました。  ", MsgBoxStyle.Information)
         キャプションLabel.Text = ""
         Exit Sub
-保存失敗:   Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
-        キャプションLabel.Text = ""
+保存失敗:   キャプションLabel.Text = ""
         Me.Cursor = Cursors.Default
-        If sqlEx IsNot Nothing AndAlso sqlEx.Number = 547 Then
+        If 外部キーで断られた(Err.GetException()) Then
             MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
             Me.T社内履歴マスターTableAdapter.Fill(Me.__VisualBasic人事システム_SQLDataSet.T社内履歴マスター)
         Else

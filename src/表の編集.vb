@@ -14,4 +14,14 @@ Friend Module 表の編集
 
     End Sub
 
+    ''' <summary>
+    ''' True where the database refused the save for a FOREIGN KEY (SQL Server's error 547): a row
+    ''' that another table's rows still use, or a code that its table does not hold.
+    ''' </summary>
+    Friend Function 外部キーで断られた(ByVal ex As Exception) As Boolean
+
+        Return TypeOf ex Is SqlClient.SqlException AndAlso CType(ex, SqlClient.SqlException).Number = 547
+
+    End Function
+
 End Module

@@ -36,10 +36,9 @@ Public Class 部署マスター
         キャプションLabel.Text = ""
         Exit Sub
 保存失敗:
-        Dim sqlEx As System.Data.SqlClient.SqlException = TryCast(Err.GetException(), System.Data.SqlClient.SqlException)
         キャプションLabel.Text = ""
         Me.Cursor = Cursors.Default
-        If sqlEx IsNot Nothing AndAlso sqlEx.Number = 547 Then
+        If 外部キーで断られた(Err.GetException()) Then
             ' A department still used elsewhere cannot be deleted: the save is refused and the reload
             ' brings it back.
             MsgBox("他のテーブルにリレーションが設定されているため削除は出来ません。", MsgBoxStyle.Critical)
