@@ -201,8 +201,12 @@ Partial Public Class 社員給与情報マスター
         空欄はNull(入力日TextBox)
 
         ' Mono's binding parses an amount back only as plain digits: the amount boxes read it as CInt does, "15,000" too.
+        ' An empty amount (Null) shows as 0, which the formatting in 社員データ読込 can read.
         For Each 欄 As Control In 給与情報TabPage.Controls
-            If 欄.Name.EndsWith("金額TextBox") OrElse 欄 Is 基本給TextBox Then AddHandler 欄.DataBindings("Text").Parse, Sub(s, ev) ev.Value = CInt(ev.Value)
+            If 欄.Name.EndsWith("金額TextBox") OrElse 欄 Is 基本給TextBox Then
+                AddHandler 欄.DataBindings("Text").Parse, Sub(s, ev) ev.Value = CInt(ev.Value)
+                欄.DataBindings("Text").NullValue = "0"
+            End If
         Next
 
         会社情報.Show()
@@ -215,8 +219,8 @@ Partial Public Class 社員給与情報マスター
         HelpProvider1.SetShowHelp(Me, True)
         HelpProvider1.HelpNamespace = "http://manual.example/manual/visualbasic_jinjisys_manual/index.html"
 
-        ' The first record's data. With no record, or an amount left empty, the formatting fails
-        ' and the screen opens with what was loaded up to there.
+        ' The first record's data. With no record the formatting fails and the screen opens with
+        ' what was loaded up to there.
         Try
             社員データ読込()
         Catch ex As Exception

@@ -2,7 +2,7 @@ Public Class 社員給与情報マスターTests
     Private Shared ReadOnly 番号 As String() = {"１", "２", "３", "４", "５", "６", "７", "８", "９", "１０", "１１", "１２", "１３", "１４", "１５", "１６", "１７", "１８", "１９", "２０"}
 
     ' Three employees, a bank with two branches, the item names of 社員給与マスター and a salary record for 1001
-    ' and 1002 (every amount filled, as the screen's formatting needs).
+    ' and 1002.
     Private Shared Sub 準備()
         StandIn.Start()
         For Each e In {({"1001", "山田太郎"}), ({"1002", "鈴木花子"}), ({"1003", "佐藤一郎"})}
@@ -25,9 +25,10 @@ Public Class 社員給与情報マスターTests
         StandIn.Execute("INSERT INTO T社員給与情報マスター (" & 列 & ") VALUES (" & 値 & ")", 社員番号, 基本給)
     End Sub
 
-    ' Opens the screen as メニュー does (its default instance) and runs the test on it.
-    Private Shared Sub 画面で(test As Action(Of VisualBasic人事システム.社員給与情報マスター))
+    ' Opens the screen as メニュー does (its default instance), after the data is changed by the SQL given, and runs the test on it.
+    Private Shared Sub 画面で(test As Action(Of VisualBasic人事システム.社員給与情報マスター), Optional 準備の後 As String = "")
         準備()
+        If 準備の後 <> "" Then StandIn.Execute(準備の後)
         Dim f = VisualBasic人事システム.My.MyProject.Forms.社員給与情報マスター
         f.Show()
         Try
@@ -101,6 +102,14 @@ Public Class 社員給与情報マスターTests
                   Assert.Equal(0, row("手当２金額"))
                   Assert.Equal("1003", f.社員番号ComboBox.Text)
               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyAmountIsShownAsZero()
+        画面で(Sub(f)
+                  f.次へButton.PerformClick()
+                  Assert.Equal({"1002", "0", "308,000"}, {f.社員番号ComboBox.Text, f.手当２金額TextBox.Text, f.振込額TextBox.Text})
+              End Sub, "UPDATE T社員給与情報マスター SET 手当２金額 = NULL WHERE 社員番号 = N'1002'")
     End Sub
 
     <Fact>
