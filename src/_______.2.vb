@@ -47,7 +47,7 @@ Public Class 銀行データ削除
             call接続式.Open()
             Try
 
-                If パスワードTextBox.Text = "YOUR_ADMIN_PASSWORD" Then
+                If パスワードTextBox.Text = My.Settings.銀行データ削除パスワード Then
 
                     call実行フラグ = MsgBox("銀行データを削除します。", MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, "銀行データ削除")
 

@@ -28,6 +28,27 @@ Public Class 銀行データ削除Tests
     End Sub
 
     <Fact>
+    Public Sub ThePasswordAskedIsTheOneInTheSettings()
+        StandIn.Start()
+        EnterBanksAndTheConnectionString()
+        Dim settings = VisualBasic人事システム.My.MySettings.Default
+        settings("銀行データ削除パスワード") = "another"
+        Dim screen = VisualBasic人事システム.My.MyProject.Forms.銀行データ削除
+        Try
+            screen.Show()
+            screen.パスワードTextBox.Text = "another"
+            Using boxes As New MessageBoxes(DialogResult.Cancel)
+                screen.実行Button.PerformClick()
+                Assert.Equal({"銀行データを削除します。"}, boxes.Texts)
+            End Using
+        Finally
+            settings.Reload()
+            screen.Close()
+        End Try
+        Assert.Equal(1, StandIn.Query("SELECT COUNT(*) FROM dbo.GINKOU").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub AnEmptyConnectionStringSendsTheUserTo会社情報AndAWrongPasswordIsRefused()
         StandIn.Start()
         Dim forms = VisualBasic人事システム.My.MyProject.Forms

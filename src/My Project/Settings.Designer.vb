@@ -19,6 +19,14 @@ Namespace My
                 Return CType(Me("_VisualBasic人事システム_SQLConnectionString"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_ADMIN_PASSWORD")> _
+        Public ReadOnly Property 銀行データ削除パスワード() As String
+            Get
+                Return CType(Me("銀行データ削除パスワード"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
